@@ -1,0 +1,69 @@
+Namespace AccServerManagerV4
+Partial Class Form_Server
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chb_AutoWischer As CheckBox
+    Friend WithEvents Chb_AutoLicht As CheckBox
+    Friend WithEvents Label52 As Label
+    Friend WithEvents Label51 As Label
+    Friend WithEvents Num_StabControl As NumericUpDown
+    Friend WithEvents Chb_Lenkhilfe As CheckBox
+    Friend WithEvents Label48 As Label
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents EventTypDataGridViewTextBoxColumn As DataGridViewComboBoxColumn
+    Friend WithEvents EventTagDataGridViewTextBoxColumn As DataGridViewComboBoxColumn
+    Friend WithEvents EventStundeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents EventLaengeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents EventMultiDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents IDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents RadB_FLap5 As RadioButton
+    Friend WithEvents RadB_FLap4 As RadioButton
+    Friend WithEvents ACCTracks As BindingSource
+    Friend WithEvents ACCTracksTA As DSet_EventTableAdapters.ACCTracksTA
+    Friend WithEvents TableAdapterManager As DSet_EventTableAdapters.TableAdapterManager
+    Friend WithEvents RButton_S0 As RadioButton
+    Friend WithEvents Chb_BopListe As CheckBox
+    Friend WithEvents GroupBox20 As GroupBox
+    Friend WithEvents Label53 As Label
+    Friend WithEvents CarGroup5 As RadioButton
+    Friend WithEvents CarGroup4 As RadioButton
+    Friend WithEvents CarGroup3 As RadioButton
+    Friend WithEvents CarGroup2 As RadioButton
+    Friend WithEvents CarGroup1 As RadioButton
+    Friend WithEvents Chb_RainStop As CheckBox
+    Friend WithEvents Chb_GripStop As CheckBox
+    Friend WithEvents TrackBar_RaceCraft As TrackBar
+    Friend WithEvents Label66 As Label
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents txt_PId As TextBox
+    Friend WithEvents Chb_EListeSave As CheckBox
+    Friend WithEvents Chb_LANErk As CheckBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents TrackBar_TrackM As TrackBar
+    Friend WithEvents TrackBar_Safety As TrackBar
+    Friend WithEvents Chb_QualyLock As CheckBox
+    Friend WithEvents Chb_Cars As CheckBox
+    Friend WithEvents GroupBox26 As GroupBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents Label_Zufall As Label
+    Friend WithEvents TrackBar_Zufall As TrackBar
+    Friend WithEvents Label40 As Label
+    Friend WithEvents GroupBox25 As GroupBox
+    Friend WithEvents PictureBox13 As PictureBox
+    Friend WithEvents PictureBox12 As PictureBox
+    Friend WithEvents PictureBox11 As PictureBox
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents PictureBox9 As PictureBox
+    Friend WithEvents Label_Rain As Label
+    Friend WithEvents TrackBar_Rain As TrackBar
+    Friend WithEvents Label42 As Label
+    Friend WithEvents GroupBox22 As GroupBox
+    Friend WithEvents Label_Wolken As Label
+    Friend WithEvents TrackBar_Clouds As TrackBar
+    Friend WithEvents Label43 As Label
+    Friend WithEvents GroupBox21 As GroupBox
+    Friend WithEvents Label_Temp As Label
+End Class
+End Namespace

@@ -1,0 +1,75 @@
+Namespace AccServerManagerVX
+Partial Class Form_LBGAuswertung
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As Button
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents PictureBoxTrackImage As PictureBox
+    Friend WithEvents Lab_Track As Label
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents Lab_PLatz3 As Label
+    Friend WithEvents Lab_PLatz2 As Label
+    Friend WithEvents Lab_PLatz1 As Label
+    Friend WithEvents TAB_ImageTrackBS As BindingSource
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents ABF_TrackinfoBindingSource As BindingSource
+    Friend WithEvents ABF_TrackinfoTA As DSet_LBErgebnisTableAdapters.ABF_TrackinfoTA
+    Friend WithEvents txt_Regenrennen As TextBox
+    Friend WithEvents TSessionTextBox As TextBox
+    Friend WithEvents MetaDataTextBox As TextBox
+    Friend WithEvents ServerNameTextBox As TextBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents txt_Runden As TextBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents txt_NameFRunden As TextBox
+    Friend WithEvents txt_NameKonstant As TextBox
+    Friend WithEvents txt_NameSektor3 As TextBox
+    Friend WithEvents txt_NameSektor2 As TextBox
+    Friend WithEvents txt_NameSektor1 As TextBox
+    Friend WithEvents txt_NameBRunde As TextBox
+    Friend WithEvents txt_WertFRunden As TextBox
+    Friend WithEvents txt_WertKonstant As TextBox
+    Friend WithEvents txt_WertSektor3 As TextBox
+    Friend WithEvents txt_WertSektor2 As TextBox
+    Friend WithEvents txt_WertSektor1 As TextBox
+    Friend WithEvents txt_WertBesteRunde As TextBox
+    Friend WithEvents txt_Rennzeit As TextBox
+    Friend WithEvents Label31 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label27 As Label
+    Friend WithEvents PosDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents RaceNumberDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DriverDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents TBestSplitDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents TGapDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents GapDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents BestSplitDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PosDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents RaceNumberDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DriverDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents TBestSplitDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents TGapDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents GapDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents BestSplitDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents PosDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents RaceNumberDataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DriverDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents TBestSplitDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents TGapDataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace AccServerManagerVX
+Partial Class Form_Server
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label49 As Label
+    Friend WithEvents TabControl2 As TabControl
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents Cmd_EventDel As Button
+    Friend WithEvents Cmd_EventOK As Button
+    Friend WithEvents Cmd_EventEdit As Button
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Cmd_EventPQQRR As Button
+    Friend WithEvents Grid_Events As DataGridView
+    Friend WithEvents EventTypDataGridViewTextBoxColumn As DataGridViewComboBoxColumn
+    Friend WithEvents EventTagDataGridViewTextBoxColumn As DataGridViewComboBoxColumn
+    Friend WithEvents EventStundeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents EventLaengeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents EventMultiDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents IDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents Cmd_EventPQR As Button
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Num_MaxFahrzeitEinzeln As NumericUpDown
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Num_MaxFahrzeit As NumericUpDown
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Num_MaxAnzFahrer As NumericUpDown
+    Friend WithEvents Label24 As Label
+    Friend WithEvents RButton1 As RadioButton
+    Friend WithEvents RButton2 As RadioButton
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents GroupBox18 As GroupBox
+    Friend WithEvents RadB_FLap5 As RadioButton
+    Friend WithEvents RadB_FLap4 As RadioButton
+    Friend WithEvents RadB_FLap2 As RadioButton
+    Friend WithEvents RadB_FLap1 As RadioButton
+    Friend WithEvents RadB_FLap3 As RadioButton
+    Friend WithEvents Label38 As Label
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents Num_WaitRennWE As NumericUpDown
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Num_sstartuiz As NumericUpDown
+    Friend WithEvents Num_raceoverz As NumericUpDown
+    Friend WithEvents Num_QualifyTime As NumericUpDown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label55 As Label
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Label66 As Label
+    Friend WithEvents Chb_TankZeitFix As CheckBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Chb_PflichtFahrerW As CheckBox
+    Friend WithEvents Chb_PflichtReifenW As CheckBox
+    Friend WithEvents Chb_PflichtBStopp As CheckBox
+    Friend WithEvents Chb_TankenRennen As CheckBox
+    Friend WithEvents ChB_TrainingBStopp As CheckBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Num_BStopplaenge As NumericUpDown
+    Friend WithEvents Num_PflBStopp As NumericUpDown
+    Friend WithEvents Label14 As Label
+    Friend WithEvents GroupBox20 As GroupBox
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace AccServerManagerVX
+Partial Class Form_Server
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CarGroup4 As System.Windows.Forms.RadioButton
+    Friend WithEvents CarGroup3 As System.Windows.Forms.RadioButton
+    Friend WithEvents CarGroup2 As System.Windows.Forms.RadioButton
+    Friend WithEvents CarGroup1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents RButton_S3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Meta As System.Windows.Forms.TextBox
+    Friend WithEvents RButton_S0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents RButton_S2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RButton_S1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Chb_ErundeKurz As System.Windows.Forms.CheckBox
+    Friend WithEvents Chb_RaceRandom As System.Windows.Forms.CheckBox
+    Friend WithEvents comb_track As System.Windows.Forms.ComboBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Num_TyreSet As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents txt_PublicIP As System.Windows.Forms.TextBox
+    Friend WithEvents Chb_EListeSave As System.Windows.Forms.CheckBox
+    Friend WithEvents Chb_LANErk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents Cmb_SettingDelAutostart As System.Windows.Forms.Button
+    Friend WithEvents Cmb_SettingAutostart As System.Windows.Forms.Button
+    Friend WithEvents Chb_AStartServer As System.Windows.Forms.CheckBox
+    Friend WithEvents Chb_AStartKeepAlive As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents pbar_FTPStatus As System.Windows.Forms.ProgressBar
+    Friend WithEvents Lab_FTPStatus As System.Windows.Forms.Label
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents RB_FTPdownload As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_FTPupload As System.Windows.Forms.RadioButton
+    Friend WithEvents PB_FTPstatColor As System.Windows.Forms.PictureBox
+    Friend WithEvents Chb_PublicIP As System.Windows.Forms.CheckBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_BasisPack As System.Windows.Forms.Button
+    Friend WithEvents cmb_WCGTPack As System.Windows.Forms.Button
+    Friend WithEvents cmb_IgtPack As System.Windows.Forms.Button
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents cmb_BRGTPack As System.Windows.Forms.Button
+    Friend WithEvents cmb_Grundsetting As System.Windows.Forms.Button
+    Friend WithEvents ProgressBar4 As System.Windows.Forms.ProgressBar
+    Friend WithEvents CarGroup5 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmb_AmericaPack As System.Windows.Forms.Button
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents cmb_GTWCP As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_Zufall As Label
+    Friend WithEvents TrackBar_Zufall As TrackBar
+    Friend WithEvents Label40 As Label
+End Class
+End Namespace
