@@ -1,4 +1,4 @@
-Namespace AccServerManagerV4
+Namespace AccServerManagerVX
 Module Module_Klassen
 
     ''' <summary>

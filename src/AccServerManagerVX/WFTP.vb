@@ -2,7 +2,7 @@ Imports FluentFTP
 Imports System.IO
 Imports System.Net
 
-Namespace AccServerManagerV4
+Namespace AccServerManagerVX
 Module WFTP
 
     ''' <summary>

@@ -3,7 +3,7 @@ Imports System
 Imports System.IO
 Imports System.Windows
 
-Namespace AccServerManagerV4
+Namespace AccServerManagerVX
 Module ZipAction
     'Entpackt an einer ziel verzeichnis
     Public Sub unzipfile(ByVal ZipToUnpack As String, ByVal UnpackDirectory As String)

@@ -1,6 +1,6 @@
 Imports Newtonsoft.Json
 
-Namespace AccServerManagerV4
+Namespace AccServerManagerVX
 Module Grundeinstellung
     Public objconfig As New accConf
     Public objsetting As New accSet
