@@ -17,7 +17,9 @@ Module Module_Datenbank
     ''' provider is registered under its ProgID, not that the database file exists.
     ''' </summary>
     Public Function OleDBVorhanden() As String
-        Dim value = Type.GetTypeFromProgID("Microsoft.ACE.OLEDB.12.0")
+        ' CreateObject finds the provider by its ProgID also where Type.GetTypeFromProgID is not implemented (Mono).
+        Dim value As Object = Nothing
+        Try : value = CreateObject("Microsoft.ACE.OLEDB.12.0") : Catch : End Try
         If value Is Nothing Then
             Return "FALSE"
         End If
