@@ -225,11 +225,11 @@ Public Class Form_Datenbank
 #Region "Backup Funktionen"
 
     ''' <summary>
-    ''' Lists only files matching DBBackup*.xml in GlobPfad\DBbackup. If the folder is missing, the
+    ''' Lists only files matching DBBackup*.xml in GlobPfad\DBBackup. If the folder is missing, the
     ''' list stays empty.
     ''' </summary>
     Private Sub BackupRead()
-        Dim Pfad As String = GlobalV.GlobPfad & "\DBbackup\"
+        Dim Pfad As String = GlobalV.GlobPfad & "\DBBackup\"
         Dim Files As String()
         Dim Fileitem As String
         Dim fi As FileInfo
