@@ -738,27 +738,5 @@ Module Module_Datenbank
 
 #End Region
 
-#Region "Bilder"
-
-    ''' <summary>
-    ''' Bild als PNG in einen Base64-Text wandeln (Streckenbilder)
-    ''' </summary>
-    Public Function ImageToBase64(ByVal Bild As Image) As String
-        Using ms As New IO.MemoryStream()
-            Bild.Save(ms, Imaging.ImageFormat.Png)
-            Return Convert.ToBase64String(ms.ToArray())
-        End Using
-    End Function
-
-    ''' <summary>
-    ''' Base64-Text wieder in ein Bild wandeln
-    ''' </summary>
-    Public Function Base64ToImage(ByVal Base64Code As String) As Image
-        Return Image.FromStream(New IO.MemoryStream(Convert.FromBase64String(Base64Code)))
-    End Function
-
-#End Region
-
 End Module
 End Namespace
-
