@@ -9,7 +9,7 @@ Public Module TestDb
         Dim dir = Path.Combine(Path.GetTempPath(), "accsm-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim sql = File.ReadAllText(FindSql())
-        If beforeUpdates Then sql = sql.Substring(0, sql.IndexOf("-- @@ update chain")) & "COMMIT;"
+        If beforeUpdates Then sql = sql.Substring(0, sql.IndexOf(vbLf & "-- @@ update chain")) & "COMMIT;"
         Using conn As New SqliteConnection("Data Source=" & Path.Combine(dir, "ACCSM_Datenbank.accdb"))
             conn.Open()
             Using cmd As New SqliteCommand(sql, conn)
