@@ -2,7 +2,7 @@ Namespace AccServerManagerVX
 Partial Public Class Form_Auswertung
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form_Auswertung_Load(sender As Object, e As EventArgs)
+    Private Sub Form_Auswertung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         ' Stored cup assignments and averages from earlier runs are shown on opening without

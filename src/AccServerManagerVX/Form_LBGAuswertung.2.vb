@@ -2,7 +2,7 @@ Namespace AccServerManagerVX
 Partial Public Class Form_LBGAuswertung
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form_LBGAuswertung_Load(sender As Object, e As EventArgs)
+    Private Sub Form_LBGAuswertung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Every table is filled before any of the calculation steps below start.
         Me.ABF_TrackinfoTA.Fill(Me.DSet_LBErgebnis.ABF_Trackinfo)
         Me.ABF_PostPenaltisTA.Fill(Me.DSet_LBErgebnis.ABF_PostPenaltis)
@@ -49,7 +49,7 @@ Partial Public Class Form_LBGAuswertung
     End Function
 
 
-    Private Sub Form_LBGAuswertung_SizeChanged(sender As Object, e As EventArgs)
+    Private Sub Form_LBGAuswertung_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
         ' These checks keep the window at least 1400 by 820; a smaller size snaps back.
         If Me.Height <= 820 Then
             Me.Height = 820

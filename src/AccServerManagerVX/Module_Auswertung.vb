@@ -13,7 +13,7 @@ Module Module_Auswertung
             Form_Auswertung.Comb_Settings.Items.Clear()
             Dim di As New IO.DirectoryInfo(startPath)
             Dim aryDi As IO.DirectoryInfo() = di.GetDirectories
-            Form_Auswertung.Comb_Settings.Items.AddRange(aryDi)
+            Form_Auswertung.Comb_Settings.Items.AddRange(aryDi.Select(Function(d) d.Name).ToArray())
         End If
     End Sub
 
@@ -959,6 +959,13 @@ Module Module_Auswertung
         Next
 
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Milliseconds as a lap time, in the format of timeform_Track.
+    ''' </summary>
+    Public Function timeform(Zeit As Long) As String
+        Return timeform_Track(Zeit)
     End Function
 
 End Module

@@ -176,7 +176,7 @@ Module Module_Fahrerauswertung
         If Pfad = "" Then Exit Sub
         Form_Fahrerauswertung.ListBox1.Items.Clear()
         Dim DInfo As DirectoryInfo() = (New DirectoryInfo(Pfad).GetDirectories())
-        Form_Fahrerauswertung.ListBox1.Items.AddRange(DInfo)
+        Form_Fahrerauswertung.ListBox1.Items.AddRange(DInfo.Select(Function(d) d.Name).ToArray())
         ' Clearing the results folder makes DeletResults refuse to delete until a server is chosen
         ' again.
         MO_ResultsDir = ""
@@ -207,25 +207,25 @@ Module Module_Fahrerauswertung
             If .CheckTraining.Checked = True Then
                 SuchMuster = "*_FP.*"
                 Dim DInfo As FileInfo() = (New DirectoryInfo(dirpfad).GetFiles(SuchMuster, SearchOption.TopDirectoryOnly))
-                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo)
+                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo.Select(Function(f) f.Name).ToArray())
             End If
 
             If .CheckQuali.Checked = True Then
                 SuchMuster = "*_Q.*"
                 Dim DInfo As FileInfo() = (New DirectoryInfo(dirpfad).GetFiles(SuchMuster, SearchOption.TopDirectoryOnly))
-                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo)
+                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo.Select(Function(f) f.Name).ToArray())
             End If
 
             If .CheckRace.Checked = True Then
                 SuchMuster = "*_R.*"
                 Dim DInfo As FileInfo() = (New DirectoryInfo(dirpfad).GetFiles(SuchMuster, SearchOption.TopDirectoryOnly))
-                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo)
+                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo.Select(Function(f) f.Name).ToArray())
             End If
 
             If .CheckTraining.Checked = False And .CheckQuali.Checked = False And .CheckRace.Checked = False Then
                 SuchMuster = "*.*"
                 Dim DInfo As FileInfo() = (New DirectoryInfo(dirpfad).GetFiles(SuchMuster, SearchOption.TopDirectoryOnly))
-                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo)
+                Form_Fahrerauswertung.ListBox2.Items.AddRange(DInfo.Select(Function(f) f.Name).ToArray())
             End If
         End With
     End Sub
@@ -686,7 +686,7 @@ Module Module_Fahrerauswertung
             ' it.
             ResultListFA(MO_ResultsDir)
         Catch ex As Exception
-            Form_Server.ListBox2.ClearSelected()
+            Form_Fahrerauswertung.ListBox2.ClearSelected()
             DeletResults = False
         End Try
     End Function
@@ -823,6 +823,13 @@ Module Module_Fahrerauswertung
             D2RTZ3 += 1
         End If
     End Sub
+
+    ''' <summary>
+    ''' Milliseconds as a lap time, in the format of timeform_Track.
+    ''' </summary>
+    Public Function timeform2(Zeit As Integer) As String
+        Return timeform_Track(Zeit)
+    End Function
 
 End Module
 End Namespace

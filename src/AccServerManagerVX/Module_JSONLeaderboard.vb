@@ -398,5 +398,79 @@ Module Module_JSONLeaderboard
 
     End Sub
 
+    ''' <summary>
+    ''' Milliseconds as a lap time, e.g. 105123 gives "1:45.123" and 3723456 gives "1:02:03.456".
+    ''' 2147483647 is ACC's mark for "no time" and gives "--:--".
+    ''' </summary>
+    Public Function timeform_Track(Zeit As Long) As String
+        If Zeit >= Integer.MaxValue Then Return "--:--"
+        Dim ts As TimeSpan = TimeSpan.FromMilliseconds(Zeit)
+        If Math.Abs(Zeit) >= 3600000 Then Return ts.ToString("h\:mm\:ss\.fff")
+        Return If(Zeit < 0, "-", "") & CInt(Math.Floor(ts.Duration.TotalMinutes)) & ":" & ts.Duration.ToString("ss\.fff")
+    End Function
+
+    ''' <summary>
+    ''' Lists the result files of a setting's results folder in Form_Leaderboard.ListBox5.
+    ''' </summary>
+    Public Sub FileListResults(Dirpfad As String)
+        FListResults(Form_Leaderboard.ListBox5, Dirpfad)
+    End Sub
+
+    ''' <summary>
+    ''' Shows one result file in the leaderboard grid: the grid table is emptied, then filled.
+    ''' </summary>
+    Public Sub LeaderBGridFuellen(DateiName As String)
+        Form_Leaderboard.DSet_EntryList.Tables("DataLeaderB").Clear()
+        HotlapBGridFuellen(DateiName)
+    End Sub
+
+    ''' <summary>
+    ''' Adds one grid row per leaderboard line of a result file, in file order: Platz is the line
+    ''' number, Zeit and RZeit the best lap, GZeit the total time.
+    ''' </summary>
+    Public Sub HotlapBGridFuellen(DateiName As String)
+        Dim DataLeaderB As DataTable = Form_Leaderboard.DSet_EntryList.Tables("DataLeaderB")
+        Dim jsonstring As String = ReadJson(DateiName)
+        If jsonstring = "Fail" Then
+            MessageBox.Show(My.Resources.Resources_Lang.leaderboarderror, "ACC-ServerManager")
+            Exit Sub
+        End If
+        Dim result As leaderboard = JsonConvert.DeserializeObject(Of leaderboard)(jsonstring)
+
+        For i As Integer = 0 To result.sessionResult.leaderBoardLines.Count() - 1
+            With result.sessionResult.leaderBoardLines(i)
+                Dim Zeile As DataRow = DataLeaderB.NewRow()
+                Zeile("Platz") = i + 1
+                Zeile("Zeit") = timeform_Track(.timing.bestLap)
+                Zeile("RZeit") = .timing.bestLap
+                Zeile("GZeit") = timeform_Track(.timing.totalTime)
+                Zeile("Laps") = .timing.lapCount
+                Zeile("Kurz") = .currentDriver.shortName
+                Zeile("Name") = .currentDriver.firstName & " " & .currentDriver.lastName
+                Zeile("SteamId") = .currentDriver.playerId
+                Zeile("StartNr") = .car.raceNumber
+                Zeile("Fahrzeug") = .car.carModel
+                DataLeaderB.Rows.Add(Zeile)
+            End With
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Turns the merged rows of several files into the hot lap list: each driver once with the best
+    ''' lap of all files, fastest first, numbered from 1. Drivers without a lap are left out.
+    ''' </summary>
+    Public Sub HotlapDataSort()
+        Dim DataLeaderB As DataTable = Form_Leaderboard.DSet_EntryList.Tables("DataLeaderB")
+        Dim Bestzeiten As DataTable = DataLeaderB.Clone()
+        For Each Zeile As DataRow In DataLeaderB.Select("RZeit < " & Integer.MaxValue, "RZeit ASC")
+            If Bestzeiten.Select("SteamId = '" & Replace(Zeile("SteamId"), "'", "''") & "'").Length = 0 Then
+                Zeile("Platz") = Bestzeiten.Rows.Count + 1
+                Bestzeiten.ImportRow(Zeile)
+            End If
+        Next
+        DataLeaderB.Clear()
+        DataLeaderB.Merge(Bestzeiten)
+    End Sub
+
 End Module
 End Namespace

@@ -8,7 +8,7 @@ Imports System.Data.SqlTypes
 Imports System.Security.Cryptography
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
-Imports AccServerManagerV4.Module_Auswertung
+Imports AccServerManagerVX.Module_Auswertung
 Imports System.CodeDom
 Imports System.Reflection.Emit
 Imports System.Data.SqlClient
@@ -16,11 +16,10 @@ Imports System.IO.Path
 Imports Ionic.Zip
 Imports Ionic.Zlib
 
-Namespace AccServerManagerV4
+Namespace AccServerManagerVX
 Partial Public Class Form_LBGAuswertung
     Inherits System.Windows.Forms.Form
 
-    Dim ChartCut As Boolean
     '____________________________________________________________Statistik__________________________________________________________________________
     'Sektor Zeiten
     Sub Sektor1()
