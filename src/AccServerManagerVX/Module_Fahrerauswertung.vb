@@ -702,7 +702,7 @@ Module Module_Fahrerauswertung
         Public Property driverIndex As String
         Public Property raceNumber As Integer
         Public Property carModell As Integer
-        Public Property name As String
+        Public Property Name As String
         Public Property surName As String
         Public Property shortName As String
         Public Property steamID As String
