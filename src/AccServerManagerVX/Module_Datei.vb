@@ -210,7 +210,7 @@ Module Module_Datei
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
 
 
-            Form_Leaderboard.ListBox4.Items.AddRange(Server__.Select(Function(d) d.Name).ToArray())
+            Form_Leaderboard.ListBox4.Items.AddRange(Server__)
         End If
 
     End Sub
@@ -359,7 +359,7 @@ Module Module_Datei
 
         ELIstBoy.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(Dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ELIstBoy.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
+        ELIstBoy.Items.AddRange(Dateien)
 
     End Sub
 
