@@ -3,18 +3,6 @@ Imports System.Data.SqlClient
 Namespace AccServerManagerVX
 Module InI
 
-    Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (
-    ByVal lpApplicationName As String,
-    ByVal lpKeyName As String, ByVal lpDefault As String,
-    ByVal lpReturnedString As String, ByVal nSize As Integer,
-    ByVal lpFileName As String) As Integer
-
-    Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (
-        ByVal lpApplicationName As String,
-        ByVal lpKeyName As String,
-        ByVal lpString As String,
-        ByVal lpFileName As String) As Integer
-
     Public Function INI_ReadValueFromFile(strSection As String, strKey As String, strDefault As String, strFile As String) As String
         Dim sBuffer As String = Space(1024)
         Dim iLen As Integer = GetPrivateProfileString(strSection, strKey, strDefault, sBuffer, sBuffer.Length, strFile)
