@@ -107,11 +107,11 @@ Public Class Frm_Main
         GlobalV.GlobPfadV4 = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AccManager"
         '-------------------------------------------------------------
         '--- check and Create Folder
+        TestDateipfade()
         RunningServer_init()
         AutoStartServerInit()
         AutoStartServerVorhanden()
 
-        TestDateipfade()
 
         '========================================================================================
         ' Global Variable alle zuweisungen
