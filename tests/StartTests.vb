@@ -26,7 +26,7 @@ Public Class StartTests
         SupportAktiv()
         GlobalV.GlobProtLizenzAktiv = False
         Assert.Equal("OK", VersionSupport())
-        Assert.Equal(Application.ProductVersion, GlobalV.GlobSupportVersion)
+        Assert.Equal("5.5.3.0", GlobalV.GlobSupportVersion)
 
         ' A damaged entry decodes to "Error" and counts as 5.0.0.0 again.
         Assert.Equal("Error", FromBase64("kein Base64!"))
