@@ -8,13 +8,15 @@ Imports System.Text
 
 Friend Module Kernel32Ini
     Private ReadOnly Sperre As New Object
+    ' The ANSI code page; where the system's encoding is UTF-8 (Mono on Linux) without a byte order mark, as Windows writes.
+    Private ReadOnly Ansi As Encoding = If(TypeOf Encoding.Default Is UTF8Encoding, New UTF8Encoding(False), Encoding.Default)
 
     Friend Function GetPrivateProfileString(lpApplicationName As String, lpKeyName As String, lpDefault As String,
                                             ByRef lpReturnedString As String, nSize As Integer, lpFileName As String) As Integer
         Dim wert As String = If(lpDefault, "").TrimEnd(" "c)
         SyncLock Sperre
             If File.Exists(lpFileName) Then
-                Dim zeilen = File.ReadAllLines(lpFileName, Encoding.Default)
+                Dim zeilen = File.ReadAllLines(lpFileName, Ansi)
                 Dim abschnitt = AbschnittSuchen(zeilen, lpApplicationName)
                 If abschnitt >= 0 Then
                     Dim z = SchluesselSuchen(zeilen, abschnitt, lpKeyName)
@@ -36,7 +38,7 @@ Friend Module Kernel32Ini
         Try
             SyncLock Sperre
                 Dim zeilen As New List(Of String)
-                If File.Exists(lpFileName) Then zeilen.AddRange(File.ReadAllLines(lpFileName, Encoding.Default))
+                If File.Exists(lpFileName) Then zeilen.AddRange(File.ReadAllLines(lpFileName, Ansi))
                 Dim abschnitt = AbschnittSuchen(zeilen.ToArray(), lpApplicationName)
                 If lpKeyName Is Nothing Then
                     If abschnitt >= 0 Then zeilen.RemoveRange(abschnitt, AbschnittEnde(zeilen.ToArray(), abschnitt) - abschnitt)
@@ -59,7 +61,7 @@ Friend Module Kernel32Ini
                         zeilen.Insert(ende, lpKeyName & "=" & lpString)
                     End If
                 End If
-                File.WriteAllLines(lpFileName, zeilen, Encoding.Default)
+                File.WriteAllLines(lpFileName, zeilen, Ansi)
             End SyncLock
             Return 1
         Catch ex As Exception
