@@ -7,11 +7,3 @@ Namespace AccServerManagerVX.DSet_ServerTimerTableAdapters
         Inherits System.ComponentModel.Component
     End Class
 End Namespace
-Namespace AccServerManagerVX.DSet_EventTableAdapters
-    Partial Public Class ACCTracksTA
-        Inherits System.ComponentModel.Component
-    End Class
-    Partial Public Class TableAdapterManager
-        Inherits System.ComponentModel.Component
-    End Class
-End Namespace

@@ -11,7 +11,7 @@ Module Grundeinstellung
             Dim AccSettingDir As String = GlobSettingPfad & "\" & AccSettingString
             Dim JsonSettingDirCfg As String = AccSettingDir & "\cfg"
             Dim JsonSettingDirLog As String = AccSettingDir & "\log"
-            Dim JsonSettingDirResult As String = AccSettingDir & "\result"
+            Dim JsonSettingDirResult As String = AccSettingDir & "\results"
             'Ausgabeverzeichnis anlagen falls nicht vorhanden
             DirAction(GlobPfad & "\Eingangslisten", "create")
 
@@ -211,6 +211,96 @@ Module Grundeinstellung
 
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Prozedur GrundAssistrulesSave()")
+        End Try
+    End Sub
+    ' The track templates of Form_Server's pack buttons: each makes the profile "Basis_<Track>"
+    ' with the five JSON files of Grundeinst, its event set on that track (a track key of ACCTracks).
+    Public Sub Basis_Monza()
+        BasisTrack("Basis_Monza", "monza")
+    End Sub
+    Public Sub Basis_Zolder()
+        BasisTrack("Basis_Zolder", "zolder")
+    End Sub
+    Public Sub Basis_BrandsHatch()
+        BasisTrack("Basis_BrandsHatch", "brands_hatch")
+    End Sub
+    Public Sub Basis_Silverstone()
+        BasisTrack("Basis_Silverstone", "silverstone")
+    End Sub
+    Public Sub Basis_PaulRicard()
+        BasisTrack("Basis_PaulRicard", "paul_ricard")
+    End Sub
+    Public Sub Basis_Misano()
+        BasisTrack("Basis_Misano", "misano")
+    End Sub
+    Public Sub Basis_Spa()
+        BasisTrack("Basis_Spa", "spa")
+    End Sub
+    Public Sub Basis_Nuerburgring()
+        BasisTrack("Basis_Nuerburgring", "nurburgring")
+    End Sub
+    Public Sub Basis_Barcelona()
+        BasisTrack("Basis_Barcelona", "barcelona")
+    End Sub
+    Public Sub Basis_Hungaroring()
+        BasisTrack("Basis_Hungaroring", "hungaroring")
+    End Sub
+    Public Sub Basis_Zandvoort()
+        BasisTrack("Basis_Zandvoort", "zandvoort")
+    End Sub
+    Public Sub Basis_Kyalami()
+        BasisTrack("Basis_Kyalami", "kyalami")
+    End Sub
+    Public Sub Basis_MountPanorama()
+        BasisTrack("Basis_MountPanorama", "mount_panorama")
+    End Sub
+    Public Sub Basis_Suzuka()
+        BasisTrack("Basis_Suzuka", "suzuka")
+    End Sub
+    Public Sub Basis_LagunaSeca()
+        BasisTrack("Basis_LagunaSeca", "laguna_seca")
+    End Sub
+    Public Sub Basis_Imola()
+        BasisTrack("Basis_Imola", "imola")
+    End Sub
+    Public Sub Basis_OultonPark()
+        BasisTrack("Basis_OultonPark", "oulton_park")
+    End Sub
+    Public Sub Basis_Donington()
+        BasisTrack("Basis_Donington", "donington")
+    End Sub
+    Public Sub Basis_Snetterton()
+        BasisTrack("Basis_Snetterton", "snetterton")
+    End Sub
+    Public Sub Basis_Cota()
+        BasisTrack("Basis_Cota", "cota")
+    End Sub
+    Public Sub Basis_Indianapolis()
+        BasisTrack("Basis_Indianapolis", "indianapolis")
+    End Sub
+    Public Sub Basis_WatkinsGlen()
+        BasisTrack("Basis_WatkinsGlen", "watkins_glen")
+    End Sub
+    Public Sub Basis_Valencia()
+        BasisTrack("Basis_Valencia", "valencia")
+    End Sub
+    Public Sub BasisTrack(ByVal SettingName As String, ByVal Track As String)
+        Try
+            Dim JsonSettingDirCfg As String = GlobSettingPfad & "\" & SettingName & "\cfg"
+            DirAction(JsonSettingDirCfg, "create")
+            DirAction(GlobSettingPfad & "\" & SettingName & "\log", "create")
+            DirAction(GlobSettingPfad & "\" & SettingName & "\results", "create")
+
+            GrundJsonconfigsave(JsonSettingDirCfg)
+            GrundJsonSettingsave(JsonSettingDirCfg)
+            GrundJsonEventssave(JsonSettingDirCfg)
+            GrundEventRulesSave(JsonSettingDirCfg)
+            GrundAssistrulesSave(JsonSettingDirCfg)
+
+            objevents.track = Track
+            WriteJsonUTF16(JsonSettingDirCfg & "\event.json", JsonConvert.SerializeObject(objevents, Formatting.Indented))
+        Catch ex As Exception
+            MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Prozedur BasisTrack()")
         End Try
     End Sub
 End Module

@@ -155,9 +155,8 @@ Module Module_Datei
             Form_Server.ListBox1.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            ' Items are DirectoryInfo objects, not strings, so handlers can cast them back to get
-            ' the path.
-            Form_Server.ListBox1.Items.AddRange(Server__)
+            ' Items are the folder names (DirectoryInfo.ToString gives the full path on Mono).
+            Form_Server.ListBox1.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
         End If
 
     End Sub
@@ -169,7 +168,7 @@ Module Module_Datei
             objListBox.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            objListBox.Items.AddRange(Server__)
+            objListBox.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
         End If
     End Sub
 
@@ -181,7 +180,7 @@ Module Module_Datei
             Form_Server.ListBox4.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            Form_Server.ListBox4.Items.AddRange(Server__)
+            Form_Server.ListBox4.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
         End If
 
     End Sub
@@ -198,7 +197,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Dateien)
+        ElistBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
     End Sub
 
     Public Sub DirlistLBoard()
@@ -210,7 +209,7 @@ Module Module_Datei
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
 
 
-            Form_Leaderboard.ListBox4.Items.AddRange(Server__)
+            Form_Leaderboard.ListBox4.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
         End If
 
     End Sub
@@ -223,7 +222,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Dateien)
+        ElistBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
 
     End Sub
 
@@ -236,7 +235,7 @@ Module Module_Datei
         Form_Server.ListBox2.Items.Clear()
         Dim aktlistPfad As New DirectoryInfo(aktlistPath)
         Dim Dateien As FileInfo() = aktlistPfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        Form_Server.ListBox2.Items.AddRange(Dateien)
+        Form_Server.ListBox2.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
 
     End Sub
 
@@ -247,7 +246,7 @@ Module Module_Datei
 
         FillListBox.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        FillListBox.Items.AddRange(Dateien)
+        FillListBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
 
     End Sub
 
@@ -348,7 +347,7 @@ Module Module_Datei
             ELIstBoy.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            ELIstBoy.Items.AddRange(Server__)
+            ELIstBoy.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
         End If
 
     End Sub
@@ -359,7 +358,7 @@ Module Module_Datei
 
         ELIstBoy.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(Dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ELIstBoy.Items.AddRange(Dateien)
+        ELIstBoy.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
 
     End Sub
 
