@@ -1,0 +1,117 @@
+Imports System.Reflection
+Imports Newtonsoft.Json.Linq
+
+' Server profiles (Form_Server's jobs) through the program's own modules, in a temp folder.
+' The modules work on Form_Server's default instance, so the tests reach the same one.
+Public Class ServerProfileTests
+    Implements IDisposable
+
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), "srvprof-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        GlobalV.GlobLanguage = "DE"
+        GlobalV.GlobPfad = root & "\app"
+        GlobalV.GlobSettingPfad = root & "\settings"
+        GlobalV.GlobCarLiverySettings = GlobalV.GlobPfad & "\Team_Autos"
+        Directory.CreateDirectory(Path.Combine(root, "app", "Team_Autos"))
+        Directory.CreateDirectory(Path.Combine(root, "settings"))
+        File.WriteAllText(Path.Combine(root, "app", "accmanager.ini"), "")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(root, True)
+    End Sub
+
+    Private Shared Function Srv() As Form_Server
+        Dim forms = GetType(Form_Server).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty("Form_Server").GetValue(forms), Form_Server)
+    End Function
+
+    Private Function Cfg(setting As String, file As String) As JObject
+        Return JObject.Parse(ReadJson(root & "\settings\" & setting & "\cfg\" & file))
+    End Function
+
+    <Fact>
+    Public Sub TemplateIsListedByName()
+        Basis_Monza()
+        DirlistServer()
+
+        Assert.Equal("monza", CStr(Cfg("Basis_Monza", "event.json")("track")))
+        For Each f In {"configuration.json", "settings.json", "eventRules.json", "assistRules.json"}
+            Assert.True(File.Exists(Path.Combine(root, "settings", "Basis_Monza", "cfg", f)), f)
+        Next
+        Assert.Equal({"Basis_Monza"}, Srv().ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ProfileSavedAsNewNameAndLoadedBack()
+        Dim f = Srv()
+        f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "monza", "Monza")
+        f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "spa", "Spa")
+        f.CreateControl()
+        Basis_Monza()
+        f.txt_settings.Text = "Basis_Monza"
+        SettingLoad("Basis_Monza")
+        Assert.Equal("monza", CStr(f.comb_track.SelectedValue))
+        Assert.Equal(3, f.DSet_Event.DataEvent.Count)
+
+        ' edit: lobby name, track, event schedule P-Q-Q-R-R
+        f.txt_servername.Text = "Testlobby"
+        f.comb_track.SelectedValue = "spa"
+        f.DSet_Event.DataEvent.Clear()
+        PQQRR()
+        f.txt_settings.Text = "Neu"
+        GlobalV.GlobSettingName = "Neu"
+        Assert.True(SaveSettings())
+
+        Assert.Equal("Testlobby", CStr(Cfg("Neu", "settings.json")("serverName")))
+        Dim ev = Cfg("Neu", "event.json")
+        Assert.Equal("spa", CStr(ev("track")))
+        Assert.Equal("PQQRR", String.Concat(ev("sessions").Select(Function(s) CStr(s("sessionType")))))
+
+        f.txt_servername.Text = ""
+        SettingLoad("Neu")
+        Assert.Equal("Testlobby", f.txt_servername.Text)
+        Assert.Equal("spa", CStr(f.comb_track.SelectedValue))
+        Assert.Equal(5, f.DSet_Event.DataEvent.Count)
+    End Sub
+
+    <Fact>
+    Public Sub MarkedProfileIsDeleted()
+        Basis_Spa()
+        Basis_Zolder()
+        DirlistServer()
+        Srv().ListBox1.SelectedItem = "Basis_Zolder"
+
+        Assert.True(DeleteSetting())
+        Assert.False(Directory.Exists(Path.Combine(root, "settings", "Basis_Zolder")))
+        Assert.True(Directory.Exists(Path.Combine(root, "settings", "Basis_Spa")))
+    End Sub
+
+    <Fact>
+    Public Sub EntryListAndBopAppliedAndRemoved()
+        Basis_Imola()
+        Directory.CreateDirectory(Path.Combine(root, "app", "Eingangslisten"))
+        Directory.CreateDirectory(Path.Combine(root, "app", "Boplisten"))
+        File.WriteAllText(Path.Combine(root, "app", "Eingangslisten", "liga.json"), "{""entries"":[]}")
+        File.WriteAllText(Path.Combine(root, "app", "Team_Autos", "car1.json"), "{}")
+        File.WriteAllText(Path.Combine(root, "app", "Boplisten", "bop1.json"), "{""entries"":[]}")
+        Filelist()
+        DirListBopListNew(Srv().ListBox3)
+        Assert.Equal("liga.json", Srv().ListBox2.Items(0).ToString)
+        Assert.Equal("bop1.json", Srv().ListBox3.Items(0).ToString)
+        Dim cfgDir = Path.Combine(root, "settings", "Basis_Imola", "cfg")
+
+        Assert.True(ElisteAnwenden("Basis_Imola", "liga.json", True))
+        Assert.True(BopAnwenden("Basis_Imola", "bop1.json", True))
+        Assert.True(File.Exists(Path.Combine(cfgDir, "entrylist.json")))
+        Assert.True(File.Exists(Path.Combine(cfgDir, "cars", "car1.json")))
+        Assert.Equal("{""entries"":[]}", File.ReadAllText(Path.Combine(cfgDir, "bop.json")))
+
+        Assert.True(ElisteAnwenden("Basis_Imola", "liga.json", False))
+        Assert.True(BopAnwenden("Basis_Imola", "bop1.json", False))
+        Assert.False(File.Exists(Path.Combine(cfgDir, "entrylist.json")))
+        Assert.False(Directory.Exists(Path.Combine(cfgDir, "cars")))
+        Assert.False(File.Exists(Path.Combine(cfgDir, "bop.json")))
+    End Sub
+End Class
