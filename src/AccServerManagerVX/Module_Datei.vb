@@ -156,7 +156,7 @@ Module Module_Datei
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
             ' Items are the folder names (DirectoryInfo.ToString gives the full path on Mono).
-            Form_Server.ListBox1.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
+            Form_Server.ListBox1.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -168,7 +168,7 @@ Module Module_Datei
             objListBox.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            objListBox.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
+            objListBox.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
     End Sub
 
@@ -180,7 +180,7 @@ Module Module_Datei
             Form_Server.ListBox4.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            Form_Server.ListBox4.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
+            Form_Server.ListBox4.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -197,7 +197,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
+        ElistBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
     End Sub
 
     Public Sub DirlistLBoard()
@@ -209,7 +209,7 @@ Module Module_Datei
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
 
 
-            Form_Leaderboard.ListBox4.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
+            Form_Leaderboard.ListBox4.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -222,7 +222,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
+        ElistBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -235,7 +235,7 @@ Module Module_Datei
         Form_Server.ListBox2.Items.Clear()
         Dim aktlistPfad As New DirectoryInfo(aktlistPath)
         Dim Dateien As FileInfo() = aktlistPfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        Form_Server.ListBox2.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
+        Form_Server.ListBox2.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -246,7 +246,7 @@ Module Module_Datei
 
         FillListBox.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        FillListBox.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
+        FillListBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -347,7 +347,7 @@ Module Module_Datei
             ELIstBoy.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            ELIstBoy.Items.AddRange(Array.ConvertAll(Server__, Function(d) d.Name))
+            ELIstBoy.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -358,7 +358,7 @@ Module Module_Datei
 
         ELIstBoy.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(Dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ELIstBoy.Items.AddRange(Array.ConvertAll(Dateien, Function(f) f.Name))
+        ELIstBoy.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
