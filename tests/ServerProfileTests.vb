@@ -48,7 +48,7 @@ Public Class ServerProfileTests
         Dim f = Srv()
         f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "monza", "Monza")
         f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "spa", "Spa")
-        f.CreateControl()
+        f.BindingContext = New BindingContext()
         Basis_Monza()
         f.txt_settings.Text = "Basis_Monza"
         SettingLoad("Basis_Monza")
@@ -83,7 +83,7 @@ Public Class ServerProfileTests
         DirlistServer()
         Srv().ListBox1.SelectedItem = "Basis_Zolder"
 
-        Assert.True(DeleteSetting())
+        Assert.True(MySettingns.DeleteSetting())
         Assert.False(Directory.Exists(Path.Combine(root, "settings", "Basis_Zolder")))
         Assert.True(Directory.Exists(Path.Combine(root, "settings", "Basis_Spa")))
     End Sub
