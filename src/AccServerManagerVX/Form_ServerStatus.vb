@@ -17,6 +17,7 @@ Public Class Form_ServerStatus
         ' requested again.
         GlobChangeServerRunning = False
         AutostopTimeRead()
+        Timer_Clients.Enabled = True
     End Sub
 
     Private Sub Form_ServerStatus_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -179,9 +180,9 @@ Public Class Form_ServerStatus
 
             ' The loop index is a local variable that only sounds like a global. It counts down
             ' from the last row to 0, and the global GlobServerGesamtStartet is not changed here.
-            For GlobServerGesamtStarted As Integer = DSet_RunServer.Tab_RunServer.Rows.Count - 1 To 0 Step -1
+            For GlobServerGesamtStarted As Integer = DSet_RunServer2.Tab_RunServer.Rows.Count - 1 To 0 Step -1
 
-                ServerName = DSet_RunServer.Tab_RunServer(GlobServerGesamtStarted).ServerName
+                ServerName = DSet_RunServer2.Tab_RunServer(GlobServerGesamtStarted).ServerName
                 ' With ServerName "Srv1" this becomes GlobSettingPfad & "\Srv1\log\server.log".
                 DateiPlatz = GlobSettingPfad & "\" & ServerName & "\log\server.log"
 
@@ -189,7 +190,7 @@ Public Class Form_ServerStatus
 
                 ServerClients = p_Datei.ServerClients
 
-                DSet_RunServer.Tab_RunServer(GlobServerGesamtStarted).User = ServerClients
+                DSet_RunServer2.Tab_RunServer(GlobServerGesamtStarted).User = ServerClients
                 GlobServerGesamtUsers += ServerClients
 
                 'Für Debugging ausgabe LogMeldung

@@ -27,7 +27,7 @@ Public Class Form_ServerTimerStart
             Case "DE"
                 currentCulture = New CultureInfo("de-DE")
             Case "EN"
-                currentCulture = New CultureInfo("en-EN")
+                currentCulture = New CultureInfo("en")
         End Select
         ' The UI culture has to be set before InitializeComponent, because ApplyResources reads
         ' the localised texts for the current UI culture.
@@ -141,11 +141,11 @@ Public Class Form_ServerTimerStart
         ' The log is read from the user's Documents folder.
         newParser.PfadLogFile = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & "server.log"
 
-        Dim ClientTemp As List(Of Class_ServerClients)
+        Dim ClientTemp As Integer
         ClientTemp = newParser.ServerClients
-        Dim MsgStatus1 As Boolean = newParser.MsgStatusLogfileread
-        Dim MsgStatus2 As Boolean = newParser.MsgStatusClients
-        Dim MsgStatus3 As Boolean = newParser.MsgStatusParse
+        Dim MsgStatus1 As Boolean = newParser.StatusLogfileread
+        Dim MsgStatus2 As Boolean = newParser.StatusClients
+        Dim MsgStatus3 As Boolean = newParser.StatusLogParsing
 
         Dim ts As TimeSpan = sw.Elapsed
         sw.Stop()

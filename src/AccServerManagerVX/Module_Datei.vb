@@ -255,7 +255,7 @@ Module Module_Datei
         Dim Setname As String = GlobalV.GlobSettingName
         Dim Setpath As String = GlobalV.GlobSettingPfad + "\" + Setname
         Dim SetCfg As String = Setpath + "\cfg"
-        Dim SetLog As String = Setpath + "\Log"
+        Dim SetLog As String = Setpath + "\log"
         Dim SetRes As String = Setpath + "\results"
 
 

@@ -10,7 +10,7 @@ Module WFTP
     ''' event rules, entry list, BoP, assist rules, then car files. Each item stands alone; a failed
     ''' or skipped item is logged and the next one still runs.
     ''' </summary>
-    Public Function FluentFtpUpload()
+    Public Function FluentFtpUploadNew()
 
         Dim FtpUser As String
         Dim FtpPassword As String
@@ -375,7 +375,7 @@ Module WFTP
     ''' Downloads every entry listed under the remote results folder into the local results folder.
     ''' If the operator confirmed it, the function then deletes those remote entries.
     ''' </summary>
-    Public Function FluentFtpDownload()
+    Public Function FluentFtpDownloadNew()
         Dim FtpUser As String
         Dim FtpPassword As String
         Dim FtpURL As String
