@@ -91,7 +91,7 @@ Public Class ServerRunTests
     End Sub
 
     <Fact>
-    Public Sub StatusDropsServersThatEndedAndStopAllEndsTheRest()
+    Public Sub StatusDropsEndedServersAndScheduledStopEndsTheRest()
         InstallStandIn()
         NewProfile("Srv1", 1)
         NewProfile("Srv2", 1)
@@ -105,7 +105,12 @@ Public Class ServerRunTests
         RunServerStatus()
         Assert.Equal(1, GlobServerGesamtStartet)
 
-        RunserverStopAll()
+        ' The daily scheduled stop, due from this minute on, stops all listed servers.
+        Dim ini As String = GlobPfad & "/accmanager.ini"
+        INI_WriteValueToFile("ServerAutostopp", "AktivArt", "3", ini)
+        INI_WriteValueToFile("ServerAutostopp", "Stunde", CStr(Date.Now.Hour), ini)
+        INI_WriteValueToFile("ServerAutostopp", "Minute", CStr(Date.Now.Minute), ini)
+        AllServerStopps()
         Assert.False(RunningAccServerExist(pid2))
         Assert.Equal(0, DSet_RunServer2.Tab_RunServer.Rows.Count)
         Assert.True(ServerIniReset())
