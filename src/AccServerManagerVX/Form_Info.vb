@@ -73,6 +73,48 @@ Public Class Form_Info
         Process.Start("https://license-shop.example/lizenz.html")
     End Sub
 
+    ''' <summary>
+    ''' Installed program version, database version, and the trial expiry for a Trial licence.
+    ''' </summary>
+    Private Sub VersionsInfo()
+
+        Lab_AppVersion.Text = Application.ProductVersion & GlobalV.GlobVersionbeta
+        Label_aktuelleVersion.Text = "ACC Servermanager - " & Application.ProductVersion & " " & GlobalV.GlobVersionbeta
+        Label_DBVersion.Text = GlobalV.GlobDBVersion
+        Lab_TrialExpire.Visible = GlobalV.GlobLizenzVersion = "Trial"
+        Lab_TrialExpire.Text = My.Resources.Resources_Lang.TrialVersion & " - " & My.Resources.Resources_Lang.ExpireOn & " " & CStr(GlobalV.GlobProtLizenzAblauf.Date)
+
+    End Sub
+
+    ''' <summary>
+    ''' Result of the update check made at start (Version1New); the update can be started when
+    ''' a newer version is there and the server allows the download.
+    ''' </summary>
+    Private Sub UpdateInfo()
+
+        If GlobalV.GlobIsUpdate = True Then
+            Label_neueVarsion.Text = "ACC Servermanager - " & GlobalV.GlobUpdateVersion & " " & GlobalV.GlobVersionbeta
+            Label_DatumUpdate.Text = My.Resources.Resources_Lang.newversion & " " & GlobalV.GlobUpdateDatum
+        Else
+            Label_neueVarsion.Text = My.Resources.Resources_Lang.useaktualversion
+            Label_DatumUpdate.Text = " "
+        End If
+        Cmd_UpdateStart.Enabled = GlobalV.GlobIsUpdate AndAlso GlobalV.GlobUpdateDLoad = "ON"
+
+    End Sub
+
+    ''' <summary>
+    ''' Without the automatic update search no check ran at start, so nothing is known yet.
+    ''' </summary>
+    Private Sub IsAutoUpdate()
+
+        If GlobalV.GlobAutoUpdate = False Then
+            Label_neueVarsion.Text = My.Resources.Resources_Lang.autoupdateout
+            Label_DatumUpdate.Text = " "
+        End If
+
+    End Sub
+
     Private Sub SupportInfo()
 
         Lab_UpdateVersion.Text = GlobalV.GlobProtLizenzProgrammVersion

@@ -121,6 +121,14 @@ Module InI
             GlobalV.GlobToolTipSet = Form_Optionen.Chb_Tooltipp.Checked
             GlobalV.GlobPDBUpdate = Form_Optionen.Chb_PUpdate.Checked
             GlobalV.GlobAccsmLogging = Form_Optionen.CB_AccsmLog.Checked
+            GlobalV.GlobSettingPfad = Form_Optionen.txt_pfadsettings.Text
+            GlobalV.GlobAccServerPfad = Form_Optionen.txt_pfadaccserver.Text
+            GlobalV.GlobLanguage = Form_Optionen.Cmb_Sprache.Text
+            GlobalV.GlobABereich = If(Form_Optionen.Cmb_Bereich.SelectedIndex < 1, 0, Form_Optionen.Cmb_Bereich.SelectedIndex + 1)
+            GlobalV.GlobWaitTimeServerStart = Form_Optionen.Num_Waittime.Value
+            GlobalV.GlobOpenWeatherApiKey = Form_Optionen.Txt_OWApiKey.Text
+            GlobalV.GlobLiveWetterAktiv = Form_Optionen.Chb_WetterAktiv.Checked
+            GlobalV.GlobLiveWetterPrivat = Form_Optionen.Chb_WetterPrivat.Checked
 
             INI_WriteValueToFile("Configuration", "GlobPfad", GlobalV.GlobPfad, x)
             INI_WriteValueToFile("Configuration", "SettingPfad", GlobalV.GlobSettingPfad, x)

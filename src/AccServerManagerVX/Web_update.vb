@@ -5,6 +5,14 @@ Module Web_update
 
     Dim version As String
 
+    ''' <summary>
+    ''' Base address of the update files; [Update] DownloadBase in accmanager.ini points it at
+    ''' another server.
+    ''' </summary>
+    Private Function DownloadBase() As String
+        Return InI.INI_ReadValueFromFile("Update", "DownloadBase", "http://downloads.selbevio.de/accsm_V5", GlobalV.GlobPfad & "\accmanager.ini")
+    End Function
+
     Public Sub Version1New()
 
         Dim updaterdatei As String = GlobalV.GlobPfad & "\versioninfo.rtf"
@@ -14,8 +22,8 @@ Module Web_update
         Dim verzeichnis1 As String = GlobalV.GlobPfad & "\Update"
         If (Module_Datei.DirAction(verzeichnis1, "exist")) = 1 Then Module_Datei.DirAction(verzeichnis1, "delete")
 
-        versionWEB = "http://downloads.selbevio.de/accsm_V5/version.ini"
-        updaterWEB = "http://downloads.selbevio.de/accsm_V5/versioninfo.rtf"
+        versionWEB = DownloadBase() & "/version.ini"
+        updaterWEB = DownloadBase() & "/versioninfo.rtf"
 
         'Versionsinformation lesen
         If (Module_Datei.FileAction(updaterdatei, "exist")) = 1 Then Module_Datei.FileAction(updaterdatei, "delete")
@@ -109,8 +117,8 @@ Module Web_update
         Dim versionWEB As String = ""
         Dim verzeichnis1 As String = GlobalV.GlobPfad & "\Update"
 
-        updaterWEB = "http://downloads.selbevio.de/accsm_V5/versioninfo.rtf"
-        versionWEB = "http://downloads.selbevio.de/accsm_V5/version.ini"
+        updaterWEB = DownloadBase() & "/versioninfo.rtf"
+        versionWEB = DownloadBase() & "/version.ini"
 
         'Versionsinformation lesen
         If (Module_Datei.FileAction(updaterdatei, "exist")) = 1 Then Module_Datei.FileAction(updaterdatei, "delete")
@@ -256,7 +264,7 @@ Module Web_update
         Frm_Main.StatusLabel2.Text = "Update gestartet!"
 
         dateinamecpr = verzeichnis & "\ACCSM5_USetup.exe"
-        versioninfrefresh = "http://downloads.selbevio.de/accsm_V5/Update/ACCSM5_USetup.zip"
+        versioninfrefresh = DownloadBase() & "/Update/ACCSM5_USetup.zip"
 
         If GlobalV.GlobSupportStatus = "OUT" Then
             Frm_Main.StatusLabel2.Text = My.Resources.Resources_Lang.mysuppotexpired
