@@ -3,6 +3,7 @@
 ' against the update stand-in server (stubs/UpdateServer), started here on a free port.
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Reflection
 
 Public Class OptionsInfoTests
 
@@ -12,12 +13,18 @@ Public Class OptionsInfoTests
         Return d
     End Function
 
+    ' The program's default instance of a form (My.Forms.X), which Module_Datei, InI and Web_update use.
+    Private Shared Function Standardinstanz(Of T)() As T
+        Dim forms = GetType(T).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return forms.GetType().GetProperty(GetType(T).Name).GetValue(forms)
+    End Function
+
     <Fact>
     Public Sub OptionenGespeichertUndBeimNaechstenStartGelesen()
         Dim d = TempDir()
-        Dim ini = d & "\accmanager.ini"
+        Dim iniDatei = d & "\accmanager.ini"
         GlobalV.GlobPfad = d
-        Dim f = Global.My.MyProject.Forms.Form_Optionen   ' the instance Module_Datei and InI use
+        Dim f = Standardinstanz(Of Form_Optionen)()
         f.txt_grundpfad.Text = d
         f.txt_pfadsettings.Text = d & "\Settings"
         f.txt_pfadaccserver.Text = d & "\Server"
@@ -62,8 +69,8 @@ Public Class OptionsInfoTests
             Assert.Equal("key1", GlobalV.GlobOpenWeatherApiKey)
             Assert.True(GlobalV.GlobLiveWetterAktiv)
             Assert.False(GlobalV.GlobLiveWetterPrivat)
-            Assert.Equal("EN", InI.INI_ReadValueFromFile("Configuration", "Language", "", ini))
-            Assert.NotEqual("geheim", InI.INI_ReadValueFromFile("FTP", "Passwort", "", ini))
+            Assert.Equal("EN", InI.INI_ReadValueFromFile("Configuration", "Language", "", iniDatei))
+            Assert.NotEqual("geheim", InI.INI_ReadValueFromFile("FTP", "Passwort", "", iniDatei))
             Assert.Equal({"user", "geheim", "127.0.0.1", "", "/cfg", "", "", "2121"}, GlobalV.GlobFTParry)
         Finally
             GlobalV.GlobLanguage = "DE"
@@ -83,14 +90,16 @@ Public Class OptionsInfoTests
         InI.INI_WriteValueToFile("Update", "DownloadBase", "http://127.0.0.1:" & port & "/accsm_V5", d & "\accmanager.ini")
         Dim server As New UpdateServer(port, web)
         server.Start()
-        Dim info = Global.My.MyProject.Forms.Form_Info
+        Dim info = Standardinstanz(Of Form_Info)()
+        ' Application.ProductVersion as the program's own code sees it (here the calling assembly's).
+        Dim aktuell = GetType(Form_Info).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion
         Try
             ' No version.ini on the server: the check reports that no version was found.
             Version2New()
             Assert.Equal(My.Resources.Resources_Lang.errorfindappversion, info.Label_neueVarsion.Text)
 
             File.WriteAllText(Path.Combine(web, "versioninfo.rtf"), "{\rtf1\ansi Neu\par}")
-            Dim neuer = Application.ProductVersion & ".9"
+            Dim neuer = aktuell & ".9"
             File.WriteAllText(Path.Combine(web, "version.ini"), "[Update]" & vbCrLf & "Version=" & neuer & vbCrLf & "Datum=01.12.2026" & vbCrLf & "DLoad=ON" & vbCrLf)
             Version2New()
             Assert.True(GlobalV.GlobIsUpdate)
@@ -98,7 +107,7 @@ Public Class OptionsInfoTests
             Assert.Contains("Neu", info.RichTB_Version.Text)
             Assert.True(info.Cmd_UpdateStart.Enabled)
 
-            File.WriteAllText(Path.Combine(web, "version.ini"), "[Update]" & vbCrLf & "Version=" & Application.ProductVersion & vbCrLf & "DLoad=ON" & vbCrLf)
+            File.WriteAllText(Path.Combine(web, "version.ini"), "[Update]" & vbCrLf & "Version=" & aktuell & vbCrLf & "DLoad=ON" & vbCrLf)
             Version2New()
             Assert.False(GlobalV.GlobIsUpdate)
             Assert.Equal(My.Resources.Resources_Lang.useaktualversion, info.Label_neueVarsion.Text)
