@@ -28,6 +28,7 @@ Public Class WeatherTests
                 For Each t In WaccTracks
                     f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, t.Track.ToLower(), t.Track)
                 Next
+                f.BindingContext = New BindingContext()
                 f.FillTrack()
                 f.comb_track.SelectedIndex = 6
                 CallPrivate(f, "InitWetteranzeige")
