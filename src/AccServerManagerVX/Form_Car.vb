@@ -165,13 +165,13 @@ Public Class Form_Car
     Private Sub Cmd_CarSave_Click(sender As Object, e As EventArgs) Handles Cmd_CarSave.Click
         ' The flag must be cleared before the check, because CheckTextboxControl only sets it.
         ' Without the reset, a failed earlier save would block every later one.
-        GlobTxtChanged = False
+        GlobTxtFail = False
 
         ' Only text boxes tagged "car" are checked. The import path box has an empty tag and is
         ' skipped.
         CheckTextboxControl(Me, "car")
 
-        If GlobTxtChanged = True Then
+        If GlobTxtFail = True Then
             MessageBox.Show(My.Resources.Resources_Lang.fieldsempty, "ACC-ServerManager")
         Else
             ' The folder is created before saving so that the save has somewhere to write.
@@ -381,6 +381,137 @@ Public Class Form_Car
 
     Private Sub Label17_Click(sender As Object, e As EventArgs) Handles Label17.Click
 
+    End Sub
+
+    ' Lists of the livery screen: sponsors and aux lights are plain numbers, cups and cars come from the database.
+    Private Sub FillLBSponsor()
+        Com_CarSponsor.Items.Clear()
+        For i As Integer = 0 To 99
+            Com_CarSponsor.Items.Add(i)
+        Next
+        Com_CarSponsor.SelectedIndex = 0
+    End Sub
+
+    Private Sub FillCarLightIndex()
+        Combo_CarLightIndex.Items.Clear()
+        For i As Integer = 0 To 9
+            Combo_CarLightIndex.Items.Add(i)
+        Next
+        Combo_CarLightIndex.SelectedIndex = 0
+    End Sub
+
+    Private Sub FillCupCath()
+        Dim table As New DSet_EList.DCupsDataTable
+        Call New DSet_EListTableAdapters.DCupsTA().Fill(table)
+        Comb_CarCupKateg.DisplayMember = "CUp"
+        Comb_CarCupKateg.ValueMember = "ID"
+        Comb_CarCupKateg.DataSource = table
+    End Sub
+
+    Private Sub FillRacecar()
+        Dim table As New DSet_EList.DCarsDataTable
+        Call New DSet_EListTableAdapters.DCarsTA().Fill(table)
+        Comb_CarRacecar.DisplayMember = "Fahrzeug"
+        Comb_CarRacecar.ValueMember = "ID"
+        Comb_CarRacecar.DataSource = table
+    End Sub
+
+    ''' <summary>Shows the colour of a colour id (0-359, read as a hue) in the preview box.</summary>
+    Private Sub CarColor(Box As PictureBox, Value As Decimal)
+        Dim h As Double = CDbl(Value) / 60
+        Dim x As Integer = CInt(255 * (1 - Math.Abs(h Mod 2 - 1)))
+        Dim i As Integer = CInt(Math.Floor(h)) Mod 6
+        Dim r() As Integer = {255, x, 0, 0, x, 255}, g() As Integer = {x, 255, 255, x, 0, 0}, b() As Integer = {0, 0, x, 255, 255, x}
+        Box.BackColor = Color.FromArgb(r(i), g(i), b(i))
+    End Sub
+
+    Private Function Checked(ParamArray Buttons() As RadioButton) As Integer
+        Return Math.Max(0, Array.FindIndex(Buttons, Function(b) b.Checked))
+    End Function
+
+    Private Sub Check(Index As Integer, ParamArray Buttons() As RadioButton)
+        Buttons(Math.Min(Math.Max(Index, 0), Buttons.Length - 1)).Checked = True
+    End Sub
+
+    ''' <summary>Writes the livery on the screen as Team_Autos\<name>.json (Module_JSONKlassen.customcarlivery).</summary>
+    Private Sub CustomCarSave()
+        Dim car As New Module_JSONKlassen.customcarlivery
+        car.teamName = Txt_CarTeamname.Text
+        car.competitorName = Txt_CarWettbewerber.Text
+        car.displayName = Txt_CarAnzeigeName.Text
+        car.raceNumber = NUpD_StartNummer.Value
+        car.carModelType = If(Comb_CarRacecar.SelectedValue, 0)
+        car.cupCategory = If(Comb_CarCupKateg.SelectedValue, 0)
+        car.sponsorId = If(Com_CarSponsor.SelectedItem, 0)
+        Dim template As Integer = Checked(RB_CarLivery1, RB_CarLivery2, RB_CarLivery3, RB_CarLivery4, RB_CarLivery5, RB_CarLivery6) + 1
+        car.skinTemplateKey = If(template = 6, CInt(NUpD_CarLivery.Value), template)
+        car.skinColor1Id = NUpD_HauptFarbe.Value
+        car.skinColor2Id = NUpD_SekFarbe.Value
+        car.skinColor3Id = NUpD_TeritFarbe.Value
+        car.skinMaterialType1 = Checked(RB_CarHF0, RB_CarHF1, RB_CarHF2, RB_CarHF3, RB_CarHF4)
+        car.skinMaterialType2 = Checked(RB_CarsSF0, RB_CarsSF1, RB_CarsSF2, RB_CarsSF3, RB_CarsSF4)
+        car.skinMaterialType3 = Checked(RB_CarsTF0, RB_CarsTF1, RB_CarsTF2, RB_CarsTF3, RB_CarsTF4)
+        car.rimColor1Id = NUpD_FelgenHauptFarbe.Value
+        car.rimColor2Id = NUpD_FelgenSekFarbe.Value
+        car.rimMaterialType1 = Checked(RB_CarsHFF0, RB_CarsHFF1, RB_CarsHFF2, RB_CarsHFF3, RB_CarsHFF4)
+        car.rimMaterialType2 = Checked(RB_CarsSFF0, RB_CarsSFF1, RB_CarsSFF2, RB_CarsSFF3, RB_CarsSFF4)
+        car.auxLightKey = If(Combo_CarLightIndex.SelectedItem, 0)
+        car.auxLightColor = NUpD_LichtFarbe.Value
+        car.useEnduranceKit = If(Chb_CarEndurance.Checked, 1, 0)
+        WriteJsonUTF16(GlobCarLiverySettings & "\" & Txt_CarLiverySettingName.Text & ".json", Newtonsoft.Json.JsonConvert.SerializeObject(car, Newtonsoft.Json.Formatting.Indented))
+    End Sub
+
+    Private Sub FormCarClear()
+        For Each box As TextBox In {Txt_CarTeamname, Txt_CarWettbewerber, Txt_CarAnzeigeName, Txt_CarLiverySettingName}
+            box.Text = ""
+        Next
+        For Each number As NumericUpDown In {NUpD_StartNummer, NUpD_CarLivery, NUpD_HauptFarbe, NUpD_SekFarbe, NUpD_TeritFarbe, NUpD_FelgenHauptFarbe, NUpD_FelgenSekFarbe, NUpD_LichtFarbe}
+            number.Value = number.Minimum
+        Next
+        For Each button As RadioButton In {RB_CarLivery1, RB_CarHF0, RB_CarsSF0, RB_CarsTF0, RB_CarsHFF0, RB_CarsSFF0}
+            button.Checked = True
+        Next
+        For Each combo As ComboBox In {Com_CarSponsor, Combo_CarLightIndex, Comb_CarCupKateg, Comb_CarRacecar}
+            If combo.Items.Count > 0 Then combo.SelectedIndex = 0
+        Next
+        Chb_CarEndurance.Checked = False
+    End Sub
+
+    ''' <summary>Shows a livery file (Module_JSONKlassen.customcarlivery) on the screen; its name becomes the setting name.</summary>
+    Private Sub CustomCarLoad(FileName As String)
+        Dim json As String = ReadJson(FileName)
+        If json = "Fail" Then
+            MessageBox.Show(My.Resources.Resources_Lang.errorcodepage, "ACC-ServerManager")
+            Exit Sub
+        End If
+        Dim car As Module_JSONKlassen.customcarlivery = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Module_JSONKlassen.customcarlivery)(json)
+        Txt_CarLiverySettingName.Text = Path.GetFileNameWithoutExtension(FileName.Replace("\", "/"))
+        Txt_CarTeamname.Text = car.teamName
+        Txt_CarWettbewerber.Text = car.competitorName
+        Txt_CarAnzeigeName.Text = car.displayName
+        NUpD_StartNummer.Value = Math.Min(Math.Max(car.raceNumber, NUpD_StartNummer.Minimum), NUpD_StartNummer.Maximum)
+        Comb_CarRacecar.SelectedValue = car.carModelType
+        Comb_CarCupKateg.SelectedValue = car.cupCategory
+        Com_CarSponsor.SelectedItem = car.sponsorId
+        If car.skinTemplateKey >= 97 Then
+            NUpD_CarLivery.Value = Math.Min(car.skinTemplateKey, NUpD_CarLivery.Maximum)
+            RB_CarLivery6.Checked = True
+        Else
+            Check(car.skinTemplateKey - 1, RB_CarLivery1, RB_CarLivery2, RB_CarLivery3, RB_CarLivery4, RB_CarLivery5)
+        End If
+        NUpD_HauptFarbe.Value = car.skinColor1Id Mod 360
+        NUpD_SekFarbe.Value = car.skinColor2Id Mod 360
+        NUpD_TeritFarbe.Value = car.skinColor3Id Mod 360
+        Check(car.skinMaterialType1, RB_CarHF0, RB_CarHF1, RB_CarHF2, RB_CarHF3, RB_CarHF4)
+        Check(car.skinMaterialType2, RB_CarsSF0, RB_CarsSF1, RB_CarsSF2, RB_CarsSF3, RB_CarsSF4)
+        Check(car.skinMaterialType3, RB_CarsTF0, RB_CarsTF1, RB_CarsTF2, RB_CarsTF3, RB_CarsTF4)
+        NUpD_FelgenHauptFarbe.Value = car.rimColor1Id Mod 360
+        NUpD_FelgenSekFarbe.Value = car.rimColor2Id Mod 360
+        Check(car.rimMaterialType1, RB_CarsHFF0, RB_CarsHFF1, RB_CarsHFF2, RB_CarsHFF3, RB_CarsHFF4)
+        Check(car.rimMaterialType2, RB_CarsSFF0, RB_CarsSFF1, RB_CarsSFF2, RB_CarsSFF3, RB_CarsSFF4)
+        Combo_CarLightIndex.SelectedItem = car.auxLightKey
+        NUpD_LichtFarbe.Value = car.auxLightColor Mod 360
+        Chb_CarEndurance.Checked = car.useEnduranceKit = 1
     End Sub
 End Class
 End Namespace

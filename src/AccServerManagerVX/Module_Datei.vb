@@ -198,7 +198,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Dateien)
+        ElistBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
     End Sub
 
     Public Sub DirlistLBoard()
@@ -223,7 +223,7 @@ Module Module_Datei
         ElistBox.Items.Clear()
         Dim FilePfad As New DirectoryInfo(BoylistPfad)
         Dim Dateien As FileInfo() = FilePfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ElistBox.Items.AddRange(Dateien)
+        ElistBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -247,7 +247,7 @@ Module Module_Datei
 
         FillListBox.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        FillListBox.Items.AddRange(Dateien)
+        FillListBox.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -348,7 +348,7 @@ Module Module_Datei
             ELIstBoy.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            ELIstBoy.Items.AddRange(Server__)
+            ELIstBoy.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -359,7 +359,7 @@ Module Module_Datei
 
         ELIstBoy.Items.Clear()
         Dim Dateien As FileInfo() = New DirectoryInfo(Dirpfad).GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        ELIstBoy.Items.AddRange(Dateien)
+        ELIstBoy.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
