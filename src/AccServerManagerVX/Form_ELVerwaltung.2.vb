@@ -257,6 +257,7 @@ Partial Public Class Form_ELVerwaltung
             Exit Sub
         End If
         Json_EListeSave()
+        GlobPfadExport = ""
         ' Only the folder box is cleared here; the name box keeps its text, unlike after
         ' Cmb_ELErstellen.
         txt_ExportEntryList.Text = ""

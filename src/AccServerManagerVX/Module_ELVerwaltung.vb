@@ -267,6 +267,7 @@ Module Module_ELVerwaltung
         ' With "drivers only" checked, no entry list, team or team-driver rows are made; only new
         ' drivers are added, and NewEListId and NewTeamId stay 0.
         If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
+            ElistImport.TeamName = NewEListName
             NewEListId = EListeErstellen(EListNewDTable, ElistImport)
         End If
 
