@@ -434,7 +434,7 @@ Public Class Form_Car
     End Sub
 
     ''' <summary>Writes the livery on the screen as Team_Autos\<name>.json (Module_JSONKlassen.customcarlivery).</summary>
-    Private Sub CustomCarSave()
+    Friend Sub CustomCarSave()
         Dim car As New Module_JSONKlassen.customcarlivery
         car.teamName = Txt_CarTeamname.Text
         car.competitorName = Txt_CarWettbewerber.Text
@@ -461,7 +461,7 @@ Public Class Form_Car
         WriteJsonUTF16(GlobCarLiverySettings & "\" & Txt_CarLiverySettingName.Text & ".json", Newtonsoft.Json.JsonConvert.SerializeObject(car, Newtonsoft.Json.Formatting.Indented))
     End Sub
 
-    Private Sub FormCarClear()
+    Friend Sub FormCarClear()
         For Each box As TextBox In {Txt_CarTeamname, Txt_CarWettbewerber, Txt_CarAnzeigeName, Txt_CarLiverySettingName}
             box.Text = ""
         Next
@@ -478,7 +478,7 @@ Public Class Form_Car
     End Sub
 
     ''' <summary>Shows a livery file (Module_JSONKlassen.customcarlivery) on the screen; its name becomes the setting name.</summary>
-    Private Sub CustomCarLoad(FileName As String)
+    Friend Sub CustomCarLoad(FileName As String)
         Dim json As String = ReadJson(FileName)
         If json = "Fail" Then
             MessageBox.Show(My.Resources.Resources_Lang.errorcodepage, "ACC-ServerManager")
