@@ -153,4 +153,22 @@ Public Class ResultsTests
             fa.Close()
         End Try
     End Sub
+    ' League evaluation (eSports > Liga, Premium only: the menu item is hidden in the free tier); behind its gate.
+    <Fact>
+    Public Sub LeagueAveragesOfTheResultFiles()
+        TestDb.Create()
+        QEGridFuellen(results & "\201010_101010_Q.json", "Testserver")
+        QEGridFuellen(results & "\201010_111010_R.json", "Testserver")
+        QMittelwert()
+        QGesamtMittel()
+
+        Dim q As New DSet_AusW.TB_QErgebnisDataTable
+        Call New DSet_AusWTableAdapters.QErgebnisTA().Fill(q)
+        Assert.Equal(5, q.Count)
+        Assert.Equal("201010_101010", q(0).DDatum)
+        Dim t As New DSet_AusW.TB_QGesamtMittelDataTable
+        Call New DSet_AusWTableAdapters.TB_QGesamtMittelTA().Fill(t)
+        ' mean lap of each result (total time / laps), averaged over the driver's results
+        Assert.Equal({"S1 1:48.725", "S2 1:49.425", "S3 1:49.625"}, t.OrderBy(Function(r) r.SteamID).Select(Function(r) r.SteamID & " " & r.Mittelzeit2).ToArray())
+    End Sub
 End Class
