@@ -346,7 +346,7 @@ Partial Class Form_Fahrerauswertung
         Me.DataGridDriver1.RowHeadersVisible = False
         DataGridViewCellStyle2.BackColor = System.Drawing.Color.White
         Me.DataGridDriver1.RowsDefaultCellStyle = DataGridViewCellStyle2
-        Me.DataGridDriver1.RowTemplate.Height = 16
+        Me.DataGridDriver1.RowTemplate.Height = 18
         Me.DataGridDriver1.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.DataGridDriver1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         '
@@ -643,7 +643,7 @@ Partial Class Form_Fahrerauswertung
         Me.DataGridDriver2.RowHeadersVisible = False
         DataGridViewCellStyle6.BackColor = System.Drawing.Color.White
         Me.DataGridDriver2.RowsDefaultCellStyle = DataGridViewCellStyle6
-        Me.DataGridDriver2.RowTemplate.Height = 16
+        Me.DataGridDriver2.RowTemplate.Height = 18
         Me.DataGridDriver2.RowTemplate.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         '
         'Label2
