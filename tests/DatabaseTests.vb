@@ -3,7 +3,6 @@ Imports System.Reflection
 Imports AccServerManagerVX.DSet_BackupTableAdapters
 
 ' The database jobs of Form_Datenbank, on databases made from the shipped SQL file.
-<Collection("GlobalV")>
 Public Class DatabaseTests
 
     Private Shared Function NewFolder(dir As String, name As String) As String
