@@ -155,9 +155,8 @@ Module Module_Datei
             Form_Server.ListBox1.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            ' Items are DirectoryInfo objects, not strings, so handlers can cast them back to get
-            ' the path.
-            Form_Server.ListBox1.Items.AddRange(Server__)
+            ' Items are the folder names (DirectoryInfo.ToString gives the full path on Mono).
+            Form_Server.ListBox1.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -169,7 +168,7 @@ Module Module_Datei
             objListBox.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            objListBox.Items.AddRange(Server__)
+            objListBox.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
     End Sub
 
@@ -181,7 +180,7 @@ Module Module_Datei
             Form_Server.ListBox4.Items.Clear()
             Dim ServerPfad As New DirectoryInfo(PfadPasserver)
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
-            Form_Server.ListBox4.Items.AddRange(Server__)
+            Form_Server.ListBox4.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -210,7 +209,7 @@ Module Module_Datei
             Dim Server__ As DirectoryInfo() = ServerPfad.GetDirectories()
 
 
-            Form_Leaderboard.ListBox4.Items.AddRange(Server__)
+            Form_Leaderboard.ListBox4.Items.AddRange(Server__.Select(Function(f) f.Name).ToArray())
         End If
 
     End Sub
@@ -236,7 +235,7 @@ Module Module_Datei
         Form_Server.ListBox2.Items.Clear()
         Dim aktlistPfad As New DirectoryInfo(aktlistPath)
         Dim Dateien As FileInfo() = aktlistPfad.GetFiles("*.*", SearchOption.TopDirectoryOnly)
-        Form_Server.ListBox2.Items.AddRange(Dateien)
+        Form_Server.ListBox2.Items.AddRange(Dateien.Select(Function(f) f.Name).ToArray())
 
     End Sub
 
@@ -255,7 +254,7 @@ Module Module_Datei
         Dim Setname As String = GlobalV.GlobSettingName
         Dim Setpath As String = GlobalV.GlobSettingPfad + "\" + Setname
         Dim SetCfg As String = Setpath + "\cfg"
-        Dim SetLog As String = Setpath + "\Log"
+        Dim SetLog As String = Setpath + "\log"
         Dim SetRes As String = Setpath + "\results"
 
 
