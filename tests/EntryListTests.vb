@@ -1,6 +1,7 @@
 ' Part D: entry lists, drivers, teams, BoP files and car liveries, through the program's own modules and table adapters.
 Imports Newtonsoft.Json
 
+<Collection("GlobalV")>
 Public Class EntryListTests
     Private Const ElistJson As String = "{""entries"":[" &
         "{""drivers"":[{""firstName"":""Anna"",""lastName"":""Berg"",""shortName"":""ABE"",""driverCategory"":1,""playerID"":""S76561198000000001"",""nationality"":2}," &
