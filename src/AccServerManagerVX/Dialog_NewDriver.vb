@@ -15,6 +15,7 @@ Public Class Dialog_NewDriver
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
+        ListPathBinding(Comb_Driver, IDSteamDataGridViewTextBoxColumn)
 
     End Sub
     Dim ElisteID As Integer

@@ -20,6 +20,7 @@ Public Class Dialog_NewTeam
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
+        ListPathBinding(Comb_ID_Car)
         '###########################################################################################
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.

@@ -26,6 +26,10 @@ Partial Public Class Form_ELVerwaltung
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
+        ListPathBinding(comb_EntryList, Comb_TeilnehmerEL, Comb_ELErstellen)
+        ' Mono's Binding does not convert between Boolean and CheckState as .NET's formatter does.
+        AddHandler Chb_ForceEL.DataBindings("CheckState").Format, Sub(s, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
+        AddHandler Chb_ForceEL.DataBindings("CheckState").Parse, Sub(s, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
 
     End Sub
 

@@ -22,6 +22,7 @@ Public Class Form_GridPos
         End Select
         '<----Design intern initialisieren------->
         InitializeComponent()
+        ListPathBinding(comb_EntryList)
     End Sub
 
     Private Sub Form_GridPos_Load(sender As Object, e As EventArgs) Handles MyBase.Load

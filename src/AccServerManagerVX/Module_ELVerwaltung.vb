@@ -789,6 +789,20 @@ Module Module_ELVerwaltung
     End Sub
 
     ''' <summary>
+    ''' Mono's list controls do not follow a "Table.Column" member path into a DataSet; bind them to the table itself.
+    ''' </summary>
+    Public Sub ListPathBinding(ParamArray Lists() As Object)
+        For Each List In Lists
+            Dim Display() As String = Split(List.DisplayMember, "."), Value() As String = Split(List.ValueMember, ".")
+            Dim Table As DataTable = List.DataSource.Tables(Display(0))
+            List.DataSource = Nothing
+            List.DisplayMember = Display(1)
+            List.ValueMember = Value(1)
+            List.DataSource = Table
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Removes the team's driver links only; the team row and the driver rows stay.
     ''' </summary>
     Public Sub FahrerrekursivDelete(ByVal TeamID As Integer)
