@@ -297,6 +297,7 @@ Public Class Dialog_NewDriver
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Me.DTeamFahrer.AddNew()
+        Me.DTeamFahrer.Position = Me.DTeamFahrer.Count - 1   ' Mono's AddNew leaves the position on the old row
         Comb_Driver.Enabled = True
         Comb_Cup.Enabled = True
         Comb_Kategorie.Enabled = True

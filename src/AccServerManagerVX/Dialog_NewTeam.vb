@@ -202,6 +202,7 @@ Public Class Dialog_NewTeam
             ' AddNew comes first so that the defaults from ClearForm go into the new row and not
             ' the one shown before.
             DEntryTeam.AddNew()
+            DEntryTeam.Position = DEntryTeam.Count - 1   ' Mono's AddNew leaves the position on the old row
             ClearForm()
             ' The entry list ID is set explicitly so the new row passes the filter and belongs to
             ' the current list.

@@ -113,6 +113,7 @@ Public Class Form_Bop
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         'Button Neu <<
         ACCBopListen.AddNew()
+        ACCBopListen.Position = ACCBopListen.Count - 1   ' Mono's AddNew leaves the position on the old row
         Txt_BopName.ReadOnly = False
         Txt_BopBeschreibung.ReadOnly = False
         Button14.Enabled = False
@@ -276,6 +277,7 @@ Public Class Form_Bop
         Button9.Enabled = True
         ' The new row becomes Current, which is the row that Button7 fills and saves.
         ACCBopLaws.AddNew()
+        ACCBopLaws.Position = ACCBopLaws.Count - 1   ' Mono's AddNew leaves the position on the old row
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click

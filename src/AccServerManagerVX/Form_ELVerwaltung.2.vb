@@ -365,6 +365,7 @@ Partial Public Class Form_ELVerwaltung
             ' The row is added after the controls are unlocked. Delete stays disabled above
             ' because this new row has not been stored yet.
             DFahrer.AddNew()
+            DFahrer.Position = DFahrer.Count - 1   ' Mono's AddNew leaves the position on the old row
 
         End If
     End Sub
@@ -521,6 +522,7 @@ Partial Public Class Form_ELVerwaltung
             Exit Sub
         Else
             DEntrylist.AddNew()
+            DEntrylist.Position = DEntrylist.Count - 1   ' Mono's AddNew leaves the position on the old row
 
 
             Txt_EName.ReadOnly = False
