@@ -239,6 +239,7 @@ Partial Public Class DSet_EList
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = 1
+            Me.columnForceEL.DefaultValue = CType(false,Boolean)
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnEName.MaxLength = 255

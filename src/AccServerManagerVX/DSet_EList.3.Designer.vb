@@ -110,6 +110,9 @@ Partial Public Class DSet_EList
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, false))
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = 1
+            Me.columnOverrideCar.DefaultValue = CType(false,Boolean)
+            Me.columnOverrideDriver.DefaultValue = CType(false,Boolean)
+            Me.columnOverrideAdmin.DefaultValue = CType(false,Boolean)
             Me.columnID.Unique = true
             Me.columnTeamname.MaxLength = 255
             Me.columnGridPos.DefaultValue = CType(0,Integer)
