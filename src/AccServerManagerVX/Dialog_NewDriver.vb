@@ -379,5 +379,9 @@ Public Class Dialog_NewDriver
         End If
     End Sub
 
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace

@@ -405,5 +405,9 @@ Public Class Dialog_NewTeam
             Button15.Enabled = False
         End If
     End Sub
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace

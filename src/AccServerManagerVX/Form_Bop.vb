@@ -548,5 +548,9 @@ Public Class Form_Bop
                 e.Handled = True
         End Select
     End Sub
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace

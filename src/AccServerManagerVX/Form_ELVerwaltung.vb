@@ -33,5 +33,9 @@ Partial Public Class Form_ELVerwaltung
 
     End Sub
 
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace

@@ -789,6 +789,21 @@ Module Module_ELVerwaltung
     End Sub
 
     ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing and its EndEdit takes no values from the controls, as .NET's do:
+    ''' write every binding whose row is new or being edited back to that row.
+    ''' </summary>
+    Public Function WriteBindings(Parent As Control) As Boolean
+        For Each Child As Control In Parent.Controls
+            For Each Bound As Binding In Child.DataBindings
+                Dim Row As DataRowView = If(Bound.BindingManagerBase IsNot Nothing AndAlso Bound.BindingManagerBase.Position >= 0, TryCast(Bound.BindingManagerBase.Current, DataRowView), Nothing)
+                If Row IsNot Nothing AndAlso (Row.IsNew OrElse Row.IsEdit) Then Bound.WriteValue()
+            Next
+            WriteBindings(Child)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Mono's list controls do not follow a "Table.Column" member path into a DataSet; bind them to the table itself.
     ''' </summary>
     Public Sub ListPathBinding(ParamArray Lists() As Object)
