@@ -20,6 +20,7 @@ Public Class Dialog_NewTeam
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
+        ListPathBinding(Comb_ID_Car)
         '###########################################################################################
 
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
@@ -201,6 +202,7 @@ Public Class Dialog_NewTeam
             ' AddNew comes first so that the defaults from ClearForm go into the new row and not
             ' the one shown before.
             DEntryTeam.AddNew()
+            DEntryTeam.Position = DEntryTeam.Count - 1   ' Mono's AddNew leaves the position on the old row
             ClearForm()
             ' The entry list ID is set explicitly so the new row passes the filter and belongs to
             ' the current list.
@@ -403,5 +405,9 @@ Public Class Dialog_NewTeam
             Button15.Enabled = False
         End If
     End Sub
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace
