@@ -1,8 +1,5 @@
 Imports System.IO
 
-' The tests of all parts set the shared globals of GlobalV (paths, licence tier ...): run them one after another.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ' The start (Frm_Main Load) through the program's own modules: support check, INI file, options.
 Public Class StartTests
 
