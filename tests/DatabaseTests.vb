@@ -31,6 +31,9 @@ Public Class DatabaseTests
         TestDb.Create()
         Dim fresh = Rows(New ACCTracksTA(), "ACCTracks")
         Dim freshCars = Rows(New DataCarsTA(), "DataCars")
+        ' The dialogs call DoEvents: a Frm_Main default instance left by another test would run its timers there.
+        Dim forms = GetType(Frm_Main).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        forms.GetType().GetProperty("Frm_Main").SetValue(forms, Nothing)
         Dim dir = TestDb.Create(beforeUpdates:=True)
         GlobalV.GlobPfad = NewFolder(dir, "docs")
         GlobalV.GlobDBVersion = DBVersionRead()
