@@ -1,4 +1,3 @@
-Imports System.Text
 Imports System.Threading
 
 ''' <summary>
@@ -6,7 +5,7 @@ Imports System.Threading
 ''' stop, FTP transfer, and the free tier's refusal of the autostart. The stand-in server is built
 ''' into stubs/accServer/bin/accServer.exe by the README's build step.
 ''' </summary>
-<Collection("Globals")>
+<Collection("GlobalV")>
 Public Class ServerRunTests
     Implements IDisposable
 
@@ -43,7 +42,7 @@ Public Class ServerRunTests
         INI_WriteValueToFile("Server", "TCP", "9231", ini)
         INI_WriteValueToFile("Server", "UDP", "9232", ini)
         Dim drv = String.Join(",", Enumerable.Range(1, Drivers).Select(Function(i) "{""drivers"":[{""playerID"":""S" & i & """}]}"))
-        File.WriteAllText(GlobSettingPfad & "/" & Name & "/cfg/entrylist.json", "{""entries"":[" & drv & "]}", Encoding.Unicode)
+        WriteJsonUTF16(GlobSettingPfad & "/" & Name & "/cfg/entrylist.json", "{""entries"":[" & drv & "]}")
     End Sub
 
     Private Sub InstallStandIn()
@@ -121,12 +120,8 @@ Public Class ServerRunTests
     Public Sub TimedStartStartsAndStopsTheServer()
         InstallStandIn()
         NewProfile("Srv1", 2)
+        Directory.Move(TestDb.Create(), Tmp & "/common")
         GlobCommonData = Tmp & "/common"
-        Directory.CreateDirectory(GlobCommonData)
-        File.WriteAllBytes(GlobCommonData & "/ACCSM_Datenbank.accdb", {})
-        Assert.True(DBConnect())
-        Assert.True(New_TB_AutoRunServer_5100())
-        DBConnectClose()
 
         Dim ta As New DSet_ServerTimerTableAdapters.AutoRunServerTA
         Dim tab As New DSet_ServerTimer.Tab_AutoRunServerDataTable
@@ -154,7 +149,7 @@ Public Class ServerRunTests
     <Fact>
     Public Sub FtpUploadsTheProfileAndDownloadsItsResults()
         NewProfile("Srv1", 1)
-        File.WriteAllText(GlobSettingPfad & "/Srv1/cfg/configuration.json", "{""tcpPort"": 9231}", Encoding.Unicode)
+        WriteJsonUTF16(GlobSettingPfad & "/Srv1/cfg/configuration.json", "{""tcpPort"": 9231}")
         Dim root As String = Tmp & "/ftp"
         Directory.CreateDirectory(root & "/cfg")
         Directory.CreateDirectory(root & "/results")
@@ -165,7 +160,7 @@ Public Class ServerRunTests
                         ({"DirAccs", "/"}), ({"DirCfg", "/cfg/"}), ({"DirResult", "/results/"}), ({"DirCar", "/cars/"})}
             INI_WriteValueToFile("FTP", kv(0), kv(1), ini)
         Next
-        Using ftp As Process = Process.Start(New ProcessStartInfo("python3", $"-m pyftpdlib -i 127.0.0.1 -p {port} -w -d {root} -u acc -P geheim") With {.UseShellExecute = False})
+        Using ftp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {port} -w -d {root} -u acc -P geheim") With {.UseShellExecute = False})
             Try
                 Assert.True(WaitFor(Function()
                                         Try
@@ -177,12 +172,14 @@ Public Class ServerRunTests
                                         End Try
                                     End Function))
                 GlobSettingName = "Srv1"
-                For Each chb In {Form_Server.Chb_Accs, Form_Server.Chb_Events, Form_Server.Chb_EventRules, Form_Server.Chb_EListeaktiv,
-                                 Form_Server.Chb_BoPAktiv, Form_Server.Chb_AssistR, Form_Server.Chb_Cars, Form_Server.Chb_Settings, Form_Server.Chb_FtpDelLeaderboard}
+                Dim forms = GetType(Form_Server).Assembly.GetType("My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing)
+                Dim srv = CType(forms.GetType().GetProperty("Form_Server").GetValue(forms), Form_Server)
+                For Each chb In {srv.Chb_Accs, srv.Chb_Events, srv.Chb_EventRules, srv.Chb_EListeaktiv,
+                                 srv.Chb_BoPAktiv, srv.Chb_AssistR, srv.Chb_Cars, srv.Chb_Settings, srv.Chb_FtpDelLeaderboard}
                     chb.Checked = False
                 Next
-                Form_Server.Chb_Config.Checked = True
-                Form_Server.Chb_FtpLeaderBoard.Checked = True
+                srv.Chb_Config.Checked = True
+                srv.Chb_FtpLeaderBoard.Checked = True
 
                 FluentFtpUploadNew()
                 Assert.Equal(File.ReadAllBytes(GlobSettingPfad & "/Srv1/cfg/configuration.json"), File.ReadAllBytes(root & "/cfg/configuration.json"))
