@@ -789,6 +789,35 @@ Module Module_ELVerwaltung
     End Sub
 
     ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing and its EndEdit takes no values from the controls, as .NET's do:
+    ''' write every binding whose row is new or being edited back to that row.
+    ''' </summary>
+    Public Function WriteBindings(Parent As Control) As Boolean
+        For Each Child As Control In Parent.Controls
+            For Each Bound As Binding In Child.DataBindings
+                Dim Row As DataRowView = If(Bound.BindingManagerBase IsNot Nothing AndAlso Bound.BindingManagerBase.Position >= 0, TryCast(Bound.BindingManagerBase.Current, DataRowView), Nothing)
+                If Row IsNot Nothing AndAlso (Row.IsNew OrElse Row.IsEdit) Then Bound.WriteValue()
+            Next
+            WriteBindings(Child)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Mono's list controls do not follow a "Table.Column" member path into a DataSet; bind them to the table itself.
+    ''' </summary>
+    Public Sub ListPathBinding(ParamArray Lists() As Object)
+        For Each List In Lists
+            Dim Display() As String = Split(List.DisplayMember, "."), Value() As String = Split(List.ValueMember, ".")
+            Dim Table As DataTable = List.DataSource.Tables(Display(0))
+            List.DataSource = Nothing
+            List.DisplayMember = Display(1)
+            List.ValueMember = Value(1)
+            List.DataSource = Table
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Removes the team's driver links only; the team row and the driver rows stay.
     ''' </summary>
     Public Sub FahrerrekursivDelete(ByVal TeamID As Integer)
