@@ -160,7 +160,7 @@ Module Module_ServerTimerRun
                 ServPId = PId
                 GlobServerPId = PId
 
-                ServerExeName = System.IO.Path.GetFileName(strExecutable1)
+                GlobServerExeName = System.IO.Path.GetFileName(strExecutable1)
                 Log_AccServer("Timing - Server '" & StartSettingsName & "' - " & My.Resources.Resources_Lang.serverstartok)
 
                 Status_ServerRunAdd()
