@@ -13,12 +13,6 @@ Public Class OptionsInfoTests
         Return d
     End Function
 
-    ' The program's default instance of a form (My.Forms.X), which Module_Datei, InI and Web_update use.
-    Private Shared Function Standardinstanz(Of T)() As T
-        Dim forms = GetType(T).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return forms.GetType().GetProperty(GetType(T).Name).GetValue(forms)
-    End Function
-
     <Fact>
     Public Sub OptionenGespeichertUndBeimNaechstenStartGelesen()
         Dim d = TempDir()
@@ -45,6 +39,7 @@ Public Class OptionsInfoTests
         f.Txt_FtpServerAdresse.Text = "127.0.0.1"
         f.Txt_FtpServerPort.Text = "2121"
         f.Txt_FtpServerV_cfg.Text = "/cfg"
+        f.Txt_FtpServerV_accs.Text = "" : f.Txt_FtpServerV_result.Text = "" : f.Txt_FtpServerV_car.Text = ""
         Try
             Assert.True(Module_Datei.SaveOptionen())
 

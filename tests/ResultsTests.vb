@@ -52,18 +52,13 @@ Public Class ResultsTests
         File.WriteAllText(results & "\" & name, result.ToString(), New Text.UnicodeEncoding(False, False))
     End Sub
 
-    Private Shared Function DefaultForm(Of T As Form)() As T
-        Dim forms = GetType(Frm_Main).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
-    End Function
-
     Private Shared Function Rows(t As DataTable, col As String) As String()
         Return t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(col))).ToArray()
     End Function
 
     <Fact>
     Public Sub LeaderboardOfOneResultFile()
-        Dim lb = DefaultForm(Of Form_Leaderboard)()
+        Dim lb = Standardinstanz(Of Form_Leaderboard)()
         FileListResults(results)
         Assert.Equal({"201010_101010_Q.json", "201010_111010_R.json"}, lb.ListBox5.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray())
 
@@ -78,7 +73,7 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub HotlapListKeepsEachDriversBestLapOfAllFiles()
-        Dim lb = DefaultForm(Of Form_Leaderboard)()
+        Dim lb = Standardinstanz(Of Form_Leaderboard)()
         Dim t = lb.DSet_EntryList.Tables("DataLeaderB")
         t.Clear()
         HotlapBGridFuellen(results & "\201010_111010_R.json")
@@ -120,7 +115,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub TwoDriversOfOneResultSideBySide()
         TestDb.Create()
-        Dim fa = DefaultForm(Of Form_Fahrerauswertung)()
+        Dim fa = Standardinstanz(Of Form_Fahrerauswertung)()
         fa.Show()
         Try
             Assert.Equal({"Testserver"}, fa.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray())

@@ -172,8 +172,7 @@ Public Class ServerRunTests
                                         End Try
                                     End Function))
                 GlobSettingName = "Srv1"
-                Dim forms = GetType(Form_Server).Assembly.GetType("My.MyProject").GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing)
-                Dim srv = CType(forms.GetType().GetProperty("Form_Server").GetValue(forms), Form_Server)
+                Dim srv = Standardinstanz(Of Form_Server)()
                 For Each chb In {srv.Chb_Accs, srv.Chb_Events, srv.Chb_EventRules, srv.Chb_EListeaktiv,
                                  srv.Chb_BoPAktiv, srv.Chb_AssistR, srv.Chb_Cars, srv.Chb_Settings, srv.Chb_FtpDelLeaderboard}
                     chb.Checked = False
