@@ -9,6 +9,8 @@ Module Grundeinstellung
         Try
             Dim AccSettingString As String = My.Resources.Resources_Lang.BasisSetting
             Dim AccSettingDir As String = GlobSettingPfad & "\" & AccSettingString
+            ' The caller writes Server.ini of GlobSettingName right after this template.
+            GlobSettingName = AccSettingString
             Dim JsonSettingDirCfg As String = AccSettingDir & "\cfg"
             Dim JsonSettingDirLog As String = AccSettingDir & "\log"
             Dim JsonSettingDirResult As String = AccSettingDir & "\results"
