@@ -102,7 +102,7 @@ Module Grundeinstellung
     End Sub
     Public Sub GrundJsonEventssave(ByVal jsonSettingDirCfg As String)
         Try
-            objevents.track = "nurburgring_2020"
+            objevents.track = "nurburgring"
             objevents.preRaceWaitingTimeSeconds = 90
             objevents.sessionOverTimeSeconds = 60
             objevents.postQualySeconds = 30
