@@ -15,6 +15,7 @@ Public Class Dialog_NewDriver
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
+        ListPathBinding(Comb_Driver, IDSteamDataGridViewTextBoxColumn)
 
     End Sub
     Dim ElisteID As Integer
@@ -296,6 +297,7 @@ Public Class Dialog_NewDriver
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Me.DTeamFahrer.AddNew()
+        Me.DTeamFahrer.Position = Me.DTeamFahrer.Count - 1   ' Mono's AddNew leaves the position on the old row
         Comb_Driver.Enabled = True
         Comb_Cup.Enabled = True
         Comb_Kategorie.Enabled = True
@@ -377,5 +379,9 @@ Public Class Dialog_NewDriver
         End If
     End Sub
 
+    ' Mono's Validate does nothing; see WriteBindings.
+    Public Shadows Function Validate() As Boolean
+        Return WriteBindings(Me)
+    End Function
 End Class
 End Namespace

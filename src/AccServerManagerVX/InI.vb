@@ -3,18 +3,6 @@ Imports System.Data.SqlClient
 Namespace AccServerManagerVX
 Module InI
 
-    Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (
-    ByVal lpApplicationName As String,
-    ByVal lpKeyName As String, ByVal lpDefault As String,
-    ByVal lpReturnedString As String, ByVal nSize As Integer,
-    ByVal lpFileName As String) As Integer
-
-    Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (
-        ByVal lpApplicationName As String,
-        ByVal lpKeyName As String,
-        ByVal lpString As String,
-        ByVal lpFileName As String) As Integer
-
     Public Function INI_ReadValueFromFile(strSection As String, strKey As String, strDefault As String, strFile As String) As String
         Dim sBuffer As String = Space(1024)
         Dim iLen As Integer = GetPrivateProfileString(strSection, strKey, strDefault, sBuffer, sBuffer.Length, strFile)
@@ -121,6 +109,14 @@ Module InI
             GlobalV.GlobToolTipSet = Form_Optionen.Chb_Tooltipp.Checked
             GlobalV.GlobPDBUpdate = Form_Optionen.Chb_PUpdate.Checked
             GlobalV.GlobAccsmLogging = Form_Optionen.CB_AccsmLog.Checked
+            GlobalV.GlobSettingPfad = Form_Optionen.txt_pfadsettings.Text
+            GlobalV.GlobAccServerPfad = Form_Optionen.txt_pfadaccserver.Text
+            GlobalV.GlobLanguage = Form_Optionen.Cmb_Sprache.Text
+            GlobalV.GlobABereich = If(Form_Optionen.Cmb_Bereich.SelectedIndex < 1, 0, Form_Optionen.Cmb_Bereich.SelectedIndex + 1)
+            GlobalV.GlobWaitTimeServerStart = Form_Optionen.Num_Waittime.Value
+            GlobalV.GlobOpenWeatherApiKey = Form_Optionen.Txt_OWApiKey.Text
+            GlobalV.GlobLiveWetterAktiv = Form_Optionen.Chb_WetterAktiv.Checked
+            GlobalV.GlobLiveWetterPrivat = Form_Optionen.Chb_WetterPrivat.Checked
 
             INI_WriteValueToFile("Configuration", "GlobPfad", GlobalV.GlobPfad, x)
             INI_WriteValueToFile("Configuration", "SettingPfad", GlobalV.GlobSettingPfad, x)
