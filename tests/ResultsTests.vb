@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Newtonsoft.Json.Linq
 
 ' Leaderboards and evaluations through the program's own modules, on two result files written here

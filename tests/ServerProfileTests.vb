@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Newtonsoft.Json.Linq
 
 ' Server profiles (Form_Server's jobs) through the program's own modules, in a temp folder.
@@ -22,11 +21,6 @@ Public Class ServerProfileTests
         Directory.Delete(root, True)
     End Sub
 
-    Private Shared Function Srv() As Form_Server
-        Dim forms = GetType(Form_Server).Assembly.GetType("My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty("Form_Server").GetValue(forms), Form_Server)
-    End Function
-
     Private Function Cfg(setting As String, file As String) As JObject
         Return JObject.Parse(ReadJson(root & "\settings\" & setting & "\cfg\" & file))
     End Function
@@ -40,12 +34,12 @@ Public Class ServerProfileTests
         For Each f In {"configuration.json", "settings.json", "eventRules.json", "assistRules.json"}
             Assert.True(File.Exists(Path.Combine(root, "settings", "Basis_Monza", "cfg", f)), f)
         Next
-        Assert.Equal({"Basis_Monza"}, Srv().ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray())
+        Assert.Equal({"Basis_Monza"}, Standardinstanz(Of Form_Server)().ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray())
     End Sub
 
     <Fact>
     Public Sub ProfileSavedAsNewNameAndLoadedBack()
-        Dim f = Srv()
+        Dim f = Standardinstanz(Of Form_Server)()
         f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "monza", "Monza")
         f.DSet_Event.ACCTracks.AddACCTracksRow("ACC", 0, "spa", "Spa")
         f.BindingContext = New BindingContext()
@@ -81,7 +75,7 @@ Public Class ServerProfileTests
         Basis_Spa()
         Basis_Zolder()
         DirlistServer()
-        Srv().ListBox1.SelectedItem = "Basis_Zolder"
+        Standardinstanz(Of Form_Server)().ListBox1.SelectedItem = "Basis_Zolder"
 
         Assert.True(MySettingns.DeleteSetting())
         Assert.False(Directory.Exists(Path.Combine(root, "settings", "Basis_Zolder")))
@@ -97,9 +91,9 @@ Public Class ServerProfileTests
         File.WriteAllText(Path.Combine(root, "app", "Team_Autos", "car1.json"), "{}")
         File.WriteAllText(Path.Combine(root, "app", "Boplisten", "bop1.json"), "{""entries"":[]}")
         Filelist()
-        DirListBopListNew(Srv().ListBox3)
-        Assert.Equal("liga.json", Srv().ListBox2.Items(0).ToString)
-        Assert.Equal("bop1.json", Srv().ListBox3.Items(0).ToString)
+        DirListBopListNew(Standardinstanz(Of Form_Server)().ListBox3)
+        Assert.Equal("liga.json", Standardinstanz(Of Form_Server)().ListBox2.Items(0).ToString)
+        Assert.Equal("bop1.json", Standardinstanz(Of Form_Server)().ListBox3.Items(0).ToString)
         Dim cfgDir = Path.Combine(root, "settings", "Basis_Imola", "cfg")
 
         Assert.True(ElisteAnwenden("Basis_Imola", "liga.json", True))
