@@ -3,6 +3,7 @@
 ' against the update stand-in server (stubs/UpdateServer), started here on a free port.
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Reflection
 
 Public Class OptionsInfoTests
 
