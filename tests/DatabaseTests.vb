@@ -11,7 +11,7 @@ Public Class DatabaseTests
         Return p
     End Function
 
-    Private Shared Function Rows(ta As BackupTA, table As String) As DataTable
+    Private Shared Function Rows(ta As Object, table As String) As DataTable
         Dim t = New DSet_Backup().Tables(table)
         ta.Fill(t)
         Return t

@@ -1,5 +1,3 @@
-Imports AccServerManagerVX.DSet_EListTableAdapters
-
 Namespace AccServerManagerVX.DSet_BopTableAdapters
 
     Public Class ACCBopListenTA
@@ -40,15 +38,8 @@ Namespace AccServerManagerVX.DSet_BopTableAdapters
     End Class
 
     Public Class TableAdapterManager
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterManagerBase
 
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
-
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
         Public Property ACCBopListenTA As ACCBopListenTA
         Public Property ACCBopLawsTA As ACCBopLawsTA
         Public Property DataCarsTA As DataCarsTA

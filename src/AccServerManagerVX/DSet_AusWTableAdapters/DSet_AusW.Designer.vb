@@ -1,74 +1,72 @@
 Namespace AccServerManagerVX.DSet_AusWTableAdapters
     Public Class QErgebnisTA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_QErgebnisDataTable)
         Public Sub New()
-            MyBase.New("QErgebnis", "TB_QErgebnis")
+            MyBase.New(TableSql("QErgebnis"))
         End Sub
     End Class
     ''' <summary>
     ''' The drivers found in QErgebnis, each once.
     ''' </summary>
     Public Class EindFahrerTA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.ABF_EindFahrerDataTable)
         Public Sub New()
-            MyBase.New("QErgebnis", "ABF_EindFahrer")
+            MyBase.New("SELECT DISTINCT SteamID, Name, Vorname FROM QErgebnis",
+                       "INSERT INTO QErgebnis (SteamID, Name, Vorname) VALUES (?, ?, ?)")
         End Sub
-        Protected Overrides Function SelectSql(dataTable As DataTable) As String
-            Return "SELECT DISTINCT SteamID, Name, Vorname FROM QErgebnis"
-        End Function
     End Class
     Public Class ABF_FMittelTA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.ABF_FMittelDataTable)
         Public Sub New()
-            MyBase.New("QErgebnis", "ABF_FMittel")
+            MyBase.New(TableSql("QErgebnis"))
         End Sub
     End Class
     Public Class TB_QMittelwertTA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_QMittelwertDataTable)
         Public Sub New()
-            MyBase.New("QMittelwert", "TB_QMittelwert")
+            MyBase.New(TableSql("QMittelwert"))
         End Sub
     End Class
     Public Class TB_QGesamtMittelTA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_QGesamtMittelDataTable)
         Public Sub New()
-            MyBase.New("QGesamtMittel", "TB_QGesamtMittel")
+            MyBase.New(TableSql("QGesamtMittel"))
         End Sub
     End Class
     Public Class TB_Cup_1TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_1DataTable)
         Public Sub New()
-            MyBase.New("Cup_1", "TB_Cup_1")
+            MyBase.New(TableSql("Cup_1"))
         End Sub
     End Class
     Public Class TB_Cup_2TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_2DataTable)
         Public Sub New()
-            MyBase.New("Cup_2", "TB_Cup_2")
+            MyBase.New(TableSql("Cup_2"))
         End Sub
     End Class
     Public Class TB_Cup_3TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_3DataTable)
         Public Sub New()
-            MyBase.New("Cup_3", "TB_Cup_3")
+            MyBase.New(TableSql("Cup_3"))
         End Sub
     End Class
     Public Class TB_Cup_4TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_4DataTable)
         Public Sub New()
-            MyBase.New("Cup_4", "TB_Cup_4")
+            MyBase.New(TableSql("Cup_4"))
         End Sub
     End Class
     Public Class TB_Cup_5TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_5DataTable)
         Public Sub New()
-            MyBase.New("Cup_5", "TB_Cup_5")
+            MyBase.New(TableSql("Cup_5"))
         End Sub
     End Class
     Public Class TB_Cup_6TA
-        Inherits DBTableTA
+        Inherits OleDbTableAdapter(Of DSet_AusW.TB_Cup_6DataTable)
         Public Sub New()
-            MyBase.New("Cup_6", "TB_Cup_6")
+            MyBase.New(TableSql("Cup_6"))
         End Sub
     End Class
 
@@ -76,15 +74,8 @@ Namespace AccServerManagerVX.DSet_AusWTableAdapters
     ''' Writes the rows added to DSet_AusW through each adapter that is set.
     ''' </summary>
     Public Class TableAdapterManager
-        Inherits System.ComponentModel.Component
+        Inherits TableAdapterManagerBase
 
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
-
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
         Public Property QErgebnisTA As QErgebnisTA
         Public Property ABF_FMittelTA As ABF_FMittelTA
         Public Property TB_QMittelwertTA As TB_QMittelwertTA
@@ -97,12 +88,8 @@ Namespace AccServerManagerVX.DSet_AusWTableAdapters
         Public Property TB_Cup_6TA As TB_Cup_6TA
 
         Public Function UpdateAll(dataSet As DSet_AusW) As Integer
-            Dim Anzahl As Integer = 0
-            For Each TA As DBTableTA In {QErgebnisTA, TB_QMittelwertTA, TB_QGesamtMittelTA, TB_Cup_1TA,
-                                         TB_Cup_2TA, TB_Cup_3TA, TB_Cup_4TA, TB_Cup_5TA, TB_Cup_6TA}
-                If TA IsNot Nothing Then Anzahl += TA.Update(dataSet)
-            Next
-            Return Anzahl
+            Return UpdateEach(dataSet, QErgebnisTA, TB_QMittelwertTA, TB_QGesamtMittelTA, TB_Cup_1TA,
+                              TB_Cup_2TA, TB_Cup_3TA, TB_Cup_4TA, TB_Cup_5TA, TB_Cup_6TA)
         End Function
     End Class
 End Namespace

@@ -55,15 +55,6 @@ Namespace AccServerManagerVX.DSet_EListTableAdapters
                        "UPDATE LBoard SET Platz = ?, Zeit = ?, SteamID = ? WHERE ID = ?",
                        "DELETE FROM LBoard WHERE ID = ?")
         End Sub
-        Public Function DeleteAll() As Integer
-            Dim command As New Global.System.Data.OleDb.OleDbCommand("DELETE FROM LBoard", Adapter.SelectCommand.Connection)
-            command.Connection.Open()
-            Try
-                Return command.ExecuteNonQuery()
-            Finally
-                command.Connection.Close()
-            End Try
-        End Function
     End Class
 
     Public Class ABF_ELFahrerTA
@@ -109,15 +100,8 @@ Namespace AccServerManagerVX.DSet_EListTableAdapters
     End Class
 
     Public Class TableAdapterManager
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterManagerBase
 
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
-
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
         Public Property DEntrylistTA As DEntrylistTA
         Public Property DEntryTeamTA As DEntryTeamTA
         Public Property DTeamFahrerTA As DTeamFahrerTA
@@ -131,13 +115,7 @@ Namespace AccServerManagerVX.DSet_EListTableAdapters
 
         ''' <summary>Writes the changes of each table whose adapter is set, parents before children.</summary>
         Public Function UpdateAll(ByVal dataSet As DSet_EList) As Integer
-            Dim result As Integer = 0
-            If DEntrylistTA IsNot Nothing Then result += DEntrylistTA.Update(dataSet.DEntrylist)
-            If DEntryTeamTA IsNot Nothing Then result += DEntryTeamTA.Update(dataSet.DEntryTeam)
-            If DFahrerTA IsNot Nothing Then result += DFahrerTA.Update(dataSet.DFahrer)
-            If DTeamFahrerTA IsNot Nothing Then result += DTeamFahrerTA.Update(dataSet.DTeamFahrer)
-            If LBoardTA IsNot Nothing Then result += LBoardTA.Update(dataSet.LBoard)
-            Return result
+            Return UpdateEach(dataSet, DEntrylistTA, DEntryTeamTA, DFahrerTA, DTeamFahrerTA, LBoardTA)
         End Function
     End Class
 

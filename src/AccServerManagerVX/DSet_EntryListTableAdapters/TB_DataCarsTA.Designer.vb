@@ -1,5 +1,3 @@
-Imports AccServerManagerVX.DSet_EListTableAdapters
-
 Namespace AccServerManagerVX.DSet_EntryListTableAdapters
 
     Public Class TB_DataCarsTA
@@ -38,15 +36,8 @@ Namespace AccServerManagerVX.DSet_EntryListTableAdapters
     End Class
 
     Public Class TableAdapterManager
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterManagerBase
 
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
-        End Enum
-
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
         Public Property TB_DataCarsTA As TB_DataCarsTA
         Public Property ABF_FahrerTA As ABF_FahrerTA
         Public Property TB_DataCatTA As TB_DataCatTA
