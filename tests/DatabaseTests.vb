@@ -22,7 +22,9 @@ Public Class DatabaseTests
         Dim bw = CType(dlg.GetType().GetProperty("BackgroundWorker1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg), BackgroundWorker)
         bw.WorkerReportsProgress = True
         bw.WorkerSupportsCancellation = True
-        dlg.GetType().GetMethod("BackgroundWorker1_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, {bw, New DoWorkEventArgs(Nothing)})
+        ' The dialogs 5000 ... 5530 run the DoWork of Dialog_DBUpdate_5400 that they inherit.
+        Dim typ = If(TypeOf dlg Is Dialog_DBUpdate_5400, GetType(Dialog_DBUpdate_5400), dlg.GetType())
+        typ.GetMethod("BackgroundWorker1_DoWork", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, {bw, New DoWorkEventArgs(Nothing)})
         dlg.Dispose()
     End Sub
 

@@ -2,13 +2,18 @@ Imports System.ComponentModel
 Namespace AccServerManagerVX
 Public Class Dialog_DBUpdate_5400
 
+    ' The database version this dialog updates and the version it brings; the dialogs of the later
+    ' versions (Dialog_DBUpdate_5000 ... 5530) set theirs and override UpdateSteps.
+    Protected VonVersion As Integer = 5300
+    Protected NeueVersion As String = "5.4.0.0"
+
     Private Sub DialogDBUpdate_5400_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Update vorbereiten
-        If GlobDBVersion = 5300 And GlobDBVersion < GlobDBVersionNew Then
-            ' Title and info text are replaced only for a 5300 database below the new version.
-            Me.Text = My.Resources.Resources_Lang.DBUpdate9 & " 5.4.0.0"
-            Lab_Info.Text = My.Resources.Resources_Lang.DBUpdate10 & " 5.4.0.0 " & vbLf & " " & My.Resources.Resources_Lang.DBUpdate11
+        If GlobDBVersion = VonVersion And GlobDBVersion < GlobDBVersionNew Then
+            ' Title and info text are replaced only for a VonVersion database below the new version.
+            Me.Text = My.Resources.Resources_Lang.DBUpdate9 & " " & NeueVersion
+            Lab_Info.Text = My.Resources.Resources_Lang.DBUpdate10 & " " & NeueVersion & " " & vbLf & " " & My.Resources.Resources_Lang.DBUpdate11
         End If
 
         ' ReportProgress and CancelAsync throw unless these are enabled first.
@@ -110,9 +115,9 @@ Public Class Dialog_DBUpdate_5400
                 stepOK(stepnr) = True
             Next
 
-            ' Only a 5300 database is updated; for any other version every flag stays True, no
+            ' Only a VonVersion database is updated; for any other version every flag stays True, no
             ' restore happens and the version is just read again.
-            If GlobDBVersion = 5300 Then
+            If GlobDBVersion = VonVersion Then
                 BackgroundWorker1.ReportProgress(14)
                 If DBFileSave() = False Then
                     MessageBox.Show(My.Resources.Resources_Lang.backupdberror)
@@ -130,19 +135,7 @@ Public Class Dialog_DBUpdate_5400
                 BackgroundWorker1.ReportProgress(42)
                 System.Threading.Thread.Sleep(1000)
                 BackgroundWorker1.ReportProgress(56)
-                System.Threading.Thread.Sleep(1000)
-                BackgroundWorker1.ReportProgress(70)
-
-                'Tabelle ACCTracks Einträge einfügen
-                If Not InsertEntries_TB_ACCTracks_5400() Then stepOK(3) = False
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-                BackgroundWorker1.ReportProgress(85)
-                'Tabelle Version updaten
-                If Not UpdateEntries_TB_Version_5400() Then stepOK(4) = False
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
+                UpdateSteps(stepOK)
 
                 BackgroundWorker1.ReportProgress(100)
                 'Delay 1.0s
@@ -178,6 +171,25 @@ Public Class Dialog_DBUpdate_5400
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The table steps of this version, from progress 56 to 85; a failing step clears its flag.
+    ''' </summary>
+    Protected Overridable Sub UpdateSteps(stepOK() As Boolean)
+        System.Threading.Thread.Sleep(1000)
+        BackgroundWorker1.ReportProgress(70)
+
+        'Tabelle ACCTracks Einträge einfügen
+        If Not InsertEntries_TB_ACCTracks_5400() Then stepOK(3) = False
+        'Delay 1.0s
+        System.Threading.Thread.Sleep(1000)
+
+        BackgroundWorker1.ReportProgress(85)
+        'Tabelle Version updaten
+        If Not UpdateEntries_TB_Version_5400() Then stepOK(4) = False
+        'Delay 1.0s
+        System.Threading.Thread.Sleep(1000)
     End Sub
 
 End Class

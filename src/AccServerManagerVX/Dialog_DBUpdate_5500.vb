@@ -1,188 +1,34 @@
-Imports System.ComponentModel
 Namespace AccServerManagerVX
+''' <summary>
+''' Update of a 5400 database to 5.5.0.0: the dialog and steps of Dialog_DBUpdate_5400 with the table routines
+''' of this version (Module_DBUpdate).
+''' </summary>
 Public Class Dialog_DBUpdate_5500
+    Inherits Dialog_DBUpdate_5400
 
-    Private Sub DialogDBUpdate_5500_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-        'Update vorbereiten
-        If GlobDBVersion = 5400 And GlobDBVersion < GlobDBVersionNew Then
-            ' Title and info text are replaced only for a 5400 database below the new version.
-            Me.Text = My.Resources.Resources_Lang.DBUpdate9 & " 5.5.0.0"
-            Lab_Info.Text = My.Resources.Resources_Lang.DBUpdate10 & " 5.5.0.0 " & vbLf & " " & My.Resources.Resources_Lang.DBUpdate11
-        End If
-
-        ' ReportProgress and CancelAsync throw unless these are enabled first.
-        BackgroundWorker1.WorkerReportsProgress = True
-        BackgroundWorker1.WorkerSupportsCancellation = True
-        OK_Button.Visible = True
-        ProgressBar1.Value = 0
-        Lab_Status2.Text = ""
-
+    Public Sub New()
+        VonVersion = 5400
+        NeueVersion = "5.5.0.0"
     End Sub
 
-    Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
+    Protected Overrides Sub UpdateSteps(stepOK() As Boolean)
+        'Tabelle DataCars Einträge einfügen
+        If Not InsertEntries_TB_DataCars_5500() Then stepOK(2) = False
+        'Delay 1.0s
+        System.Threading.Thread.Sleep(1000)
 
-        'Update starten
-        OK_Button.Visible = False
-        Lab_Status.Text = My.Resources.Resources_Lang.DBUpdate1
-        Cancel_Button.Enabled = True
-        ' Prevents a second start while the worker is still running.
-        If Not BackgroundWorker1.IsBusy = True Then
-            BackgroundWorker1.RunWorkerAsync()
-        End If
+        BackgroundWorker1.ReportProgress(70)
 
-    End Sub
+        'Tabelle ACCTracks Einträge einfügen
+        If Not InsertEntries_TB_ACCTracks_5500() Then stepOK(3) = False
+        'Delay 1.0s
+        System.Threading.Thread.Sleep(1000)
 
-    ''' <summary>
-    ''' Closes the connection and dialog without waiting for a running update to finish.
-    ''' </summary>
-    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
-
-        'Update abbrechen
-        BackgroundWorker1.CancelAsync()
-        Cancel_Button.Enabled = False
-
-        'Datenbank schliessen
-        DBConnectClose()
-
-        'Dialog schliessen
-        Me.DialogResult = DialogResult.OK
-        Me.Close()
-
-    End Sub
-
-    Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
-
-        Dim ProgressPercentage = e.ProgressPercentage
-        ProgressBar1.Value = ProgressPercentage
-
-        ' These values must match the ReportProgress calls in DoWork; any other value moves the
-        ' bar but keeps the old text.
-        Select Case ProgressPercentage
-            Case 14
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate8
-            Case 28
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate2
-            Case 42
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate3
-            Case 56
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate4
-            Case 70
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate5
-            Case 85
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate7
-            Case 100
-                Lab_Status2.Text = My.Resources.Resources_Lang.DBUpdate6
-
-        End Select
-
-    End Sub
-
-    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-
-        'Disconnect DB
-        DBConnectClose()
-        Dispose(True)
-        'End
-        Me.DialogResult = DialogResult.OK
-        Me.Close()
-
-    End Sub
-
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-
-        ' Cancellation is checked only here, before any step runs; once the update has started,
-        ' CancelAsync no longer stops it.
-        If BackgroundWorker1.CancellationPending Then
-            e.Cancel = True
-            Application.DoEvents()
-        Else
-
-            'Berechnung Datenbank updaten
-
-            Dim stepnr As Integer
-            Dim stepcount = 5
-            ' The upper bound is inclusive, so stepcount 5 gives six flags, indices 0 to 5; all
-            ' start True and only failing steps clear theirs.
-            Dim stepOK(stepcount) As Boolean
-            'Achung: Len 1 bedeutet 0,1 und 2 usw
-            For stepnr = 0 To stepcount
-                stepOK(stepnr) = True
-            Next
-
-            ' Only a 5400 database is updated; for any other version every flag stays True, no
-            ' restore happens and the version is just read again.
-            If GlobDBVersion = 5400 Then
-                BackgroundWorker1.ReportProgress(14)
-                If DBFileSave() = False Then
-                    MessageBox.Show(My.Resources.Resources_Lang.backupdberror)
-                    stepOK(0) = False
-                    ' Backup failure returns at once, so no restore, close or version read
-                    ' follows.
-                    Exit Sub
-                End If
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-                DBConnect()
-                BackgroundWorker1.ReportProgress(28)
-                System.Threading.Thread.Sleep(1000)
-                BackgroundWorker1.ReportProgress(42)
-                System.Threading.Thread.Sleep(1000)
-                BackgroundWorker1.ReportProgress(56)
-
-                'Tabelle DataCars Einträge einfügen
-                If Not InsertEntries_TB_DataCars_5500() Then stepOK(2) = False
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-                BackgroundWorker1.ReportProgress(70)
-
-                'Tabelle ACCTracks Einträge einfügen
-                If Not InsertEntries_TB_ACCTracks_5500() Then stepOK(3) = False
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-                BackgroundWorker1.ReportProgress(85)
-                'Tabelle Version updaten
-                If Not UpdateEntries_TB_Version_5500() Then stepOK(4) = False
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-                BackgroundWorker1.ReportProgress(100)
-                'Delay 1.0s
-                System.Threading.Thread.Sleep(1000)
-
-            End If
-
-            DBConnectClose()
-
-            Dim error_oc As Boolean = 0
-            Dim backuptmp = GlobDBBackupFile
-            Dim steperror As String = ""
-            For stepnr = 0 To stepcount
-                If stepOK(stepnr) = False Then
-                    ' Failed steps 3 and 4 give ",3,4".
-                    steperror = steperror & "," & stepnr
-                    error_oc = True
-                End If
-            Next
-
-            If error_oc = True Then
-                MessageBox.Show("Error on Databaseupdate by step " & steperror & " ", "ACC-ServerManager")
-                'DB restauration
-                DBFileResave(backuptmp)
-                MessageBox.Show(My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
-            End If
-
-            'Globale Version lesen
-            GlobDBVersion = DBVersionRead()
-
-            BackgroundWorker1.CancelAsync()
-            Application.DoEvents()
-
-        End If
-
+        BackgroundWorker1.ReportProgress(85)
+        'Tabelle Version updaten
+        If Not UpdateEntries_TB_Version_5500() Then stepOK(4) = False
+        'Delay 1.0s
+        System.Threading.Thread.Sleep(1000)
     End Sub
 
 End Class
