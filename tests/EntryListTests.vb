@@ -65,6 +65,21 @@ Public Class EntryListTests
     End Sub
 
     <Fact>
+    Public Sub TeamsTabShowsOnlyTheChosenListsTeams()
+        TestDb.Create()
+        Import("Liga")
+        Import("Liga 2")
+        Using f As New Form_ELVerwaltung
+            f.Show()
+            For i = 0 To 1
+                f.comb_EntryList.SelectedIndex = i
+                Assert.Equal(2, f.DEntryTeamDataGridView.Rows.Count)
+                Assert.StartsWith("2 ", f.Lab_TeamAnzahl.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SteamIdGetsPrefixAndLengthCheck()
         Assert.Equal(("S123", 1, 1), Test2SteamID("123"))
         Assert.Equal(("S76561198000000001", 0, 0), Test2SteamID("S76561198000000001"))

@@ -71,6 +71,24 @@ Public Class ServerProfileTests
     End Sub
 
     <Fact>
+    Public Sub EventSessionIsEditedByHandAfterBearbeiten()
+        TestDb.Create()
+        If DSet_ListAutostartServer.Tables.Count = 0 Then AutoStartServerInit()
+        Using f As New Form_Server
+            f.Show()
+            Dim row = f.DSet_Event.DataEvent.AddDataEventRow(My.Resources.Resources_Lang.race, My.Resources.Resources_Lang.sunday, 14, 20, 1)
+            f.TabControl2.SelectedTab = f.TabPage4
+            f.Cmd_EventEdit.PerformClick()
+            f.Grid_Events.CurrentCell = f.Grid_Events(3, 0)
+            Assert.True(f.Grid_Events.BeginEdit(True))
+            f.Grid_Events.EditingControl.Text = "25"
+            Assert.True(f.Grid_Events.EndEdit())
+            Assert.Equal(25S, row.EventLaenge)
+            GlobalV.GlobTxtChanged = False
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MarkedProfileIsDeleted()
         Basis_Spa()
         Basis_Zolder()

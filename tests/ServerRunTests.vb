@@ -173,15 +173,18 @@ Public Class ServerRunTests
                                     End Function))
                 GlobSettingName = "Srv1"
                 Dim srv = Standardinstanz(Of Form_Server)()
-                For Each chb In {srv.Chb_Accs, srv.Chb_Events, srv.Chb_EventRules, srv.Chb_EListeaktiv,
+                For Each chb In {srv.Chb_Events, srv.Chb_EventRules, srv.Chb_EListeaktiv,
                                  srv.Chb_BoPAktiv, srv.Chb_AssistR, srv.Chb_Cars, srv.Chb_Settings, srv.Chb_FtpDelLeaderboard}
                     chb.Checked = False
                 Next
                 srv.Chb_Config.Checked = True
+                srv.Chb_Accs.Checked = True
+                InstallStandIn()
                 srv.Chb_FtpLeaderBoard.Checked = True
 
                 FluentFtpUploadNew()
                 Assert.Equal(File.ReadAllBytes(GlobSettingPfad & "/Srv1/cfg/configuration.json"), File.ReadAllBytes(root & "/cfg/configuration.json"))
+                Assert.True(File.Exists(root & "/accserver.exe"))
 
                 FluentFtpDownloadNew()
                 Assert.True(File.Exists(GlobSettingPfad & "/Srv1/results/260101_120000_R.json"))

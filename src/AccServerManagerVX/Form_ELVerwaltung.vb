@@ -30,8 +30,10 @@ Partial Public Class Form_ELVerwaltung
         ' Mono's Binding does not convert between Boolean and CheckState as .NET's formatter does.
         AddHandler Chb_ForceEL.DataBindings("CheckState").Format, Sub(s, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
         AddHandler Chb_ForceEL.DataBindings("CheckState").Parse, Sub(s, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
-        ' Mono's grid shows no values through the relation Team_ABF_ELFahrer: filter the drivers by the current team instead.
+        ' Mono's grid shows no values through the relation Team_ABF_ELFahrer, and the relation source clears
+        ' DEntryTeam's list filter: filter the drivers by the current team instead.
         ABF_FahrerDataGridView.DataSource = ABF_ELFahrer
+        Team_ABF_ELFahrer.DataSource = Nothing
         AddHandler DEntryTeam.CurrentChanged, Sub() ABF_ELFahrer.Filter = "ID_Team = " & If(DEntryTeam.Current Is Nothing, -1, DEntryTeam.Current("ID"))
 
     End Sub

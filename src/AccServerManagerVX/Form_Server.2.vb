@@ -65,6 +65,12 @@ Partial Public Class Form_Server
         Art.Items.Add(My.Resources.Resources_Lang.sunday)
         'end_gridcombo
 
+        ' The designer stores every event column as read-only; only the grid's own flag, which
+        ' "Bearbeiten" clears, is meant to lock them.
+        For Each Spalte As DataGridViewColumn In Grid_Events.Columns
+            Spalte.ReadOnly = False
+        Next
+
         GlobServerPId = 0
 
         If GlobToolTipSet = True Then

@@ -16,6 +16,8 @@ Module Module_AccServerMain
 
     Public Sub RunServerSave()
         Try
+            ' A server folder just chosen in Optionen is only created at the next start.
+            DirAction(GlobAccServerPfad, "create")
             DSet_RunServer2.WriteXml(GlobAccServerPfad & "\RunServer.xml")
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errorprozedur & " RunServerSave ", "ACC-ServerManager")

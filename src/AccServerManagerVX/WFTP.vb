@@ -46,7 +46,7 @@ Module WFTP
         LocalJsonEventRulesFileName = LocalJsonFilePathName & "\eventRules.json"
         LocalJsonBoPFileName = LocalJsonFilePathName & "\bop.json"
         LocalJsonAssistRulesFileName = LocalJsonFilePathName & "\assistRules.json"
-        LocalAccServerExe = GlobAccServerPfad & "\accserver.exe"
+        LocalAccServerExe = GlobAccServerPfad & "\accServer.exe"
         LocalJsonCarLiveryFilePathName = GlobCarLiverySettings
         FtpUser = GlobFTParry(0)
         FtpPassword = GlobFTParry(1)
