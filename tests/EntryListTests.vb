@@ -65,17 +65,26 @@ Public Class EntryListTests
     End Sub
 
     <Fact>
-    Public Sub TeamsTabShowsOnlyTheChosenListsTeams()
+    Public Sub TeamsTabShowsOnlyTheChosenListsTeamsAndTheirDrivers()
         TestDb.Create()
-        Import("Liga")
-        Import("Liga 2")
+        Dim lists = {Import("Liga"), Import("Liga 2")}
+        Dim leer = JsonConvert.DeserializeObject(Of Module_JSONKlassen.eingangsliste)("{""entries"":[]}")
+        leer.TeamName = "Leer"
+        Dim elist As New DSet_EList.DEntrylistDataTable
+        Call New DSet_EListTableAdapters.DEntrylistTA().Fill(elist)
+        Dim leerId = EListeErstellen(elist, leer)
+        Call New DSet_EListTableAdapters.DEntrylistTA().Update(elist)
         Using f As New Form_ELVerwaltung
             f.Show()
-            For i = 0 To 1
-                f.comb_EntryList.SelectedIndex = i
+            For Each id In lists
+                f.comb_EntryList.SelectedValue = id
                 Assert.Equal(2, f.DEntryTeamDataGridView.Rows.Count)
                 Assert.StartsWith("2 ", f.Lab_TeamAnzahl.Text)
+                Assert.All(f.ABF_ELFahrer.Cast(Of DataRowView), Sub(r) Assert.Equal(f.DEntryTeam.Current("ID"), r("ID_Team")))
             Next
+            f.comb_EntryList.SelectedValue = leerId
+            Assert.Equal(0, f.DEntryTeamDataGridView.Rows.Count)
+            Assert.Equal(0, f.ABF_ELFahrer.Count)
         End Using
     End Sub
 

@@ -31,10 +31,12 @@ Partial Public Class Form_ELVerwaltung
         AddHandler Chb_ForceEL.DataBindings("CheckState").Format, Sub(s, e) e.Value = If(e.Value Is DBNull.Value OrElse Not CBool(e.Value), CheckState.Unchecked, CheckState.Checked)
         AddHandler Chb_ForceEL.DataBindings("CheckState").Parse, Sub(s, e) e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
         ' Mono's grid shows no values through the relation Team_ABF_ELFahrer, and the relation source clears
-        ' DEntryTeam's list filter: filter the drivers by the current team instead.
+        ' DEntryTeam's list filter: filter the drivers by the current team instead, also when a list has no team.
         ABF_FahrerDataGridView.DataSource = ABF_ELFahrer
         Team_ABF_ELFahrer.DataSource = Nothing
-        AddHandler DEntryTeam.CurrentChanged, Sub() ABF_ELFahrer.Filter = "ID_Team = " & If(DEntryTeam.Current Is Nothing, -1, DEntryTeam.Current("ID"))
+        Dim TeamFahrer As EventHandler = Sub() ABF_ELFahrer.Filter = "ID_Team = " & If(DEntryTeam.Current Is Nothing, -1, DEntryTeam.Current("ID"))
+        AddHandler DEntryTeam.CurrentChanged, TeamFahrer
+        AddHandler DEntryTeam.ListChanged, Sub() TeamFahrer(Nothing, Nothing)
 
     End Sub
 
