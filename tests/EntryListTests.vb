@@ -11,8 +11,8 @@ Public Class EntryListTests
         """raceNumber"":12,""forcedCarModel"":25,""defaultGridPosition"":2}],""forceEntryList"":1}"
 
     ' Does what Json_EListeLoad does between reading the file and its closing message box.
-    Private Shared Function Import(name As String) As Integer
-        Dim liste = JsonConvert.DeserializeObject(Of Module_JSONKlassen.eingangsliste)(ElistJson)
+    Private Shared Function Import(name As String, Optional json As String = ElistJson) As Integer
+        Dim liste = JsonConvert.DeserializeObject(Of Module_JSONKlassen.eingangsliste)(json)
         liste.TeamName = name
         Dim elist As New DSet_EList.DEntrylistDataTable, teams As New DSet_EList.DEntryTeamDataTable
         Dim fahrer As New DSet_EList.DFahrerDataTable, links As New DSet_EList.DTeamFahrerDataTable
@@ -68,12 +68,7 @@ Public Class EntryListTests
     Public Sub TeamsTabShowsOnlyTheChosenListsTeamsAndTheirDrivers()
         TestDb.Create()
         Dim lists = {Import("Liga"), Import("Liga 2")}
-        Dim leer = JsonConvert.DeserializeObject(Of Module_JSONKlassen.eingangsliste)("{""entries"":[]}")
-        leer.TeamName = "Leer"
-        Dim elist As New DSet_EList.DEntrylistDataTable
-        Call New DSet_EListTableAdapters.DEntrylistTA().Fill(elist)
-        Dim leerId = EListeErstellen(elist, leer)
-        Call New DSet_EListTableAdapters.DEntrylistTA().Update(elist)
+        Dim leerId = Import("Leer", "{""entries"":[]}")
         Using f As New Form_ELVerwaltung
             f.Show()
             For Each id In lists
