@@ -89,6 +89,50 @@ Public Class ServerProfileTests
     End Sub
 
     <Fact>
+    Public Sub SessionIsAddedInTheNewRowAndABlankOneIsDropped()
+        TestDb.Create()
+        If DSet_ListAutostartServer.Tables.Count = 0 Then AutoStartServerInit()
+        Dim f = Standardinstanz(Of Form_Server)()
+        Try
+            f.Show()
+            f.DSet_Event.DataEvent.Clear()
+            f.DSet_Event.DataEvent.AddDataEventRow(My.Resources.Resources_Lang.qualifying, My.Resources.Resources_Lang.saturday, 10, 12, 1)
+            f.TabControl2.SelectedTab = f.TabPage4
+            f.Cmd_EventEdit.PerformClick()
+            Dim g = f.Grid_Events
+            ' Return after an edit in the last row enters *, another row leaves the blank row again
+            g.CurrentCell = g(3, 0)
+            g.BeginEdit(True)
+            g.EditingControl.Text = "35"
+            g.CurrentCell = g(3, g.NewRowIndex)
+            g.CurrentCell = g(0, 0)
+            Assert.Equal(1, f.DSet_Event.DataEvent.Count)
+            Assert.Equal(35S, f.DSet_Event.DataEvent(0).EventLaenge)
+
+            g.CurrentCell = g(0, g.NewRowIndex)
+            Dim Werte = {My.Resources.Resources_Lang.race, My.Resources.Resources_Lang.saturday, "14", "20", "2"}
+            For i = 0 To 4
+                g.CurrentCell = g(i, 1)
+                g.BeginEdit(True)
+                g.EditingControl.Text = Werte(i)
+            Next
+            g.CurrentCell = g(0, 0)
+            Dim Neu = f.DSet_Event.DataEvent(1)
+            Assert.Equal({My.Resources.Resources_Lang.race, "14", "20", "2"}, {Neu.EventTyp, CStr(Neu.EventStunde), CStr(Neu.EventLaenge), CStr(Neu.EventMulti)})
+            Assert.Equal(3, g.Rows.Count) ' both sessions and * again
+
+            g.CurrentCell = g(0, 1)
+            f.BindEvent.RemoveAt(1) ' as the Delete key does on the last row
+            Assert.Equal({1, 2}, {f.DSet_Event.DataEvent.Count, g.Rows.Count}) ' so OK's checks pass
+            f.Cmd_EventOK.PerformClick()
+            Assert.False(GlobalV.GlobEventChange)
+        Finally
+            GlobalV.GlobTxtChanged = False
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MarkedProfileIsDeleted()
         Basis_Spa()
         Basis_Zolder()

@@ -70,6 +70,7 @@ Partial Public Class Form_Server
         For Each Spalte As DataGridViewColumn In Grid_Events.Columns
             Spalte.ReadOnly = False
         Next
+        TabelleEvent = DSet_Event.DataEvent
 
         GlobServerPId = 0
 
@@ -658,7 +659,7 @@ Partial Public Class Form_Server
         ' The grid is locked before the checks and unlocked again on each failure. It stays
         ' read-only only once both checks pass.
         Grid_Events.AllowUserToAddRows = False
-
+        If NeueZeile IsNot Nothing Then NeueZeileSchliessen()
 
         If Check.DataGridZeroCellCheck(Grid_Events) Then
             MessageBox.Show(My.Resources.Resources_Lang.eventstablenodata, "Acc ServerManager")
@@ -681,6 +682,7 @@ Partial Public Class Form_Server
         Cmd_EventEdit.Enabled = True
         Cmd_EventDel.Enabled = True
         Cmd_EventOK.BackColor = Color.Transparent
+        DSet_Event.DataEvent.EventStundeColumn.AllowDBNull = False
 
         GlobEventChange = False ' Eventstabelle noch wurde nicht verändert
 
@@ -716,6 +718,51 @@ Partial Public Class Form_Server
 
     End Sub
 
+
+    ' Mono's DataGridView ends the program when the current cell enters the new row (*): it removes *
+    ' under the current cell, and its AddNew comes back into itself. So the row is added here: * is off
+    ' while the row is open, and a row left untouched is deleted again when another row is entered.
+    ' Mono also moves onto * when a row is added or deleted before the grid's rows follow the list, so
+    ' * is off while the table changes.
+    Private NeueZeile As DataRow
+    Private WithEvents TabelleEvent As DataTable
+    Private ZeileNeuAn As Boolean
+
+    Private Sub Grid_Events_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Grid_Events.CellEnter
+        If e.RowIndex = Grid_Events.NewRowIndex Then
+            Grid_Events.AllowUserToAddRows = False
+            DSet_Event.DataEvent.EventStundeColumn.AllowDBNull = True ' the empty hour is refused by OK
+            NeueZeile = DSet_Event.DataEvent.NewRow()
+            DSet_Event.DataEvent.Rows.Add(NeueZeile)
+            Grid_Events.CurrentCell = Grid_Events(e.ColumnIndex, e.RowIndex)
+        ElseIf NeueZeile IsNot Nothing AndAlso Grid_Events.Rows(e.RowIndex).DataBoundItem?.Row IsNot NeueZeile Then
+            NeueZeileSchliessen()
+            Grid_Events.AllowUserToAddRows = True
+        End If
+    End Sub
+
+    Private Sub NeueZeileSchliessen()
+        Dim Zeile = NeueZeile
+        NeueZeile = Nothing
+        For Each Spalte As DataColumn In DSet_Event.DataEvent.Columns
+            If Not Spalte.AutoIncrement AndAlso Not Zeile(Spalte).Equals(Spalte.DefaultValue) Then
+                Zeile.EndEdit()
+                Exit Sub
+            End If
+        Next
+        Zeile.Delete()
+    End Sub
+
+    Private Sub TabelleEvent_RowChanging(sender As Object, e As DataRowChangeEventArgs) Handles TabelleEvent.RowChanging, TabelleEvent.RowDeleting
+        If e.Action = DataRowAction.Add Or e.Action = DataRowAction.Delete Then
+            ZeileNeuAn = Grid_Events.AllowUserToAddRows
+            Grid_Events.AllowUserToAddRows = False
+        End If
+    End Sub
+
+    Private Sub TabelleEvent_RowChanged(sender As Object, e As DataRowChangeEventArgs) Handles TabelleEvent.RowChanged, TabelleEvent.RowDeleted
+        If e.Action = DataRowAction.Add Or e.Action = DataRowAction.Delete Then Grid_Events.AllowUserToAddRows = ZeileNeuAn
+    End Sub
 
     ' Fehlerausgleich wen in der Stabelle Falsche Daten eingegeben sind.  aufruf wen der Cursor die Zelle verlässt.
     Private Sub Grid_Events_DataError(sender As Object, e As DataGridViewDataErrorEventArgs)
