@@ -43,11 +43,19 @@ Public Class Dialog_DBUpdate_4100
   Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
     BackgroundWorker1.CancelAsync()
     Cancel_Button.Enabled = False
+    If BackgroundWorker1.IsBusy Then Exit Sub
     DBConnectClose()
 
     ' Cancel and completion both return OK, so callers must check GlobDBVersion for the outcome.
     Me.DialogResult = System.Windows.Forms.DialogResult.OK
     Me.Close()
+  End Sub
+
+  Private Sub Dialog_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+    ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+    ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+    ' RunWorkerCompleted closes it.
+    If BackgroundWorker1.IsBusy Then e.Cancel = True
   End Sub
 
   Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
