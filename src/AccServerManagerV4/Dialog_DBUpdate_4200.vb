@@ -60,12 +60,21 @@ Public Class Dialog_DBUpdate_4200
 
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        ' A running worker finishes its steps; RunWorkerCompleted then closes the connection and the form.
+        If BackgroundWorker1.IsBusy Then Exit Sub
 
         'db close 
         DBConnectClose()
-        Me.Dispose(True)
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
+        Me.Dispose(True)
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
 
@@ -178,9 +187,11 @@ Public Class Dialog_DBUpdate_4200
                 MessageBox.Show("Error on Databaseupdate by step " & Mistakes & " ", "ACC-ServerManager")
                 'Datensicherung
                 'db before file save
-                DBFileResave(Sicherung)
-                ' The restore runs after the connection above has been closed.
-                MessageBox.Show(My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
+                If Result(0) Then
+                    DBFileResave(Sicherung)
+                    ' The restore runs after the connection above has been closed.
+                    MessageBox.Show(My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
+                End If
             End If
             'version in datatable
             GlobDBVersion = DBVersionRead()
