@@ -40,9 +40,17 @@ Public Class Dialog_DBUpdate_4400
 
     BackgroundWorker1.CancelAsync()
     Cancel_Button.Enabled = False
+    If BackgroundWorker1.IsBusy Then Return
     DBConnectClose()
     Me.DialogResult = System.Windows.Forms.DialogResult.OK
     Me.Close()
+  End Sub
+
+  Private Sub Dialog_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+    ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+    ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+    ' RunWorkerCompleted closes it.
+    If BackgroundWorker1.IsBusy Then e.Cancel = True
   End Sub
 
   Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -77,9 +85,14 @@ Public Class Dialog_DBUpdate_4400
   Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
     DBConnectClose()
-    Me.Dispose(True)
+    If e.Error IsNot Nothing Then
+      MessageBox.Show(Me, "Error on Databaseupdate: " & e.Error.Message, "ACC-ServerManager")
+      DBFileResave(GlobDBBackupFile)
+      MessageBox.Show(Me, My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
+    End If
     Me.DialogResult = System.Windows.Forms.DialogResult.OK
     Me.Close()
+    Me.Dispose(True)
 
   End Sub
 
