@@ -235,13 +235,13 @@ Public Class Form_Datenbank
             ' DTable is taken from the typed set before ReadXml. ReadXml fills this same table
             ' object, so Update sees the new rows.
             DTable = DSet_CarUpdate.Tables("DataCars")
-            ' The existing rows are removed before the XML is read. ReadXml marks every loaded row
+            ' The XML is read before the existing rows are removed. ReadXml marks every loaded row
             ' as Added, so Update inserts all of them, and without the delete the new rows would
-            ' sit beside the old ones. Any exception skips the rest silently through the empty
-            ' Catch. If it happens after DeleteAll, the table stays emptied and the file and
+            ' sit beside the old ones. Any exception skips the rest and is shown in a message. If
+            ' it happens after DeleteAll, the table stays emptied and the file and
             ' button remain as they were.
-            AppTA_DataCarUpdate.DeleteAll()
             DSet_CarUpdate.ReadXml(strPfadFile)
+            AppTA_DataCarUpdate.DeleteAll()
             AppTA_DataCarUpdate.Update(DTable)
             ' Deleting the source file keeps DBUpdateCheck1/2 from enabling this button again on
             ' the next load.
@@ -251,6 +251,7 @@ Public Class Form_Datenbank
             MessageBox.Show(My.Resources.Resources_Lang.backupload2, "ACC-ServerManager")
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
 
         End Try
 
@@ -271,15 +272,15 @@ Public Class Form_Datenbank
             Dim DSet_NationUpdate As New DSet_Backup
             Dim AppTA_NationUpdate As New AccServerManagerV4.DSet_BackupTableAdapters.DataNationTA
             DTable = DSet_NationUpdate.Tables("DataNation")
-            AppTA_NationUpdate.DeleteAll()
             DSet_NationUpdate.ReadXml(strPfadFile)
+            AppTA_NationUpdate.DeleteAll()
             AppTA_NationUpdate.Update(DTable)
             FileAction(strPfadFile, "delete")
             Me.Cmb_NationUpD.BackColor = Color.Transparent
             Me.Cmb_NationUpD.Enabled = False
             MessageBox.Show(My.Resources.Resources_Lang.backupload2, "ACC-ServerManager")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
         End Try
     End Sub
 
@@ -298,15 +299,15 @@ Public Class Form_Datenbank
             Dim DSet_NationUpdate As New DSet_Backup
             Dim AppTA_NationUpdate As New AccServerManagerV4.DSet_BackupTableAdapters.DataCatTA
             DTable = DSet_NationUpdate.Tables("DataCat")
-            AppTA_NationUpdate.DeleteAll()
             DSet_NationUpdate.ReadXml(strPfadFile)
+            AppTA_NationUpdate.DeleteAll()
             AppTA_NationUpdate.Update(DTable)
             FileAction(strPfadFile, "delete")
             Me.Cmb_KategorieUpD.BackColor = Color.Transparent
             Me.Cmb_KategorieUpD.Enabled = False
             MessageBox.Show(My.Resources.Resources_Lang.backupload2, "ACC-ServerManager")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
         End Try
     End Sub
 
@@ -325,15 +326,15 @@ Public Class Form_Datenbank
             Dim DSet_NationUpdate As New DSet_Backup
             Dim AppTA_NationUpdate As New AccServerManagerV4.DSet_BackupTableAdapters.DataCupsTA
             DTable = DSet_NationUpdate.Tables("DataCups")
-            AppTA_NationUpdate.DeleteAll()
             DSet_NationUpdate.ReadXml(strPfadFile)
+            AppTA_NationUpdate.DeleteAll()
             AppTA_NationUpdate.Update(DTable)
             FileAction(strPfadFile, "delete")
             Me.Cmb_CupsUpD.BackColor = Color.Transparent
             Me.Cmb_CupsUpD.Enabled = False
             MessageBox.Show(My.Resources.Resources_Lang.backupload2, "ACC-ServerManager")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
         End Try
     End Sub
 
@@ -352,15 +353,15 @@ Public Class Form_Datenbank
             Dim DSet_NationUpdate As New DSet_Backup
             Dim AppTA_NationUpdate As New AccServerManagerV4.DSet_BackupTableAdapters.ACCTracksTA
             DTable = DSet_NationUpdate.Tables("ACCTracks")
-            AppTA_NationUpdate.DeleteAll()
             DSet_NationUpdate.ReadXml(strPfadFile)
+            AppTA_NationUpdate.DeleteAll()
             AppTA_NationUpdate.Update(DTable)
             FileAction(strPfadFile, "delete")
             Me.Cmb_TrackUpD.BackColor = Color.Transparent
             Me.Cmb_TrackUpD.Enabled = False
             MessageBox.Show(My.Resources.Resources_Lang.backupload2, "ACC-ServerManager")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
         End Try
     End Sub
 
@@ -621,12 +622,14 @@ Public Class Form_Datenbank
         ImageName = txt_BName.Text
         ' The text file has the same base name as the PNG and is written next to it.
         DateiName = ImagePfad + ImageName + ".txt"
-        Base64Code = ImageToBase64(Image.FromFile(ImagePfad + ImageName + ImageType))
+        Using SrcImage As Image = Image.FromFile(ImagePfad + ImageName + ImageType)
+            Base64Code = ImageToBase64(SrcImage)
+        End Using
         txt_B64Code.Text = Base64Code
 
-        ' The final True appends, so converting the same image twice leaves two Base64 copies in
-        ' one file.
-        My.Computer.FileSystem.WriteAllText(DateiName, Base64Code, True)
+        ' The final False overwrites, so converting the same image twice leaves one Base64 copy in
+        ' the file.
+        My.Computer.FileSystem.WriteAllText(DateiName, Base64Code, False)
 
     End Sub
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
@@ -637,7 +640,7 @@ Public Class Form_Datenbank
         Dim DateiName As String
 
         ImageType = ".txt"
-        ImagePfad = "E:\GrafikRennstrecken\"
+        ImagePfad = "D:\GrafikRennstrecken\"
         ImageName = txt_BName.Text
         DateiName = ImagePfad + ImageName + ImageType
         Lab_Image.Text = ImageName
