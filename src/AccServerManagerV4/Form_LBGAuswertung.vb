@@ -140,6 +140,7 @@ Partial Public Class Form_LBGAuswertung
         Weg = "D:\GrafikRennstrecken\"   'Pfad in Var
         'Tabelle leeren
         TrackTabel.Clear()
+        Try
 
 
         ' GetUpperBound(0) is 18 for this list, so all 19 names are visited.
@@ -149,8 +150,8 @@ Partial Public Class Form_LBGAuswertung
             ' For example, "Spa" becomes D:\GrafikRennstrecken\Spa.txt.
             DateiName = Weg & variabel & Datei
 
-            ' A missing or unreadable file throws here and stops the loop. The table is then left
-            ' partly filled and no XML is written.
+            ' A missing or unreadable file throws here and stops the loop. The table is then
+            ' reloaded from the saved TBImage.xml and no XML is written.
             Text = My.Computer.FileSystem.ReadAllText(DateiName)
 
             zeilenNeu = TrackTabel.NewRow()
@@ -167,6 +168,11 @@ Partial Public Class Form_LBGAuswertung
         ' XMLTrackImageLoad reads TBImage.xml from GlobAppPfad, not from this folder.
         LB = "D:\GrafikRennstrecken\TBImage.xml"
         TrackTabel.WriteXml(LB)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
+            TrackTabel.Clear()
+            XMLTrackImageLoad()
+        End Try
     End Sub
 
 End Class
