@@ -34,7 +34,7 @@ Partial Public Class Form_Server
     Sub FillTrack()
         Select Case True
             Case RButton_S0.Checked
-                ACCTracks.Filter = ""
+                ACCTracks.Filter = "Saisson = 0"
             Case RButton_S1.Checked
                 ACCTracks.Filter = "Saisson = 2018"
             Case RButton_S2.Checked
@@ -42,7 +42,6 @@ Partial Public Class Form_Server
             Case RButton_S3.Checked
                 ACCTracks.Filter = "Saisson = 2020"
         End Select
-        ACCTracks.Filter = "Saisson = 0"
     End Sub
     Sub FillTrack_2018()
 
