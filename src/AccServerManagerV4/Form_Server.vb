@@ -193,6 +193,7 @@ Abfrage2:
             MessageBox.Show(My.Resources.Resources_Lang.eventstablenodata, "Acc ServerManager")
             ' This reopens edit mode the same way Cmd_EventEdit does, so the user can fill the
             ' empty row at once.
+            GlobEventChange = True
             Grid_Events.ReadOnly = False
             Grid_Events.AllowUserToAddRows = True
             Cmd_EventOK.Enabled = True
