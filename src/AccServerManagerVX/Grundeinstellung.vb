@@ -5,6 +5,7 @@ Module Grundeinstellung
     Public objconfig As New accConf
     Public objsetting As New accSet
     Public objevents As New accEvents
+    Private grundSaveFehler As Boolean = False
     Public Sub Grundeinst()
         Try
             Dim AccSettingString As String = My.Resources.Resources_Lang.BasisSetting
@@ -28,11 +29,13 @@ Module Grundeinstellung
 
 
             'Die Json-Datein anlegen
+            grundSaveFehler = False
             GrundJsonconfigsave(JsonSettingDirCfg)
             GrundJsonSettingsave(JsonSettingDirCfg)
             GrundJsonEventssave(JsonSettingDirCfg)
             GrundEventRulesSave(JsonSettingDirCfg)
             GrundAssistrulesSave(JsonSettingDirCfg)
+            If grundSaveFehler Then Exit Sub
 
             'Jetzt gibts ein undo zurück zur grunesteinstellung
             Check.CanUndoReset(Frm_Main)
@@ -62,6 +65,7 @@ Module Grundeinstellung
 
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Prozedur GRundJsonconfigsave()")
+            grundSaveFehler = True
         End Try
     End Sub
     Public Sub GrundJsonSettingsave(ByVal JsonSettingDirCfg As String)
@@ -98,6 +102,7 @@ Module Grundeinstellung
 
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Prozedur GrundJsonSettinggsave()")
+            grundSaveFehler = True
         End Try
     End Sub
     Public Sub GrundJsonEventssave(ByVal jsonSettingDirCfg As String)
@@ -148,6 +153,7 @@ Module Grundeinstellung
             WriteJsonUTF16(eventdateiPfad, serializedParent)
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": : " + vbLf + "Code: " + ex.Message, "Prozedur GrundJsonEventsave() ")
+            grundSaveFehler = True
         End Try
 
     End Sub
@@ -186,6 +192,7 @@ Module Grundeinstellung
 
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Fehler in Prozedur EventRulesSave()")
+            grundSaveFehler = True
         End Try
     End Sub
     Public Sub GrundAssistrulesSave(ByVal JsonSettingDirCfg As String)
@@ -213,6 +220,7 @@ Module Grundeinstellung
 
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors & ": " & ex.Message, "Prozedur GrundAssistrulesSave()")
+            grundSaveFehler = True
         End Try
     End Sub
     ' The track templates of Form_Server's pack buttons: each makes the profile "Basis_<Track>"
