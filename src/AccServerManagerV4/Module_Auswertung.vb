@@ -324,13 +324,15 @@ Module Module_Auswertung
                 Next
 
 
+                ' Fahrer ohne gültiges Rennen erhalten keinen Mittelwert
+                If Rennen = 0 Then Continue For
+
                 ' Durchschnittszeit Errechnen
                 Select Case True
 
                     Case Form_Auswertung.Rbtn_Mittel1.Checked = True
-                        ' Every driver needs at least one row that passes the check. With Rennen
-                        ' at zero, the division gives a value that cannot be converted to Long,
-                        ' and the Catch ends the whole run before Update, so no driver is saved.
+                        ' A driver with no row that passes the check is skipped above, so Rennen
+                        ' is never zero here.
                         ' If none of the three options is checked, the previous driver's value is
                         ' written again.
                         Durchschnittszeit = (TRB / Rennen)
@@ -418,6 +420,7 @@ Module Module_Auswertung
 
             Where2 = "SteamId = '" & Replace(SID, "'", "''") & "'"
             RFoundRows = TableM1.Select(Where2, Sort)
+            If RFoundRows.Length = 0 Then Continue For
 
             RAnzahl = 0
             ZAnzahl = 0
@@ -448,8 +451,7 @@ Module Module_Auswertung
             ' Datei eintragen in Tabelle
             Dim TableRC As DataRow = TableMK.NewRow
 
-            ' If a driver has no rows, ZAnzahl stays 0 and the other fields keep the values last
-            ' assigned in the previous pass.
+            ' A driver without rows is skipped above, so ZAnzahl is at least 1 here.
             TableRC("SteamID") = RSID
             TableRC("Name") = Name
             TableRC("Vorname") = Vorname
@@ -514,7 +516,8 @@ Module Module_Auswertung
 
         ' The rows are sorted by Mittelzeit ascending, so row 0 is the fastest driver and becomes
         ' the base for every class limit. If no driver has exactly four results, the array is
-        ' empty, and this line throws outside any Try.
+        ' empty, and no cups are assigned.
+        If RFoundRows.Length = 0 Then Exit Sub
         Mittelz = RFoundRows(0).Item("Mittelzeit")
         ' ***********************
 
