@@ -23,14 +23,13 @@ Module Module_DBSyntax
         Dim Tablename As String
         Dim LogText As String
 
-        ' ACCTeamFahrer is listed twice. It is checked twice, logged twice if missing, and counted
-        ' twice in the total. ACCTracks has an expected column count in TableColumCountValidStd
-        ' but is not in this list.
+        ' Every base table is listed once, ACCTracks included, matching the tables that
+        ' TableColumCountValidStd expects.
         Dim ArrayTBLName() As String = {"ACCBopLaws",
             "ACCBopListen", "ACCEntrylist",
             "ACCEntryTeam", "ACCFahrer",
             "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1",
+            "ACCTracks", "Cup_1",
             "Cup_2", "Cup_3",
             "Cup_4", "Cup_5", "Cup_6",
             "DataCars", "DataCat", "DataCups",
@@ -66,7 +65,7 @@ Module Module_DBSyntax
 
 
         ' TestTableCount becomes the number of entries checked, not the number found. Here 24
-        ' entries give GetUpperBound 23, plus 1 = 24, although only 23 names are distinct.
+        ' entries give GetUpperBound 23, plus 1 = 24.
         TestTableCount = TestTableCount + ArrayTBLName.GetUpperBound(0) + 1
 
         ' The summary line is written whether or not tables were missing.
@@ -96,7 +95,7 @@ Module Module_DBSyntax
             "ACCBopListen", "ACCEntrylist",
             "ACCEntryTeam", "ACCFahrer",
             "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1",
+            "ACCTracks", "Cup_1",
             "Cup_2", "Cup_3",
             "Cup_4", "Cup_5", "Cup_6",
             "DataCars", "DataCat", "DataCups",
@@ -155,7 +154,7 @@ Module Module_DBSyntax
             "ACCBopListen", "ACCEntrylist",
             "ACCEntryTeam", "ACCFahrer",
             "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1",
+            "ACCTracks", "Cup_1",
             "Cup_2", "Cup_3",
             "Cup_4", "Cup_5", "Cup_6",
             "DataCars", "DataCat", "DataCups",
@@ -202,7 +201,7 @@ Module Module_DBSyntax
     Public Function DBTablesValid4300() As Boolean
 
         ' Adds the fourteen leaderboard, session and weekend tables to the 4100 list. That makes
-        ' 39 entries in all, 38 distinct, because ACCTeamFahrer still appears twice.
+        ' 39 entries in all, each distinct.
         Dim TestTableCount As Integer
         Dim LogCount As Integer
         Dim ArrayCount As Integer
@@ -213,7 +212,7 @@ Module Module_DBSyntax
             "ACCBopListen", "ACCEntrylist",
             "ACCEntryTeam", "ACCFahrer",
             "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1",
+            "ACCTracks", "Cup_1",
             "Cup_2", "Cup_3",
             "Cup_4", "Cup_5", "Cup_6",
             "DataCars", "DataCat", "DataCups",
@@ -289,7 +288,7 @@ Module Module_DBSyntax
         Dim LogText As String
         Dim ColumCount As Integer
 
-        ' Each row is {table name, expected column count as text}. Unlike the table-existence
+        ' Each row is {table name, expected column count as text}. Like the table-existence
         ' list, this one contains ACCTracks and lists ACCTeamFahrer once.
         Dim ArrayDBCheck As String(,) = {{"ACCBopLaws", "6"},
                 {"ACCBopListen", "3"},
@@ -946,7 +945,7 @@ Module Module_DBSyntax
     End Function
     Public Function FieldValid_TB_ACCTracks() As Boolean
 
-        ' ACCTracks has an expected count in every column-count list but appears in no
+        ' ACCTracks has an expected count in every column-count list and appears in every
         ' table-existence list.
         Dim Feldname() As String = New String() {"ID",
             "Pack",
