@@ -255,29 +255,46 @@ Module Module_ELVerwaltung
         AllDriverCount = 0
         NewDriverCount = 0
         Dim ELID As Integer
+        Dim RowsBefore As Integer
+        Dim TeamAngelegt As Boolean
         ' With Chb_NurFahrer checked, only driver master rows are imported. No list, team or
         ' team-membership rows are created, and ELID and TeamID stay 0.
         If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
+            RowsBefore = EListDTable.Rows.Count
             ELID = EListeErstellen(EListDTable, Import)
+            If EListDTable.Rows.Count = RowsBefore Then Exit Sub
+            EListTA.Update(EListDTable)
+            EListDTable.Clear()
+            EListTA.Fill(EListDTable)
+            ELID = EListDTable.Compute("Max(ID)", "")
         End If
         For pos = 0 To Import.entries.Count - 1 Step 1
             AllTeamCount = AllTeamCount + 1
+            TeamAngelegt = False
             If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
+                RowsBefore = TeamDTable.Rows.Count
                 TeamID = TeamsNew(ELID, pos, TeamDTable, Import)
+                If TeamDTable.Rows.Count <> RowsBefore Then
+                    TeamTA.Update(TeamDTable)
+                    TeamDTable.Clear()
+                    TeamTA.Fill(TeamDTable)
+                    TeamID = TeamDTable.Compute("Max(ID)", "ID_EntryList = '" & ELID & "'")
+                    TeamAngelegt = True
+                End If
             End If
             For fpos = 0 To Import.entries(pos).drivers.Count - 1 Step 1
                 AllDriverCount = AllDriverCount + 1
                 ' DriverNew runs for every driver even when a team row could not be created, so
                 ' drivers are still collected.
                 DriverNew(pos, fpos, FahrerDTable, Import)
-                If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
+                If Form_ELVerwaltung.Chb_NurFahrer.Checked = False And TeamAngelegt = True Then
                     DriverTeamNew(TeamID, pos, fpos, TeamFahrerDTable, Import)
                 End If
             Next
         Next
 
-        ' Updates run from parent to child: list, teams, drivers, then team memberships. Rows that
-        ' reference a list or team are therefore written after it.
+        ' The list and each team are written as soon as they are created, so child rows use their
+        ' stored IDs. The remaining updates write drivers, then team memberships.
         EListTA.Update(EListDTable)
         TeamTA.Update(TeamDTable)
         DriverTA.Update(FahrerDTable)
