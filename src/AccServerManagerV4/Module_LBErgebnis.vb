@@ -19,6 +19,9 @@ Module Module_LBErgebnis
 
 
         Dim strPath As String = "e:\XMLdaten\xml_Dataset.xml"
+        If Not IO.Directory.Exists(IO.Path.GetPathRoot(strPath)) Then
+            strPath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "XMLdaten", "xml_Dataset.xml")
+        End If
         Dim nounDataSet As DataSet = New DSet_LeaderB()
         Dim nounTableAdapter As DSet_LeaderBTableAdapters.ACCLBLapsTA = New DSet_LeaderBTableAdapters.ACCLBLapsTA
         Dim nounTableAdapter1 As DSet_LeaderBTableAdapters.ACCLBLapSplitTA = New DSet_LeaderBTableAdapters.ACCLBLapSplitTA
@@ -38,6 +41,7 @@ Module Module_LBErgebnis
         nounDataSet.Tables.Add(tbl1)
 
         'Save XML Docu
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(strPath))
         nounDataSet.WriteXml(strPath, XmlWriteMode.WriteSchema)
 
     End Sub
