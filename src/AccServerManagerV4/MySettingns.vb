@@ -57,9 +57,9 @@ Module MySettingns
         ' Prüfen ob das Setting in globalSetting verzeichnis existiert
 
         Dim SettingPath As String = GlobSettingPfad
-        Dim SettingDir As String = SettingPath & SettingName
+        Dim SettingDir As String = SettingPath & "\" & SettingName
 
-        If DirAction(SettingPath, "exist") = 0 Then
+        If DirAction(SettingDir, "exist") = 0 Then
             MessageBox.Show(Resources_Lang.nosetting & vbLf & Resources_Lang.changesetting, "ACC-ServerManager")
             Return False
         Else
