@@ -59,8 +59,9 @@ Module accconfig
             Dim JsonSettingCfg As String
             JsonSettingCfg = JsonSettingDirCfg + "\configuration.json"
 
-            ' The old file is removed before the new one is written.
-            FileAction(JsonSettingCfg, "delete")
+            ' The new content goes to a temporary file first and replaces the old file only once written.
+            Dim JsonTmpCfg As String = JsonSettingCfg + ".tmp"
+            FileAction(JsonTmpCfg, "delete")
 
             Dim reg As Integer
             Dim LanDis As Integer
@@ -86,7 +87,9 @@ Module accconfig
             objconf.configVersion = 1
 
             Dim json11 As String = JsonConvert.SerializeObject(objconf, Formatting.Indented)
-            WriteJsonUTF16(JsonSettingCfg, json11)
+            WriteJsonUTF16(JsonTmpCfg, json11)
+            System.IO.File.Copy(JsonTmpCfg, JsonSettingCfg, True)
+            FileAction(JsonTmpCfg, "delete")
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.errors + ": " & ex.Message, "Prozedur jsonconfigsave()")
         End Try
