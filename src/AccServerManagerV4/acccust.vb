@@ -142,6 +142,7 @@ Module acccust
     ''' failure here shows the error and leaves the sessions grid empty.
     ''' </summary>
     Public Sub JsoncustomloadDouble(ByVal settingName As String)
+        Dim ReadBackobs As accEventsdouble
         Try
             Dim configFilecustom = GlobSettingPfad & "\" & settingName & "\Session.ini"
 
@@ -154,7 +155,7 @@ Module acccust
             End If
 
 
-            Dim ReadBackobs = JsonConvert.DeserializeObject(Of accEventsdouble)(jsonStringInEvent)
+            ReadBackobs = JsonConvert.DeserializeObject(Of accEventsdouble)(jsonStringInEvent)
 
             ''Delete DatenGridView zum neu aufbauen
             Dim count As Integer
@@ -209,11 +210,11 @@ Module acccust
         Dim EventTyptext As String, EventTagtext As String, sessdouble As String, j As Integer
 
         For j = 0 To Aggregate _
-        Wert In objcustom.sessions _
+        Wert In ReadBackobs.sessions _
         Into Count() _
         - 1
-            sessdouble = objcustom.sessions(j).sessionType
-            Dim DayWeek = objcustom.sessions(j).dayOfWeekend
+            sessdouble = ReadBackobs.sessions(j).sessionType
+            Dim DayWeek = ReadBackobs.sessions(j).dayOfWeekend
             Select Case sessdouble
                 Case "P"
                     EventTyptext = My.Resources.Resources_Lang.practice
@@ -235,9 +236,9 @@ Module acccust
             Dim sendrow As DataRow = Form_Server.DSet_Event.Tables("DataEvent").NewRow
             sendrow.Item("EventTyp") = EventTyptext
             sendrow.Item("EventTag") = EventTagtext
-            sendrow.Item("EventStunde") = objcustom.sessions(j).hourOfDay
-            sendrow.Item("EventLaenge") = objcustom.sessions(j).sessionDurationMinutes
-            sendrow.Item("EventMulti") = objcustom.sessions(j).timeMultiplier
+            sendrow.Item("EventStunde") = ReadBackobs.sessions(j).hourOfDay
+            sendrow.Item("EventLaenge") = ReadBackobs.sessions(j).sessionDurationMinutes
+            sendrow.Item("EventMulti") = ReadBackobs.sessions(j).timeMultiplier
             Form_Server.DSet_Event.Tables("DataEvent").Rows.Add(sendrow)
 
         Next j
