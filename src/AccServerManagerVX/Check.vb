@@ -49,11 +49,11 @@ Module Check
     ''' Form01 -> Balance of Performance
     ''' </summary>
     Public Function Form01test(zWert As String) As Boolean
-        If zWert = "" Then
+        If zWert = "" OrElse Not IsNumeric(zWert) Then
             MsgBox(My.Resources.Resources_Lang.numbers0to1)
             Return False
         Else
-            ' CDbl throws on text that is not a number. Only the empty string is caught before it.
+            ' CDbl throws on text that is not a number. Empty and non-numeric text is caught before it.
             Dim nzWert As Double = CDbl(zWert)
             ' The bounds are inclusive, so 0 and 1 are accepted.
             If (nzWert < 0.0 Or nzWert > 1.0) Then
@@ -68,7 +68,7 @@ Module Check
     ''' Form02 -> Balance of Performance
     ''' </summary>
     Public Function Form02test(zWert As String) As Boolean
-        If zWert = "" Then
+        If zWert = "" OrElse Not IsNumeric(zWert) Then
             MsgBox(My.Resources.Resources_Lang.numbers0to100)
             Return False
         Else
@@ -85,7 +85,7 @@ Module Check
     ''' Form03 -> Balance of Performance
     ''' </summary>
     Public Function Form03test(zWert As String) As Boolean
-        If zWert = "" Then
+        If zWert = "" OrElse Not IsNumeric(zWert) Then
             MsgBox(My.Resources.Resources_Lang.numbers_1to99)
             Return False
         Else
@@ -100,7 +100,7 @@ Module Check
     End Function
 
     Public Function Form04test(zWert As String) As Boolean
-        If zWert = "" Then
+        If zWert = "" OrElse Not IsNumeric(zWert) Then
             MsgBox(My.Resources.Resources_Lang.numbers0to10)
             Return False
         Else
@@ -232,8 +232,8 @@ Module Check
         For Each dr As DataGridViewRow In ELIst.Rows
             For i As Integer = 0 To 2 'die Spalte erhoehen
                 ' Columns 0 to 2 of every row. True means a team entry is missing.
-                Dim tmp00 As String = dr.Cells(i).Value.ToString
-                If tmp00 Is "" Or tmp00 Is Nothing Then
+                Dim tmp00 As String = Convert.ToString(dr.Cells(i).Value)
+                If tmp00 = "" Or tmp00 Is Nothing Then
                     Return True
                 End If
             Next
@@ -287,7 +287,7 @@ Module Check
                 Return True
             End If
 
-            If row.Cells(1).Value <> strFr And row.Cells(1).Value <> strSa And row.Cells(1).Value <> strMo And IsDBNull(row.Cells(1).Value) Then
+            If row.Cells(1).Value <> strFr And row.Cells(1).Value <> strSa And row.Cells(1).Value <> strMo And Not IsDBNull(row.Cells(1).Value) Then
                 Return True
             End If
 
@@ -361,9 +361,9 @@ Module Check
     Public Function AllEnable(ByVal m_Control As Control, ByVal Tag As String) As Boolean
         For Each c As Control In m_Control.Controls
             If (c.Controls.Count > 0) Then
-                ' Nested containers toggle their text boxes. Only NumericUpDown controls that are
-                ' direct children of m_Control are toggled here.
-                AllTextBoxEnable(c, Tag)
+                ' Nested containers are searched the same way, so their NumericUpDown controls
+                ' are toggled too.
+                AllEnable(c, Tag)
             End If
 
             If c.GetType().Equals(GetType(NumericUpDown)) Then
