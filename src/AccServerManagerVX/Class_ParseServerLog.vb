@@ -31,9 +31,9 @@ Public Class Class_ParseServerLog
 
         Try
 
-            ' FileShare.Read refuses the open while another process holds write access; that
-            ' IOException lands in the general catch.
-            Using fileStream As New FileStream(LogPfad, FileMode.Open, FileAccess.Read, FileShare.Read)
+            ' FileShare.ReadWrite allows the open while another process holds write access; other
+            ' IOExceptions land in the general catch.
+            Using fileStream As New FileStream(LogPfad, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                 Using binReader As New StreamReader(fileStream)
                     LogReadString = binReader.ReadToEnd
 
@@ -92,6 +92,7 @@ Public Class Class_ParseServerLog
         'calulation to cliebt online
         If LogParseStatus = False Then
             StrStatusClient = "LogParse fail"
+            LogClientStatus = False
             SClients = 0
             Exit Sub
         End If
