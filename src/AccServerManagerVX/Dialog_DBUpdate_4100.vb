@@ -38,9 +38,17 @@ Public Class Dialog_DBUpdate_4100
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        If BackgroundWorker1.IsBusy Then Return
         DBConnectClose()
         DialogResult = DialogResult.OK
         Close()
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
