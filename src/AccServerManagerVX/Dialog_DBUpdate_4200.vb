@@ -5,6 +5,7 @@ Imports System.Threading
 Namespace AccServerManagerVX
 Public Class Dialog_DBUpdate_4200
     Dim TCounter As Integer
+    Dim DBBackupSaved As Boolean
 
     Public Sub New()
 
@@ -54,10 +55,18 @@ Public Class Dialog_DBUpdate_4200
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        If BackgroundWorker1.IsBusy Then Return
         DBConnectClose()
         Me.Dispose(True)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
 
@@ -81,8 +90,15 @@ Public Class Dialog_DBUpdate_4200
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
-        ' The dialog closes with OK whether the update succeeded or was restored.
+        ' The dialog closes with OK whether the update succeeded, was restored or threw.
         DBConnectClose()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Error on Databaseupdate: " & e.Error.Message, "ACC-ServerManager")
+            If DBBackupSaved Then
+                DBFileResave(GlobDBBackupFile)
+                MessageBox.Show(My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
+            End If
+        End If
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
 
@@ -96,7 +112,7 @@ Public Class Dialog_DBUpdate_4200
         Else
             Dim anzsteps As Integer = 4
             ' One flag per step, indexed 0 to 4: backup, table creation, validation, inserts and
-            ' updates. A failed call does not stop later steps.
+            ' updates. A failed backup stops the update; any other failed call does not stop later steps.
             Dim resB(0 To anzsteps) As Boolean
             Dim stepnr As Integer
             For stepnr = 0 To anzsteps
@@ -109,11 +125,14 @@ Public Class Dialog_DBUpdate_4200
 
             ' save the Database file
             '************************************************
+            DBBackupSaved = False
             BackgroundWorker1.ReportProgress(17)
             If Not DBFileSave() Then
                 MessageBox.Show(My.Resources.Resources_Lang.backupdberror)
                 resB(0) = False
+                Return
             End If
+            DBBackupSaved = True
             ' Each pause keeps the current status text on screen for at least a second.
             Thread.Sleep(1000)
             '************************************************
