@@ -1,6 +1,8 @@
 Namespace AccServerManagerVX
 Public Class Dialog_DBUpdate_4300
 
+    Private BackupDone As Boolean = False
+
     Private Sub Dialog_DBUpdate_4300_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ReportProgress and CancelAsync throw InvalidOperationException unless these are True.
         BackgroundWorker1.WorkerReportsProgress = True
@@ -25,10 +27,20 @@ Public Class Dialog_DBUpdate_4300
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        If BackgroundWorker1.IsBusy Then
+            Exit Sub
+        End If
         DBConnectClose()
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -55,10 +67,18 @@ Public Class Dialog_DBUpdate_4300
 
     ''' <summary>
     ''' Runs whether DoWork finished, left early or threw, so the dialog closes with OK in every
-    ''' case.
+    ''' case; after a throw the backup, if written, is restored first.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         DBConnectClose()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Error on Databaseupdate: " & e.Error.Message, "ACC-ServerManager")
+            If BackupDone Then
+                DBFileResave(GlobalV.GlobDBBackupFile)
+                MessageBox.Show(My.Resources.Resources_Lang.backupread, "ACC-ServerManager")
+                GlobalV.GlobDBVersion = CStr(DBVersionRead())
+            End If
+        End If
         Me.Dispose(True)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
@@ -98,6 +118,7 @@ Public Class Dialog_DBUpdate_4300
                 ' attempted on this path.
                 Exit Sub
             End If
+            BackupDone = True
 
             ' One of six one-second pauses, so a run takes at least six seconds.
             System.Threading.Thread.Sleep(1000)
