@@ -37,11 +37,20 @@ Public Class Dialog_DBUpdate_4400
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        ' While the update runs, RunWorkerCompleted closes the connection and the form.
+        If BackgroundWorker1.IsBusy Then Exit Sub
         ' Cancel also returns OK, so the caller cannot tell a cancel from a finished run by
         ' DialogResult.
         DBConnectClose()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
 
 
@@ -74,9 +83,9 @@ Public Class Dialog_DBUpdate_4400
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         DBConnectClose()
-        Me.Dispose(True)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
+        Me.Dispose(True)
 
 
     End Sub
