@@ -39,13 +39,14 @@ Public Class Dialog_DBUpdate_5400
     End Sub
 
     ''' <summary>
-    ''' Closes the connection and dialog without waiting for a running update to finish.
+    ''' Closes the connection and dialog, or lets a running update finish and close them itself.
     ''' </summary>
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
 
         'Update abbrechen
         BackgroundWorker1.CancelAsync()
         Cancel_Button.Enabled = False
+        If BackgroundWorker1.IsBusy Then Exit Sub
 
         'Datenbank schliessen
         DBConnectClose()
@@ -54,6 +55,13 @@ Public Class Dialog_DBUpdate_5400
         Me.DialogResult = DialogResult.OK
         Me.Close()
 
+    End Sub
+
+    Private Sub Dialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Cancel_Button has DialogResult Cancel, so its click (and Esc) closes the modal dialog even
+        ' when Cancel_Button_Click returns early; while the update runs the form stays open and
+        ' RunWorkerCompleted closes it.
+        If BackgroundWorker1.IsBusy Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
