@@ -84,7 +84,8 @@ Public Class Dialog_NewDriver
     End Sub
     Private Sub TeamFilter()
         ' Needs a current team. With no team under the entry-list filter, Current is Nothing and
-        ' this line throws.
+        ' there is nothing to load.
+        If DEntryTeam.Current Is Nothing Then Return
         Dim t As DSet_EList.DEntryTeamRow = CType(CType(DEntryTeam.Current, DataRowView).Row, DSet_EList.DEntryTeamRow)
         TeamID = t.ID
         Me.txt_TeamIndex.Text = CStr(TeamID)
@@ -93,6 +94,7 @@ Public Class Dialog_NewDriver
         ' table to the current team.
         Me.DTeamFahrerTA.Fill(Me.DSet_EList.DTeamFahrer)
         DTeamFahrer.Filter = "ID_Team =" & TeamID
+        Buttontest()
 
 
     End Sub
@@ -289,7 +291,7 @@ Public Class Dialog_NewDriver
                     Return
             End Select
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ACC ServerManager")
         End Try
         CloseForm()
         Buttontest()
