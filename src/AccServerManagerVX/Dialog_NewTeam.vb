@@ -231,9 +231,11 @@ Public Class Dialog_NewTeam
         Else
             Dim StNumber As Integer
             Dim StNummer As Integer
-            ' The start number text is converted to Integer implicitly, so non-numeric text throws
-            ' here.
-            StNumber = Txt_Startnummer.Text
+            ' The start number text must be a whole number; otherwise nothing is saved.
+            If Not Integer.TryParse(Txt_Startnummer.Text, StNumber) Then
+                MessageBox.Show(My.Resources.Resources_Lang.errorstartnumber, "ACC ServerManager")
+                Exit Sub
+            End If
             ' A duplicate start number only raises a warning; the save still goes ahead.
             StNummer = StarNummerTest(StNumber)
             Dim Datapos As Integer
@@ -357,8 +359,9 @@ Public Class Dialog_NewTeam
         Dim StNummer As Integer
         Dim StNumber As Integer
         ' The check runs when the field is left, and Save runs it again.
-        StNumber = Txt_Startnummer.Text
-        StNummer = StarNummerTest(StNumber)
+        If Integer.TryParse(Txt_Startnummer.Text, StNumber) Then
+            StNummer = StarNummerTest(StNumber)
+        End If
     End Sub
 
     ''' <summary>
