@@ -69,6 +69,7 @@ Partial Public Class Form_Auswertung
         Dim s As String, sFilter As String
         ' A setting must be selected in Comb_Settings. Its name picks the folder
         ' GlobSettingPfad\<setting>\results and is passed on with every file.
+        If Comb_Settings.SelectedItem Is Nothing Then Exit Sub
         s = Comb_Settings.SelectedItem.ToString
         Dim sPath As String = GlobSettingPfad & "\" & s & "\" & "results"
         ' Clear the stored results and reload the empty table, so running the evaluation again
