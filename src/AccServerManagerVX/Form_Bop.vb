@@ -305,6 +305,11 @@ Public Class Form_Bop
             Txt_BopBalast.Text = 0
         End If
 
+        If Not Integer.TryParse(Txt_BopRestrictor.Text, Nothing) OrElse Not Integer.TryParse(Txt_BopBalast.Text, Nothing) Then
+            MessageBox.Show(My.Resources.Resources_Lang.bop1, "ACC-ServerManager")
+            Exit Sub
+        End If
+
 
         ' Both values are clamped to -100..100. For example, 150 becomes 100 and -130 becomes
         ' -100.
