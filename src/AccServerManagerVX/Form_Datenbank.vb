@@ -278,9 +278,9 @@ Public Class Form_Datenbank
 #Region "Update Funktionen"
 
     ''' <summary>
-    ''' Steps, in order: support-key check, empty the table, load the file, insert its rows, delete
+    ''' Steps, in order: support-key check, load the file, empty the table, insert its rows, delete
     ''' the file. Rows read by ReadXml are in the Added state, so Update inserts them all. Any
-    ''' exception exits silently, and if it comes after DeleteAll the table stays empty.
+    ''' exception shows its message and exits; only one from Update leaves the table empty.
     ''' </summary>
     Private Sub Cmb_CarUpD_Click(sender As Object, e As EventArgs) Handles Cmb_CarUpD.Click
         Dim Pfad As String
@@ -300,9 +300,8 @@ Public Class Form_Datenbank
             Dim DSet_Backup_CarsTA As New DSet_BackupTableAdapters.DataCarsTA
             ACCCarsUpDTable = NDSet_Backup.Tables("DataCars")
 
-            DSet_Backup_CarsTA.DeleteAll()
-
             NDSet_Backup.ReadXml(Pfad)
+            DSet_Backup_CarsTA.DeleteAll()
             DSet_Backup_CarsTA.Update(CType(ACCCarsUpDTable, DSet_Backup.DataCarsDataTable))
 
             ' Removing the file after a successful import means the button stays disabled on the
@@ -316,6 +315,7 @@ Public Class Form_Datenbank
 
         Catch ACCCarsUpcEx As Exception
 
+            MessageBox.Show(ACCCarsUpcEx.Message, "ACC-ServerManager")
             Exit Sub
 
         End Try
@@ -340,9 +340,8 @@ Public Class Form_Datenbank
             Dim DSet_Backup_NationTA As New DSet_BackupTableAdapters.DataNationTA
             ACCNationUpDTable = NDSet_Backup.Tables("DataNation")
 
-            DSet_Backup_NationTA.DeleteAll()
-
             NDSet_Backup.ReadXml(Pfad)
+            DSet_Backup_NationTA.DeleteAll()
             DSet_Backup_NationTA.Update(CType(ACCNationUpDTable, DSet_Backup.DataNationDataTable))
 
             FileAction(Pfad, "delete")
@@ -355,6 +354,7 @@ Public Class Form_Datenbank
 
         Catch ACCNationUpDEx As Exception
 
+            MessageBox.Show(ACCNationUpDEx.Message, "ACC-ServerManager")
             Exit Sub
 
         End Try
@@ -378,8 +378,8 @@ Public Class Form_Datenbank
             Dim DSet_Backup_CatTA As New DSet_BackupTableAdapters.DataCatTA
             ACCCatUpDTable = NDSet_Backup.Tables("DataCat")
 
-            DSet_Backup_CatTA.DeleteAll()
             NDSet_Backup.ReadXml(Pfad)
+            DSet_Backup_CatTA.DeleteAll()
             DSet_Backup_CatTA.Update(CType(ACCCatUpDTable, DSet_Backup.DataCatDataTable))
 
             FileAction(Pfad, "delete")
@@ -391,6 +391,7 @@ Public Class Form_Datenbank
 
         Catch ACCCatUpDEx As Exception
 
+            MessageBox.Show(ACCCatUpDEx.Message, "ACC-ServerManager")
             Exit Sub
 
         End Try
@@ -414,8 +415,8 @@ Public Class Form_Datenbank
             Dim DSet_Backup_CupsTA As New DSet_BackupTableAdapters.DataCupsTA
             ACCCupsUpDTable = NDSet_Backup.Tables("DataCups")
 
-            DSet_Backup_CupsTA.DeleteAll()
             NDSet_Backup.ReadXml(Pfad)
+            DSet_Backup_CupsTA.DeleteAll()
             DSet_Backup_CupsTA.Update(CType(ACCCupsUpDTable, DSet_Backup.DataCupsDataTable))
 
             FileAction(Pfad, "delete")
@@ -427,6 +428,7 @@ Public Class Form_Datenbank
 
         Catch ACCCupsUpDEx As Exception
 
+            MessageBox.Show(ACCCupsUpDEx.Message, "ACC-ServerManager")
             Exit Sub
 
         End Try
@@ -450,8 +452,8 @@ Public Class Form_Datenbank
             Dim DSet_Backup_TracksTA As New DSet_BackupTableAdapters.ACCTracksTA
             ACCTrackUpDTable = NDSet_Backup.Tables("ACCTracks")
 
-            DSet_Backup_TracksTA.DeleteAll()
             NDSet_Backup.ReadXml(Pfad)
+            DSet_Backup_TracksTA.DeleteAll()
             DSet_Backup_TracksTA.Update(CType(ACCTrackUpDTable, DSet_Backup.ACCTracksDataTable))
 
             FileAction(Pfad, "delete")
@@ -463,6 +465,7 @@ Public Class Form_Datenbank
 
         Catch ACCTrackUpDEx As Exception
 
+            MessageBox.Show(ACCTrackUpDEx.Message, "ACC-ServerManager")
             Exit Sub
 
         End Try
@@ -755,8 +758,8 @@ Public Class Form_Datenbank
 
     ''' <summary>
     ''' Encodes Pfad\&lt;name&gt;.png as Base64, shows the result and writes it to
-    ''' Pfad\&lt;name&gt;.txt. The True argument appends, so a second click adds another code to the
-    ''' same file.
+    ''' Pfad\&lt;name&gt;.txt. The False argument overwrites, so a second click leaves one code in the
+    ''' file.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim RSName As String
@@ -771,11 +774,13 @@ Public Class Form_Datenbank
         RSName = txt_BName.Text
 
         PfadDst = Pfad & RSName & ".txt"
-        Base64Code = ImageToBase64(Image.FromFile(Pfad & RSName & Base64Img))
+        Using SrcImage As Image = Image.FromFile(Pfad & RSName & Base64Img)
+            Base64Code = ImageToBase64(SrcImage)
+        End Using
 
         txt_B64Code.Text = Base64Code
 
-        My.Computer.FileSystem.WriteAllText(PfadDst, Base64Code, True)
+        My.Computer.FileSystem.WriteAllText(PfadDst, Base64Code, False)
 
     End Sub
 
@@ -793,7 +798,7 @@ Public Class Form_Datenbank
 
         Base64Txt = ".txt"
 
-        Pfad = "E:\GrafikRennstrecken\"
+        Pfad = "D:\GrafikRennstrecken\"
         RSName = txt_BName.Text
         PfadSrc = Pfad & RSName & Base64Txt
 
