@@ -190,7 +190,7 @@ Partial Public Class Form_ELVerwaltung
     End Sub
 
     Private Sub Cmb_ELErstellen_Click(sender As Object, e As EventArgs) Handles Cmb_ELErstellen.Click
-        ' Any exception is swallowed without a message. The file list, the name box and
+        ' Any exception is shown in a message. The file list, the name box and
         ' GlobEntrylistEdit are then left as they were.
         Try
 
@@ -210,7 +210,7 @@ Partial Public Class Form_ELVerwaltung
             txt_NewEntryLIstName.Text = ""
             GlobEntrylistEdit = False
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Acc-ServerManager")
         End Try
     End Sub
 
@@ -685,10 +685,10 @@ Partial Public Class Form_ELVerwaltung
             Exit Sub
         End If
 
-        ' The duplicate check uses the text as typed, not the corrected Item1 written back above.
+        ' The duplicate check uses the box text, including any corrected Item1 written back above.
         ' Because the operator is And rather than AndAlso, TestSteamID runs even when the Tag is
         ' not "Edit". Duplicates only block while Button5 or Button6 has set the Tag to "Edit".
-        If TestSteamID(SteamID) <> 0 And Txt_SteamID.Tag = "Edit" Then
+        If TestSteamID(Txt_SteamID.Text) <> 0 And Txt_SteamID.Tag = "Edit" Then
             MessageBox.Show(My.Resources.Resources_Lang.steamidif, "ACC ServerManager")
             Txt_SteamID.BackColor = Color.Orange
             Exit Sub
