@@ -249,13 +249,19 @@ Public Class Form_Leaderboard
             Exit Sub
         End If
 
+        Dim LapsColumn As DataGridViewColumn = Nothing
         If RB_RListe_Hot.Checked = True Then
             ' Index 4 is the Laps column in designer order. It is taken off the grid before
             ' export, so it does not appear in the HTML for hot laps.
+            LapsColumn = Grid_LeaderB.Columns(4)
             Grid_LeaderB.Columns.RemoveAt(4)
         End If
 
         TableCreate()
+
+        If LapsColumn IsNot Nothing Then
+            Grid_LeaderB.Columns.Insert(4, LapsColumn)
+        End If
 
     End Sub
 
