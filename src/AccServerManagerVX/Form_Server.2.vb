@@ -204,15 +204,15 @@ Partial Public Class Form_Server
 
         End Select
 
+        Using br As New SolidBrush(backColor)
+            e.Graphics.FillRectangle(br, r)
+        End Using
+
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             Using br As New SolidBrush(Color.Blue)
                 e.Graphics.FillRectangle(br, r.Left, r.Bottom - 1, r.Width, 1)
             End Using
         End If
-
-        Using br As New SolidBrush(backColor)
-            e.Graphics.FillRectangle(br, r)
-        End Using
 
         Using br As New SolidBrush(charColor)
             ' With sf, the caption is centred both ways inside the tab rectangle.
@@ -812,7 +812,7 @@ Partial Public Class Form_Server
 
         Select Case True
             Case RButton_S0.Checked
-                ACCTracks.Filter = ""
+                ACCTracks.Filter = "Saisson = 0"
             Case RButton_S1.Checked
                 ACCTracks.Filter = "Saisson = 2018"
             Case RButton_S2.Checked
@@ -820,8 +820,6 @@ Partial Public Class Form_Server
             Case RButton_S3.Checked
                 ACCTracks.Filter = "Saisson = 2020"
         End Select
-
-        ACCTracks.Filter = "Saisson = 0"
 
     End Sub
 
