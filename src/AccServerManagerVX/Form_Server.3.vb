@@ -62,8 +62,10 @@ Partial Public Class Form_Server
                         ' The selected setting is loaded into the form and the globals first,
                         ' because ServerStart works from GlobSettingName, GlobServerName and the
                         ' list globals.
-                        DKlickListbox(Statuslast)
-                        ServerStart()
+                        If IsSettingTrue(Statuslast) = True Then
+                            DKlickListbox(Statuslast)
+                            ServerStart()
+                        End If
                         ' Paces consecutive starts. It sleeps on the UI thread, so the form is
                         ' unresponsive for GlobWaitTimeServerStart ms per selected server.
                         Thread.Sleep(GlobWaitTimeServerStart)
