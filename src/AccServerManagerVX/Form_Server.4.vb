@@ -103,7 +103,8 @@ Partial Public Class Form_Server
 
         Dim jWetter As JObject
 
-        If FileAction(_gWeatherPathOMA, "exist") = False Then
+        Dim _checkPath As String = If(_gWeatherApiChoice = "OW", If(_gMeldung = "F", _gWeatherPathOWf, _gWeatherPathOWC), _gWeatherPathOMA)
+        If FileAction(_checkPath, "exist") = False Then
             'Meldung, Daten noch nicht vorhanden
             MessageBox.Show(My.Resources.Resources_Lang.noweatherdata, "AccServerManager")
         Else
