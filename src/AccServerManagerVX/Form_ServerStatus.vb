@@ -445,10 +445,9 @@ Public Class Form_ServerStatus
                         p.Kill()
                         ' Waits until the process has actually ended before the stop is logged.
                         p.WaitForExit()
+                        Log_AccServer("Server Stopp - " & Date.Now.ToString("dd.MM.yyy HH:mm:ss") & " - " & blieb & " " & Sname)
                     End If
                 End Using
-
-                Log_AccServer("Server Stopp - " & Date.Now.ToString("dd.MM.yyy HH:mm:ss") & " - " & blieb & " " & Sname)
 
             Catch ex As Exception
             End Try
