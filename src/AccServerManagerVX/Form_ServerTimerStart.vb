@@ -20,6 +20,10 @@ Public Class Form_ServerTimerStart
     Dim stUDP As String
     Dim sPid As Integer
     Dim sQueue As Boolean
+    ''' <summary>
+    ''' Set by ServerTimeAdd when no table entry was written, so Server.ini is left as it is.
+    ''' </summary>
+    Dim sTimeNotAdded As Boolean
 
     Public Sub New()
         Dim currentCulture As CultureInfo
@@ -163,9 +167,15 @@ Public Class Form_ServerTimerStart
         End If
         sQueue = Chb_Queue.Checked
         ' The table entry is written first, then the same times go into Server.ini.
-        Call ServerTimeAdd()
+        Try
+            Call ServerTimeAdd()
+        Catch ex As FormatException
+            ' A date or time box left empty cannot be parsed; nothing has been written.
+            MessageBox.Show(My.Resources.Resources_Lang.fieldsfill, "ACC-ServerManager")
+            Exit Sub
+        End Try
         'save
-        Call ServerTimeSave(stServerName)
+        If Not sTimeNotAdded Then Call ServerTimeSave(stServerName)
 
     End Sub
 
@@ -179,6 +189,7 @@ Public Class Form_ServerTimerStart
     End Sub
 
     Private Sub ServerTimeAdd() 'ADD Config
+        sTimeNotAdded = False
         'get data autostart
         Dim dataStart As String = "#" & Num_ServStartJahr.Text & "-" & Num_ServStartMonat.Text & "-" & Num_ServStartTag.Text & "  " & Num_ServStartStunde.Text & ":" & Num_ServStartMinute.Text & ":00#"
         Dim dataStop As String = "#" & Num_ServStoppJahr.Text & "-" & Num_ServStoppMonat.Text & "-" & Num_ServStoppTag.Text & "  " & Num_ServStoppStunde.Text & ":" & Num_ServStoppMinute.Text & ":00#"
@@ -200,6 +211,7 @@ Public Class Form_ServerTimerStart
                     yourResult = MessageBox.Show(My.Resources.Resources_Lang.autostartsetting, "ACC-ServerManager", MessageBoxButtons.YesNo)
                     ' Any answer but Yes leaves the existing entry untouched.
                     If yourResult <> System.Windows.Forms.DialogResult.Yes Then
+                        sTimeNotAdded = True
                         Exit Sub
                     End If
                     'eintrag gefunden
@@ -246,7 +258,14 @@ Public Class Form_ServerTimerStart
         row.Lobbyname = stLobyName
         row.Start = dtAutoStart
         row.Stopp = dtAutoStop
-        ' CInt throws when the INI had no port and the text is still "NA".
+        ' The INI may have no port, so the text can still be "NA".
+        Dim iTCP As Integer
+        Dim iUDP As Integer
+        If Not Integer.TryParse(stTCP, iTCP) Or Not Integer.TryParse(stUDP, iUDP) Then
+            MessageBox.Show(My.Resources.Resources_Lang.IniReadError & "TCP/UDP", "ACC-ServerManager")
+            sTimeNotAdded = True
+            Exit Sub
+        End If
         row.TCP = CInt(stTCP)
         row.UDP = CInt(stUDP)
         row.Queue = sQueue
@@ -261,7 +280,7 @@ Public Class Form_ServerTimerStart
 
     ''' <summary>
     ''' Deletes the grid's current row from the table and the store after confirmation. Any
-    ''' exception ends the delete with no message.
+    ''' exception ends the delete, restores the table and is shown in a message.
     ''' </summary>
     Private Sub Cmb_TimerstartDelete_Click(sender As Object, e As EventArgs) Handles Cmb_TimerstartDelete.Click
         Try
@@ -288,7 +307,8 @@ Public Class Form_ServerTimerStart
                 MessageBox.Show(My.Resources.Resources_Lang.listselection, "ACC-ServerManager")
             End If
         Catch ex As Exception
-
+            DSet_ServerTimer.Tab_AutoRunServer.RejectChanges()
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
         End Try
     End Sub
 
@@ -366,12 +386,16 @@ Public Class Form_ServerTimerStart
     Private Sub Timer_AnzTimerTabelle_Tick(sender As Object, e As EventArgs) Handles Timer_AnzTimerTabelle.Tick
         Dim dataStart As String = "#" & Num_ServStartJahr.Text & "-" & Num_ServStartMonat.Text & "-" & Num_ServStartTag.Text & "  " & Num_ServStartStunde.Text & ":" & Num_ServStartMinute.Text & ":00#"
         Dim dataStop As String = "#" & Num_ServStoppJahr.Text & "-" & Num_ServStoppMonat.Text & "-" & Num_ServStoppTag.Text & "  " & Num_ServStoppStunde.Text & ":" & Num_ServStoppMinute.Text & ":00#"
-        Dim dtAutoStart As String = DateParsing(dataStart, "")
-        Dim dtAutoStop As String = DateParsing(dataStop, "")
         ' "yyy" still prints the full year, for example 14.03.2025 09:05:07.
         Lab_Time.Text = DateTime.Now.ToString("dd.MM.yyy HH:mm:ss")
 
-        Call TimeControl(dtAutoStart, dtAutoStop)
+        ' A box emptied with Backspace cannot be parsed yet; the state line then waits a tick.
+        Try
+            Dim dtAutoStart As String = DateParsing(dataStart, "")
+            Dim dtAutoStop As String = DateParsing(dataStop, "")
+            Call TimeControl(dtAutoStart, dtAutoStop)
+        Catch ex As FormatException
+        End Try
         Call Grid_Update()
     End Sub
 
@@ -515,10 +539,11 @@ Public Class Form_ServerTimerStart
     End Sub
 
     Private Sub Num_ServStartJahr_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Num_ServStartJahr.KeyPress
-        ' Only digits (48 to 57) and Enter (13) get through; every other character is swallowed.
+        ' Only digits (48 to 57), Backspace (8) and Enter (13) get through; every other character is swallowed.
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -529,6 +554,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -539,6 +565,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -549,6 +576,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -559,6 +587,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -569,6 +598,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -579,6 +609,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -589,6 +620,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -599,6 +631,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -609,6 +642,7 @@ Public Class Form_ServerTimerStart
         Dim key As Integer = Asc(e.KeyChar)
         Select Case key
             Case 48 To 57
+            Case 8
             Case 13
             Case Else
                 e.Handled = True
@@ -657,6 +691,14 @@ Public Class Form_ServerTimerStart
             tMonth = 12
         End If
 
+        If tYear < 1 Then
+            Num_ServStartJahr.Text = 1
+            tYear = 1
+        ElseIf tYear > 9999 Then
+            Num_ServStartJahr.Text = 9999
+            tYear = 9999
+        End If
+
         ' Example: 2024 and month 2 give 29, so a typed 31 becomes 29. The year must be between 1
         ' and 9999 or DaysInMonth throws.
         maxDay = System.DateTime.DaysInMonth(tYear, tMonth)
@@ -703,6 +745,14 @@ Public Class Form_ServerTimerStart
         ElseIf tMonth > 12 Then
             Num_ServStoppMonat.Text = 12
             tMonth = 12
+        End If
+
+        If tYear < 1 Then
+            Num_ServStoppJahr.Text = 1
+            tYear = 1
+        ElseIf tYear > 9999 Then
+            Num_ServStoppJahr.Text = 9999
+            tYear = 9999
         End If
 
         maxDay = System.DateTime.DaysInMonth(tYear, tMonth)
