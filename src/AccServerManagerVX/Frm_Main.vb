@@ -559,6 +559,7 @@ Public Class Frm_Main
                 ' A tick that comes while the worker is still busy is only logged, so at most one
                 ' autostart pass runs at a time.
                 If BackWork_Serverstart.IsBusy = False Then
+                    GlobalV.GlobServerAutostartIsRunning = True
                     BackWork_Serverstart.RunWorkerAsync()
                 Else
                     Log_AccSM(DateTime.Now.ToString("dd.MM.yyy HH:mm:ss ") & "BackWorker is busy ")
@@ -798,9 +799,9 @@ Public Class Frm_Main
     End Sub
 
     ''' <summary>
-    ''' Runs on the worker thread. The flag set below makes Timer_StoppTime and the autostart timer
-    ''' skip their work until the loop is finished. In the Standard tier it returns before the flag
-    ''' is set.
+    ''' Runs on the worker thread. GlobServerAutostartIsRunning, set by the caller before
+    ''' RunWorkerAsync and again below, makes Timer_StoppTime and the autostart timer skip their
+    ''' work until the loop is finished; RunWorkerCompleted clears it on every exit.
     ''' </summary>
     Private Sub BackWork_Serverstart_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackWork_Serverstart.DoWork
 
@@ -848,11 +849,11 @@ Public Class Frm_Main
                         GlobalV.GlobTxtChanged = False
 
                         If SettingServerAutoStart(ServerName) = True Then
-                            StatusLabel3.Text = My.Resources.Resources_Lang.serverstartok
+                            BackWork_Serverstart.ReportProgress(0, My.Resources.Resources_Lang.serverstartok)
                             Dim LoggingTime2 As DateTime = DateTime.Now
                             Log_AccSM(LoggingTime2.ToString("dd.MM.yyy HH:mm:ss ") & "Server " & ServerName & " gestartet")
                         Else
-                            StatusLabel3.Text = My.Resources.Resources_Lang.serverstartcancel
+                            BackWork_Serverstart.ReportProgress(0, My.Resources.Resources_Lang.serverstartcancel)
                             Dim LoggingTime2 As DateTime = DateTime.Now
                             Log_AccSM(LoggingTime2.ToString("dd.MM.yyy HH:mm:ss ") & "Serverstart " & ServerName & " abgebrochen")
                             ' One failed start ends the whole run, so the servers after it in the
@@ -881,11 +882,11 @@ Public Class Frm_Main
     End Sub
 
     Private Sub BackWork_Serverstart_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackWork_Serverstart.ProgressChanged
-
+        StatusLabel3.Text = CStr(e.UserState)
     End Sub
 
     Private Sub BackWork_Serverstart_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackWork_Serverstart.RunWorkerCompleted
-
+        GlobalV.GlobServerAutostartIsRunning = False
     End Sub
 
     Private Sub Timer_StoppTime_Tick(sender As Object, e As EventArgs) Handles Timer_StoppTime.Tick
