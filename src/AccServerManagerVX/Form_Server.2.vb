@@ -529,6 +529,10 @@ Partial Public Class Form_Server
         GlobTxtChanged = True
     End Sub
 
+    Private Sub RB_FTP_CheckedChanged(sender As Object, e As EventArgs) Handles RB_FTPupload.CheckedChanged, RB_FTPdownload.CheckedChanged
+        GlobTxtChanged = True
+    End Sub
+
     Private Sub Chb_FtpLeaderBoard_CheckedChanged(sender As Object, e As EventArgs) Handles Chb_FtpLeaderBoard.CheckedChanged
         GlobTxtChanged = True
     End Sub

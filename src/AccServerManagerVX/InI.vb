@@ -278,7 +278,7 @@ Module InI
             s(2) = INI_ReadValueFromFile("FTPUpload", "FileSettings", "False", x)
             s(3) = INI_ReadValueFromFile("FTPUpload", "FileEvents", "False", x)
             s(4) = INI_ReadValueFromFile("FTPUpload", "FileEntry", "False", x)
-            s(5) = INI_ReadValueFromFile("FTPUpload", "FTPUploadaktiv", "False", x)
+            s(5) = INI_ReadValueFromFile("FTPUpload", "FTPUploadaktiv", "True", x)
             s(6) = INI_ReadValueFromFile("FTPUpload", "FileEventsRules", "False", x)
             s(7) = INI_ReadValueFromFile("FTPUpload", "FileBopListe", "False", x)
             s(8) = INI_ReadValueFromFile("FTPUpload", "FileCarsFiles", "False", x)
@@ -289,6 +289,7 @@ Module InI
             Form_Server.Chb_Settings.Checked = CBool(s(2))
             Form_Server.Chb_Events.Checked = CBool(s(3))
             Form_Server.Chb_Entry.Checked = CBool(s(4))
+            Form_Server.RB_FTPupload.Checked = CBool(s(5))
             Form_Server.Chb_EventRules.Checked = CBool(s(6))
             Form_Server.Chb_BopListe.Checked = CBool(s(7))
             Form_Server.Chb_Cars.Checked = CBool(s(8))
@@ -325,6 +326,7 @@ Module InI
             s(1) = INI_ReadValueFromFile("FTPDownload", "FtpLeaderBoard", "False", x)
             s(2) = INI_ReadValueFromFile("FTPDownload", "FtpDelLeaderboard", "False", x)
 
+            Form_Server.RB_FTPdownload.Checked = CBool(s(0))
             Form_Server.Chb_FtpLeaderBoard.Checked = CBool(s(1))
             Form_Server.Chb_FtpDelLeaderboard.Checked = CBool(s(2))
         Catch ex As Exception
