@@ -275,8 +275,8 @@ Module Module_Auswertung
                 Next
                 ' The selected option decides which sum becomes the driver's mean: mean lap time
                 ' over the session, best lap, or the sector-based time. If no row of the driver
-                ' passed the filter, the count is zero and the division ends the whole loop in the
-                ' Catch, before anything is stored.
+                ' passed the filter, the count is zero and the driver gets no summary row.
+                If gSUMMEZeit = 0 Then Continue For
                 If gefunden = Form_Auswertung.Rbtn_Mittel1.Checked Then
                     QZeitMittel = gSUMMEZeit1 / gSUMMEZeit
                     Console.WriteLine("QZeitMittel =     : " & QZeitMittel)
@@ -352,6 +352,8 @@ Module Module_Auswertung
 
             Suchfeld = "SteamId = '" & Replace(SteamID, "'", "''") & "'"
             Dim werte() As DataRow = dSet2.Select(Suchfeld, Sortierung)
+            ' A driver without any averaged result (QMittelwert skips him) gets no summary row.
+            If werte.Length = 0 Then Continue For
 
             ' Every averaged result of the driver is weighted equally, whatever number of laps it
             ' came from.
@@ -376,7 +378,7 @@ Module Module_Auswertung
 
             Dim dRow3 As DataRow = dSet3.NewRow
             ' The ID comes from the matched rows rather than from the driver list. One summary row
-            ' is added per driver in the list.
+            ' is added per driver with at least one averaged result.
             dRow3("SteamID") = SteamID2
             dRow3("Name") = Name
             dRow3("Vorname") = VName
@@ -418,8 +420,8 @@ Module Module_Auswertung
 
         Dim Bestzeit As Integer
         ' The rows are sorted by ascending mean, so the first row is the fastest driver and the
-        ' base for every limit. If no driver has four results, this index throws, and nothing here
-        ' catches it.
+        ' base for every limit. If no driver has four results, nothing is classified.
+        If werte.Length = 0 Then Exit Sub
         Bestzeit = werte(0).Item("Mittelzeit")
 
         Dim Pro As Integer
@@ -888,9 +890,10 @@ Module Module_Auswertung
 
     Public Function SessionName(Index As String) As String
         Dim wIndex As String
-        ' Only the first character is compared, so "Q" and "Qualifying" both give qualifying. An
-        ' empty index gives "-".
+        ' Only the first character is compared, so "Q" and "Qualifying" both give qualifying; the
+        ' numeric race type "10" is compared whole. An empty index gives "-".
         wIndex = Left(Index, 1)
+        If Index = "10" Then wIndex = Index
 
         Select Case wIndex
 
