@@ -143,11 +143,13 @@ Module Module_AutostartServer
             Dim bAccServer As Boolean
             Dim ServerList As List(Of String) = New List(Of String)()
 
-            Using reader As IO.StreamReader = New IO.StreamReader(GlobalV.GlobAutostartSettingPfad + "\ListBoxData.txt")
-                While Not reader.EndOfStream
-                    ServerList.Add(reader.ReadLine())
-                End While
-            End Using
+            If FileAction(GlobalV.GlobAutostartSettingPfad + "\ListBoxData.txt", "exist") = 1 Then
+                Using reader As IO.StreamReader = New IO.StreamReader(GlobalV.GlobAutostartSettingPfad + "\ListBoxData.txt")
+                    While Not reader.EndOfStream
+                        ServerList.Add(reader.ReadLine())
+                    End While
+                End Using
+            End If
 
             For Each ServerTemp In ServerList
                 ServerTempName = ServerTemp
