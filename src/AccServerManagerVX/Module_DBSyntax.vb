@@ -9,11 +9,11 @@ Module Module_DBSyntax
     ''' listed table is missing.
     ''' </summary>
     Public Function DBTablesValidStd() As Boolean
-        ' ACCTeamFahrer is listed twice, so it is tested twice and, when absent, reported twice
-        ' and counted twice in MyError. Each version method carries its own copy of this list, so
+        ' Each table is listed once, so it is tested once and, when absent, reported once and
+        ' counted once in MyError. Each version method carries its own copy of this list, so
         ' a name added here is not seen by the other versions.
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert"}
 
@@ -65,7 +65,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid4100() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version"}
 
@@ -86,7 +86,7 @@ Module Module_DBSyntax
             End If
         Next
         x = 0
-        ' 24 + 1 = 25 entries, counting the repeated ACCTeamFahrer twice.
+        ' 24 + 1 = 25 entries.
         issuecount += TableList.GetUpperBound(0) + 1
         tablecount = My.Resources.Resources_Lang.DBTableTestFinish & " " & issuecount
         Form_Datenbank.RTF_Box1.AppendText(tablecount + Environment.NewLine)
@@ -103,7 +103,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid4200() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version"}
 
@@ -141,7 +141,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid4300() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -180,7 +180,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid5000() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -220,7 +220,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid5100() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -260,7 +260,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid5300() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -300,7 +300,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid5400() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -340,7 +340,7 @@ Module Module_DBSyntax
     ''' </summary>
     Public Function DBTablesValid5500() As Boolean
         Dim TableList = New String() {"ACCBopLaws", "ACCBopListen", "ACCEntrylist", "ACCEntryTeam", "ACCFahrer", "ACCTeam", "ACCTeamFahrer",
-            "ACCTeamFahrer", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
+            "ACCTracks", "Cup_1", "Cup_2", "Cup_3", "Cup_4", "Cup_5", "Cup_6", "DataCars", "DataCat",
             "DataCups", "DataFahrer", "DataNation", "DataTeam", "LBoard", "QErgebnis", "QGesamtMittel",
             "QMittelwert", "Version", "ACCLBBestSplit", "ACCLBCar", "ACCLBCurDriver", "ACCLBDriver",
             "ACCLBDriverTotalTime", "ACCLBLaps", "ACCLBLapSplit", "ACCLBLastSplits", "ACCLBoard",
@@ -385,8 +385,7 @@ Module Module_DBSyntax
     Public Sub TableColumCountValidStd()
 
         ' Each row holds a table name and its expected column count as text, giving 24 rows here.
-        ' ACCTracks appears in these count lists but not in the table-existence lists above, so
-        ' its absence shows only as a count mismatch.
+        ' ACCTracks appears in these count lists and in every table-existence list above.
         Dim Tablesyntax(,) As String = New String(,) {
             {"ACCBopLaws", "6"},
             {"ACCBopListen", "3"},
@@ -1251,7 +1250,7 @@ Module Module_DBSyntax
     End Function
 
     ''' <summary>
-    ''' ACCTracks is checked by name here and by count in the column lists, but not by the
+    ''' ACCTracks is checked by name here, by count in the column lists and by the
     ''' table-existence lists.
     ''' </summary>
     Public Function FieldValid_TB_ACCTracks() As Boolean
