@@ -464,7 +464,7 @@ Module Module_DBUpdate
         Dim strTabelle As String = "ACCTracks"
         Dim strSQL(0) As String
 
-        strSQL(0) = "DELETE * FROM " & strTabelle & " WHERE CustomerID = ?"
+        strSQL(0) = "DELETE * FROM " & strTabelle
 
 
         For i = 0 To strSQL.GetUpperBound(0)
