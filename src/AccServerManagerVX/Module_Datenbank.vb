@@ -129,10 +129,11 @@ Module Module_Datenbank
 
         Dim pw As String = "NULL"
         Dim NPW As String = "Test"
+        Dim conn1 As OleDbConnection = Nothing
         Try
             ' ALTER DATABASE PASSWORD needs the file opened exclusively, so no other connection
             ' may hold it.
-            Dim conn1 As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & destFileName & ";Jet OLEDB:Database Password=" & pw & ";Mode=Share Exclusive")
+            conn1 = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & destFileName & ";Jet OLEDB:Database Password=" & pw & ";Mode=Share Exclusive")
             Dim sql As String
             sql = "ALTER Database Password " & NPW & " " & pw & ";"
             Dim cmd As OleDbCommand = New OleDbCommand(sql, conn1)
@@ -142,7 +143,7 @@ Module Module_Datenbank
             MsgBox("Passwort geändert zu " & NPW)
 
         Catch ex As Exception
-            conn.Close()
+            If conn1 IsNot Nothing Then conn1.Close()
             MsgBox(Err.Description)
             Exit Function
 
@@ -499,7 +500,9 @@ Module Module_Datenbank
         Catch ex As Exception
             MessageBox.Show(My.Resources.Resources_Lang.dbkomperror, "ACCServerManager")
             My.Computer.FileSystem.DeleteFile(DateiKopieCopy)
-            My.Computer.FileSystem.DeleteFile(DateiKopieRep)
+            If (FileAction(DateiKopieRep, "exist") = 1) Then
+                My.Computer.FileSystem.DeleteFile(DateiKopieRep)
+            End If
         End Try
 
     End Sub
@@ -558,6 +561,7 @@ Module Module_Datenbank
         Catch ex As Exception
 
             MessageBox.Show("Fehler bei der SQL-Tabellenabfrage MaxIndex", "ACC-Ligamanager")
+            If connection IsNot Nothing Then connection.Close()
 
         End Try
     End Function
@@ -691,9 +695,12 @@ Module Module_Datenbank
             Dim tbl_version As System.Data.DataTable = dsDBS.Tables("Version")
 
 
+            'Datei einlesen
+            dsDBS.ReadXml(PathBF)
+
             'Datenbank löschen
             taDBSacc_bop_laws.DeleteAll()
-            ' All tables are emptied before the XML is read. If reading or any Update then fails,
+            ' All tables are emptied after the XML is read. If any Update then fails,
             ' the result is False and the tables stay partly or fully empty.
             taDBSacc_bop_listen.DeleteAll()
             taDBSacc_entrylist.DeleteAll()
@@ -707,9 +714,6 @@ Module Module_Datenbank
             taDBSdata_cups.DeleteAll()
             taDBSdata_nation.DeleteAll()
             taDBSversion.DeleteAll()
-
-            'Datei einlesen
-            dsDBS.ReadXml(PathBF)
 
             'Daten in die Datenbank übertragen und speichern ist wichtig !!
             taDBSacc_tracks.Update(tbl_acc_tracks)
