@@ -269,6 +269,9 @@ Module Module_ELVerwaltung
         If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
             ElistImport.TeamName = NewEListName
             NewEListId = EListeErstellen(EListNewDTable, ElistImport)
+            If NewEListId = 0 Then
+                Exit Sub
+            End If
         End If
 
         'Jetzt die Teamliste einlesen und die Fahrer übergeben
@@ -283,7 +286,7 @@ Module Module_ELVerwaltung
             For CountDriver = 0 To ElistImport.entries(CountTeam).drivers.Count - 1
                 AllDriverCount = AllDriverCount + 1
                 DriverNew(CountTeam, CountDriver, FahrerDTable, ElistImport)
-                If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
+                If Form_ELVerwaltung.Chb_NurFahrer.Checked = False AndAlso NewTeamId <> 0 Then
                     DriverTeamNew(NewTeamId, CountTeam, CountDriver, TeamFahrerDTable, ElistImport)
                 End If
             Next
