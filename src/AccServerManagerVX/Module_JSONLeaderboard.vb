@@ -79,20 +79,6 @@ Module Module_JSONLeaderboard
             dt9.Clear()
             dt10.Clear()
 
-            ' All stored rows are deleted before any new row is built. An exception anywhere below
-            ' leaves every table empty, because nothing is written until the Update calls at the
-            ' end.
-            DtsACCLBoard_TA.DeleteAll()
-            DtsACCLBoardLines_TA.DeleteAll()
-            DtsACCLBDriver_TA.DeleteAll()
-            DtsACCLBLastSplits_TA.DeleteAll()
-            DtsACCLBBestSplit_TA.DeleteAll()
-            DtsACCLBLaps_TA.DeleteAll()
-            DtsACCLBLapSplit_TA.DeleteAll()
-            DtsACCLBPenalties_TA.DeleteAll()
-            DtsACCLBPostPenalties_TA.DeleteAll()
-            DtsACCLBDriverTotalTime_TA.DeleteAll()
-
             Dim AmzahlFahrzeuge As Integer = result.sessionResult.leaderBoardLines.Count()
 
             For i As Integer = 0 To AmzahlFahrzeuge - 1
@@ -191,6 +177,7 @@ Module Module_JSONLeaderboard
             For g As Integer = 0 To AmzahlFahrzeuge - 1
                 If g < 1 Then
                     GLEFahrer = CLng(dt2.Rows(g)("TotalTime"))
+                    FLEFahrer = GLEFahrer
                     Anz = CInt(dt2.Rows(g)("LapCount"))
                     AnzD = CInt(dt2.Rows(g)("LapCount"))
                 Else
@@ -382,8 +369,20 @@ Module Module_JSONLeaderboard
 
             End Try
 
-            ' Only these calls write to the database. Each one inserts the rows added to its
-            ' table, one table after another.
+            ' Only these calls write to the database. The stored rows are deleted once every new
+            ' row has been built, then each Update inserts the rows added to its table, one table
+            ' after another.
+            DtsACCLBoard_TA.DeleteAll()
+            DtsACCLBoardLines_TA.DeleteAll()
+            DtsACCLBDriver_TA.DeleteAll()
+            DtsACCLBLastSplits_TA.DeleteAll()
+            DtsACCLBBestSplit_TA.DeleteAll()
+            DtsACCLBLaps_TA.DeleteAll()
+            DtsACCLBLapSplit_TA.DeleteAll()
+            DtsACCLBPenalties_TA.DeleteAll()
+            DtsACCLBPostPenalties_TA.DeleteAll()
+            DtsACCLBDriverTotalTime_TA.DeleteAll()
+
             DtsACCLBoard_TA.Update(dt)
             DtsACCLBoardLines_TA.Update(dt2)
             DtsACCLBDriver_TA.Update(dt3)
