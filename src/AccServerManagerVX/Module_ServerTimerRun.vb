@@ -60,13 +60,15 @@ Module Module_ServerTimerRun
                     ' written to the row is taken from GlobServerPId, which TimingServerStart
                     ' sets.
                     InI.IniServRenameRead(iServername)
-                    TimingServerStart(iServername)
+                    Dim iStarted As Boolean = TimingServerStart(iServername)
                     InI.IniServRenameSave(iServername)
 
-                    Log_AccServer("Timing ServerStart - " & iServername & " -  Server start")
-                    TAB_ServerTimeStart.Rows(i).Item("PID") = GlobServerPId
-                    ServerTimeStartTA.Update(TAB_ServerTimeStart)
-                    GlobChangeServerStatus = True
+                    If iStarted Then
+                        Log_AccServer("Timing ServerStart - " & iServername & " -  Server start")
+                        TAB_ServerTimeStart.Rows(i).Item("PID") = GlobServerPId
+                        ServerTimeStartTA.Update(TAB_ServerTimeStart)
+                        GlobChangeServerStatus = True
+                    End If
 
                 Case dateTime_now > iStartTime And dateTime_now < iStoppTime And iPId > 0
                     If GlobServerAutostartIsRunning = False And GlobServerAllStoppsIsRunning = False Then
@@ -96,9 +98,9 @@ Module Module_ServerTimerRun
                                         processe.Kill()
                                         ' Waits for the exit before the row is cleared.
                                         processe.WaitForExit()
-                                        TAB_ServerTimeStart.Rows(i).Item("PID") = 0
                                     End If
                                 End Using
+                                TAB_ServerTimeStart.Rows(i).Item("PID") = 0
                                 TAB_ServerTimeStart.Rows(i).Item("Status") = ""
                                 ServerTimeStartTA.Update(TAB_ServerTimeStart)
                                 Status_ServerRunDelete(iPId, iServername)
@@ -159,6 +161,7 @@ Module Module_ServerTimerRun
                 Dim PId As Integer = process.Id.ToString()
                 ServPId = PId
                 GlobServerPId = PId
+                process.Dispose()
 
                 GlobServerExeName = System.IO.Path.GetFileName(strExecutable1)
                 Log_AccServer("Timing - Server '" & StartSettingsName & "' - " & My.Resources.Resources_Lang.serverstartok)
