@@ -528,31 +528,31 @@ Module Module_WeatherMain
             ' 0.111. Values outside 0..1 match no band and return 0.
             If (_gRainAllMittel >= 0 And _gRainAllMittel < 0.445) Then
 
-                If (_gRainAcc > 51) Then
+                If (_gRainAcc < 51) Then
                     Return 51 - _gRainAcc
                 Else
                     Return 51
                 End If
             ElseIf (_gRainAllMittel >= 0.445 And _gRainAllMittel < 0.556) Then
-                If (_gRainAcc > 60) Then
+                If (_gRainAcc < 60) Then
                     Return 60 - _gRainAcc
                 Else
                     Return 60
                 End If
             ElseIf (_gRainAllMittel >= 0.556 And _gRainAllMittel < 0.667) Then
-                If (_gRainAcc > 69) Then
+                If (_gRainAcc < 69) Then
                     Return 69 - _gRainAcc
                 Else
                     Return 69
                 End If
             ElseIf (_gRainAllMittel >= 0.667 And _gRainAllMittel < 0.778) Then
-                If (_gRainAcc > 78) Then
+                If (_gRainAcc < 78) Then
                     Return 78 - _gRainAcc
                 Else
                     Return 78
                 End If
             ElseIf (_gRainAllMittel >= 0.778 And _gRainAllMittel <= 1) Then
-                If (_gRainAcc > 87) Then
+                If (_gRainAcc < 87) Then
                     Return 87 - _gRainAcc
                 Else
                     Return 87
