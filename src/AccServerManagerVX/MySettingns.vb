@@ -72,15 +72,15 @@ Module MySettingns
     Public Function IsSettingTrue(ByVal SettingName As String) As Boolean
 
         Dim Settingpfad As String = GlobSettingPfad          ' Basispfad
-        Dim kompSetting As String = (Settingpfad + SettingName)  ' Kompletter Pfad mit Settingname
+        Dim kompSetting As String = (Settingpfad + "\" + SettingName)  ' Kompletter Pfad mit Settingname
 
-        If DirAction(Settingpfad, "exist") = 0 Then
+        If DirAction(kompSetting, "exist") = 0 Then
             ' Pfad nicht vorhanden
             MessageBox.Show(My.Resources.Resources_Lang.nosetting & vbLf & My.Resources.Resources_Lang.changesetting, "ACC-ServerManager")
             Return False
         End If
 
-        ' True whenever the base folder exists; SettingName has no effect on the result.
+        ' True only when the folder of the named setting exists.
         Return True
     End Function
 
