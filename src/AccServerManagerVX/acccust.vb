@@ -290,11 +290,12 @@ Module acccust
         Dim myaccevent As New Module_JSONKlassen.accEvents
 
         'Tracknummer festlegen
-        Dim track As String = Form_Server.comb_track.SelectedValue.ToString
+        Dim track As String
 
         ' Any exception here aborts before the file is written, so event.json is only written when
         ' every field has converted.
         Try
+            track = Form_Server.comb_track.SelectedValue.ToString
             myaccevent.track = track
 
             ' Wetter Formularwerte lesen
