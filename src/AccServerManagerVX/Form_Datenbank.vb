@@ -815,7 +815,7 @@ Public Class Form_Datenbank
     ''' <summary>
     ''' Builds TAB_ImageTrack from one .txt file per track name and writes it to TBImage.xml. Every
     ''' one of the 23 names (indices 0 to 22) needs its file, or ReadAllText throws part way
-    ''' through.
+    ''' through and the message is shown.
     ''' </summary>
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim OTab_ImageTrack As DSet_LBErgebnis.TAB_ImageTrackDataTable = DSet_LBErgebnis.TAB_ImageTrack
@@ -858,6 +858,7 @@ Public Class Form_Datenbank
 
         ' The table is cleared first so that a second run does not add the rows twice.
         OTab_ImageTrack.Clear()
+        Try
 
         For ImageItem = 0 To ImageTracks.GetUpperBound(0)
 
@@ -875,6 +876,9 @@ Public Class Form_Datenbank
         DatTBImage = "D:\GrafikRennstrecken\TBImage.xml"
 
         OTab_ImageTrack.WriteXml(DatTBImage)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
+        End Try
 
     End Sub
 

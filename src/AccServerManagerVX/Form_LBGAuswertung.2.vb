@@ -88,8 +88,9 @@ Partial Public Class Form_LBGAuswertung
         ' Clearing first means the written file holds exactly the tracks in TrackList, with no
         ' rows left from an earlier load.
         TAB_ImageTrack.Clear()
-        ' Every file must exist: ReadAllText throws on a missing one, the loop stops, and no XML
-        ' is written.
+        ' Every file must exist: ReadAllText throws on a missing one, the loop stops, no XML is
+        ' written and the table is reloaded from the saved TBImage.xml.
+        Try
         For cz = 0 To TrackList.GetUpperBound(0)
             tst = TrackList(cz)
             tstfile = TrackPath & tst & filetxt
@@ -106,7 +107,11 @@ Partial Public Class Form_LBGAuswertung
         ' The file is written to the source folder, while XMLTrackImageLoad reads TBImage.xml from
         ' GlobalV.GlobAppPfad.
         TAB_ImageTrack.WriteXml(filename)
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ACC-ServerManager")
+            TAB_ImageTrack.Clear()
+            XMLTrackImageLoad()
+        End Try
 
     End Sub
 End Class
