@@ -345,6 +345,7 @@ Abfrage2:
         'Event tabelle darf keine nicht ausgefüllte Zeile enthalten
         If Check.DataGridZeroCellCheck(Grid_Events) = True Then
             MessageBox.Show(My.Resources.Resources_Lang.eventstablenodata, "Acc ServerManager")
+            GlobEventChange = True
             Grid_Events.ReadOnly = False
             Grid_Events.AllowUserToAddRows = True
             Cmd_EventOK.Enabled = True

@@ -392,10 +392,11 @@ Partial Public Class Form_Server
         ' Control values are stored only after the field check has passed.
         Check.DoToAllControls(Me, "save") ' alle neue Werte speichern  ersetz die letzte Save funktion
 
-        ' This puts the grid and buttons into the same state as the edit button, but without
-        ' setting GlobEventChange.
+        ' This puts the grid, the buttons and GlobEventChange into the same state as the edit
+        ' button.
         If Check.DataGridZeroCellCheck(Grid_Events) Then
             MessageBox.Show(My.Resources.Resources_Lang.eventstablenodata, "Acc ServerManager")
+            GlobEventChange = True
             Grid_Events.ReadOnly = False
             Grid_Events.AllowUserToAddRows = True
             Cmd_EventOK.Enabled = True

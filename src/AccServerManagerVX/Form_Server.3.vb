@@ -164,6 +164,7 @@ Partial Public Class Form_Server
         ' events can be entered.
         If DataGridZeroCellCheck(Grid_Events) = True Then
             MessageBox.Show(My.Resources.Resources_Lang.eventstablenodata, "Acc ServerManager")
+            GlobEventChange = True
             Grid_Events.ReadOnly = False
             Grid_Events.AllowUserToAddRows = True
             Cmd_EventOK.Enabled = True
