@@ -162,10 +162,11 @@ Module Module_Datenbank
 
 
         ' Sicherheit für Datenbank erzeugen
+        Dim OleConnection As OleDbConnection = Nothing
         Try
             ' Access only lets the database password change on an exclusive open, which is why
             ' Mode=Share Exclusive is set here.
-            Dim OleConnection As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & StrDatenbank & ";Jet OLEDB:Database Password=" & altesPWD & ";Mode=Share Exclusive")
+            OleConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & StrDatenbank & ";Jet OLEDB:Database Password=" & altesPWD & ";Mode=Share Exclusive")
 
             ' DAO Sql Befehl um ein Password in der Datenbank ohne Zutun zu setzen
             Dim CreateCommand As String = ("ALTER Database Password " & neuesPWD & " " & altesPWD & ";")
@@ -177,7 +178,7 @@ Module Module_Datenbank
 
         Catch ex As Exception
             ' Verbindung schließen / Schreiben versucht wird!
-            conn.Close()
+            If OleConnection IsNot Nothing Then OleConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Function
@@ -540,7 +541,9 @@ Module Module_Datenbank
             Catch ex As Exception
                 MessageBox.Show(My.Resources.Resources_Lang.dbkomperror, "ACCServerManager")
                 My.Computer.FileSystem.DeleteFile(StrDestDB)
-                My.Computer.FileSystem.DeleteFile(StrDestDBCompRepair)
+                If (FileAction(StrDestDBCompRepair, "exist") = 1) Then
+                    My.Computer.FileSystem.DeleteFile(StrDestDBCompRepair)
+                End If
             End Try
         End If
 
@@ -601,6 +604,7 @@ Module Module_Datenbank
 
         Catch ex As Exception
             MessageBox.Show("Fehler bei der SQL-Tabellenabfrage MaxIndex", "ACC-Ligamanager")
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
     End Function
@@ -752,8 +756,11 @@ Module Module_Datenbank
             '
             Dim DTBDVersion As DataTable = DSet_Backup.Tables("Version")
 
-            ' Every table is emptied before the XML is read. If ReadXml or a later Update throws,
-            ' the method returns False and the deleted rows are not put back.
+            ' Datenbank einlesen
+            DSet_Backup.ReadXml(Path)
+
+            ' Every table is emptied after the XML is read. If a later Update throws, the method
+            ' returns False and the deleted rows are not put back.
             DataTBACCBop.DeleteAll()
             DataTBAccBopl.DeleteAll()
             DataTBAEntryL.DeleteAll()
@@ -770,9 +777,6 @@ Module Module_Datenbank
             '
             DataTBDVerstion.DeleteAll()
 
-
-            ' Datenbank einlesen
-            DSet_Backup.ReadXml(Path)
 
             ' Datnebank in lokale Tabellen übertragen
             DataTBTrack.Update(DTBTrack)
