@@ -261,6 +261,7 @@ Module Module_ELVerwaltung
         ' team-membership rows are created, and ELID and TeamID stay 0.
         If Form_ELVerwaltung.Chb_NurFahrer.Checked = False Then
             RowsBefore = EListDTable.Rows.Count
+            Import.TeamName = Name
             ELID = EListeErstellen(EListDTable, Import)
             If EListDTable.Rows.Count = RowsBefore Then Exit Sub
             EListTA.Update(EListDTable)
