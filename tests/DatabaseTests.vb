@@ -77,7 +77,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub XmlBackupOfTheTablesRestoresTheirRowsWithTheirKeys()
-        ' The steps of DBSave and DBLoad (which end in a message box): Fill, WriteXml, DeleteAll, ReadXml, Update.
+        ' The steps of DBSave and DBLoad (which end in a message box): Fill, WriteXml, ReadXml, DeleteAll, Update.
         Dim dir = TestDb.Create()
         Dim tracks As New ACCTracksTA(), fahrer As New ACCFahrerTA(), version As New VersionTA()
         Dim ds As New DSet_Backup()
@@ -102,6 +102,12 @@ Public Class DatabaseTests
         Assert.Equal(2, CInt(t.Rows(0)("ID")))
         Assert.Equal("Anna", Rows(fahrer, "ACCFahrer").Rows(0)("Vorname"))
         Assert.Equal(5530, DBVersionRead())
+
+        ' DBLoad with a backup file that cannot be read leaves the tables as they were.
+        GlobalV.GlobPfad = NewFolder(dir, "docs")
+        File.WriteAllText(Path.Combine(NewFolder(GlobalV.GlobPfad, "DBBackup"), "kaputt.xml"), "<DSet_Backup><DataCars>")
+        Assert.False(DBLoad("kaputt.xml"))
+        Assert.Equal("Anna", Rows(fahrer, "ACCFahrer").Rows(0)("Vorname"))
     End Sub
 
     <Fact>

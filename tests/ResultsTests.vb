@@ -88,6 +88,10 @@ Public Class ResultsTests
         TestDb.Create()
         JsonResultRead(results & "\201010_101010_Q.json")
         JsonResultRead(results & "\201010_111010_R.json")
+        ' The stored gap of the leader is zero, the next car's is its distance to him.
+        Dim lines As New DSet_LeaderB.ACCLBoardLinesDataTable
+        Call New DSet_LeaderBTableAdapters.ACCLBoardLinesTA().Fill(lines)
+        Assert.Equal({0L, 2800L}, lines.Rows.Cast(Of DataRow).OrderBy(Function(r) CInt(r("Platz"))).Select(Function(r) CLng(r("Gap"))).Take(2).ToArray())
 
         Dim f As New Form_LBGAuswertung
         f.Show()
@@ -164,5 +168,10 @@ Public Class ResultsTests
         Call New DSet_AusWTableAdapters.TB_QGesamtMittelTA().Fill(t)
         ' mean lap of each result (total time / laps), averaged over the driver's results
         Assert.Equal({"S1 1:48.725", "S2 1:49.425", "S3 1:49.625"}, t.OrderBy(Function(r) r.SteamID).Select(Function(r) r.SteamID & " " & r.Mittelzeit2).ToArray())
+        ' No driver has four averaged results yet, so no cup gets a driver.
+        Cupeinteilung()
+        Dim c As New DSet_AusW.TB_Cup_1DataTable
+        Call New DSet_AusWTableAdapters.TB_Cup_1TA().Fill(c)
+        Assert.Empty(c)
     End Sub
 End Class

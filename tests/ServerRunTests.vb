@@ -143,6 +143,14 @@ Public Class ServerRunTests
         ta.Fill(tab)
         Assert.Equal(0, tab(0).PID)
         Assert.Equal(0, DSet_RunServer2.Tab_RunServer.Rows.Count)
+
+        ' A stored PID that now belongs to another program is cleared at the stop time; that program runs on.
+        tab(0).PID = Process.GetCurrentProcess().Id
+        ta.Update(tab)
+        GlobChangeServerAdd = True
+        ST_ServerStart()
+        ta.Fill(tab)
+        Assert.Equal(0, tab(0).PID)
     End Sub
 
     ' A local FTP server (Debian python3-pyftpdlib) on 127.0.0.1, pointed at by the FTP options.
@@ -188,6 +196,13 @@ Public Class ServerRunTests
 
                 FluentFtpDownloadNew()
                 Assert.True(File.Exists(GlobSettingPfad & "/Srv1/results/260101_120000_R.json"))
+
+                ' The chosen direction is saved with the FTP settings and read back.
+                srv.RB_FTPdownload.Checked = True
+                IniSaveFTPUpload() : IniSaveFTPDownload()
+                srv.RB_FTPupload.Checked = True
+                IniLoadFTPUpload() : IniLoadFTPDownload()
+                Assert.True(srv.RB_FTPdownload.Checked)
             Finally
                 ftp.Kill()
             End Try
