@@ -1,4 +1,4 @@
-' Part D: entry lists, drivers, teams, BoP files and car liveries, through the program's own modules and table adapters.
+' Entry lists, drivers, teams, BoP files and car liveries, through the program's own modules and table adapters.
 Imports Newtonsoft.Json
 
 <Collection("GlobalV")>

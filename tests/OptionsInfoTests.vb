@@ -1,4 +1,4 @@
-' Options screen and update check (issue 7): the options are saved through Module_Datei.SaveOptionen
+' Options screen and update check: the options are saved through Module_Datei.SaveOptionen
 ' and read back as the next start does; the update check of the Info screen (Version2New) runs
 ' against the update stand-in server (stubs/UpdateServer), started here on a free port.
 Imports System.Net
