@@ -232,8 +232,8 @@ Module Check
         For Each dr As DataGridViewRow In ELIst.Rows
             For i As Integer = 0 To 2 'die Spalte erhoehen
                 ' Columns 0 to 2 of every row. True means a team entry is missing.
-                Dim tmp00 As String = Convert.ToString(dr.Cells(i).Value)
-                If tmp00 = "" Or tmp00 Is Nothing Then
+                Dim cellText As String = Convert.ToString(dr.Cells(i).Value)
+                If cellText = "" Or cellText Is Nothing Then
                     Return True
                 End If
             Next

@@ -25,7 +25,7 @@ Partial Public Class Form_LBGAuswertung
     Sub Sektor1()
         'Fncn____________________________________________________________________________________________________________________________________________________________________
         ABF_BestSektorTA.Fill(DSet_LBErgebnis.ABF_BestSektor, 1)
-        Dim ZeilenzähIer As Integer
+        Dim Zeilenzähler As Integer
         Dim TZeit As Long
         'Datentabellen_______________________________________________________________________________________________________________________________________________________________
         Dim TBestSektorRow As DSet_LBErgebnis.ABF_BestSektorDataTable = DSet_LBErgebnis.ABF_BestSektor
@@ -42,15 +42,15 @@ Partial Public Class Form_LBGAuswertung
         ' as sector leader. For example, 32100 against 31500 gives a gap of 600, in the same units
         ' as BestSplit.
         Dim ASektor As Long = TBestSektorRow.Rows(0).Item("BestSplit")
-        For ZeilenzähIer = 0 To counting - 1 Step 1
+        For Zeilenzähler = 0 To counting - 1 Step 1
             Dim Zeile As DataRow = TBestSektor1Row.NewRow()
-            Zeile("Pos") = ZeilenzähIer + 1
-            Zeile("RaceNumber") = TBestSektorRow.Rows(ZeilenzähIer).Item("RaceNumber")
-            Zeile("Driver") = TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverLastName")
-            Zeile("BestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")
-            Zeile("TBestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("TBestSplit")
-            If ZeilenzähIer > 0 Then
-                TZeit = CLng(TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")) - ASektor
+            Zeile("Pos") = Zeilenzähler + 1
+            Zeile("RaceNumber") = TBestSektorRow.Rows(Zeilenzähler).Item("RaceNumber")
+            Zeile("Driver") = TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverLastName")
+            Zeile("BestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")
+            Zeile("TBestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("TBestSplit")
+            If Zeilenzähler > 0 Then
+                TZeit = CLng(TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")) - ASektor
                 Zeile("Gap") = TZeit
                 Zeile("TGap") = timeform_Track(TZeit)
             Else
@@ -61,7 +61,7 @@ Partial Public Class Form_LBGAuswertung
         Next
     End Sub
     Sub Sektor2()
-        Dim ZeilenzähIer As Integer
+        Dim Zeilenzähler As Integer
         Dim TZeit As Long
         'Datentabellen_______________________________________________________________________________________________________________________________________________________________
         ABF_BestSektorTA.Fill(DSet_LBErgebnis.ABF_BestSektor, 2)
@@ -74,15 +74,15 @@ Partial Public Class Form_LBGAuswertung
             Exit Sub
         End If
         Dim ASektor As Long = TBestSektorRow.Rows(0).Item("BestSplit")
-        For ZeilenzähIer = 0 To counting - 1 Step 1
+        For Zeilenzähler = 0 To counting - 1 Step 1
             Dim Zeile As DataRow = TBestSektor2Row.NewRow()
-            Zeile("Pos") = ZeilenzähIer + 1
-            Zeile("RaceNumber") = TBestSektorRow.Rows(ZeilenzähIer).Item("RaceNumber")
-            Zeile("Driver") = TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverLastName")
-            Zeile("BestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")
-            Zeile("TBestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("TBestSplit")
-            If ZeilenzähIer > 0 Then
-                TZeit = CLng(TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")) - ASektor
+            Zeile("Pos") = Zeilenzähler + 1
+            Zeile("RaceNumber") = TBestSektorRow.Rows(Zeilenzähler).Item("RaceNumber")
+            Zeile("Driver") = TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverLastName")
+            Zeile("BestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")
+            Zeile("TBestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("TBestSplit")
+            If Zeilenzähler > 0 Then
+                TZeit = CLng(TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")) - ASektor
                 Zeile("Gap") = TZeit
                 Zeile("TGap") = timeform_Track(TZeit)
             Else
@@ -93,7 +93,7 @@ Partial Public Class Form_LBGAuswertung
         Next
     End Sub
     Sub Sektor3()
-        Dim ZeilenzähIer As Integer
+        Dim Zeilenzähler As Integer
         Dim TZeit As Long
         'Datentabellen_______________________________________________________________________________________________________________________________________________________________
         ABF_BestSektorTA.Fill(DSet_LBErgebnis.ABF_BestSektor, 3)
@@ -106,15 +106,15 @@ Partial Public Class Form_LBGAuswertung
             Exit Sub
         End If
         Dim ASektor As Long = TBestSektorRow.Rows(0).Item("BestSplit")
-        For ZeilenzähIer = 0 To counting - 1 Step 1
+        For Zeilenzähler = 0 To counting - 1 Step 1
             Dim Zeile As DataRow = TBestSektor3Row.NewRow()
-            Zeile("Pos") = ZeilenzähIer + 1
-            Zeile("RaceNumber") = TBestSektorRow.Rows(ZeilenzähIer).Item("RaceNumber")
-            Zeile("Driver") = TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(ZeilenzähIer).Item("CurDriverLastName")
-            Zeile("BestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")
-            Zeile("TBestSplit") = TBestSektorRow.Rows(ZeilenzähIer).Item("TBestSplit")
-            If ZeilenzähIer > 0 Then
-                TZeit = CLng(TBestSektorRow.Rows(ZeilenzähIer).Item("BestSplit")) - ASektor
+            Zeile("Pos") = Zeilenzähler + 1
+            Zeile("RaceNumber") = TBestSektorRow.Rows(Zeilenzähler).Item("RaceNumber")
+            Zeile("Driver") = TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverFirstName") & " " & TBestSektorRow.Rows(Zeilenzähler).Item("CurDriverLastName")
+            Zeile("BestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")
+            Zeile("TBestSplit") = TBestSektorRow.Rows(Zeilenzähler).Item("TBestSplit")
+            If Zeilenzähler > 0 Then
+                TZeit = CLng(TBestSektorRow.Rows(Zeilenzähler).Item("BestSplit")) - ASektor
                 Zeile("Gap") = TZeit
                 Zeile("TGap") = timeform_Track(TZeit)
             Else

@@ -206,7 +206,7 @@ Module Module_Auswertung
                 Dim werte() As DataRow = dSet2.Select(Suchfeld, Sortierung)
 
                 Dim GRennen As Integer = 0
-                Dim gSUMMEZeit As Long = 0
+                Dim gAnzahl As Long = 0
                 Dim gSUMMEZeit1 As Long = 0
                 Dim gSUMMEZeit2 As Long = 0
                 Dim gSUMMEZeit3 As Long = 0
@@ -264,10 +264,10 @@ Module Module_Auswertung
                         gSUMMEZeit3 = gSUMMEZeit3 + (BSektor1 + BSektor2 + BSektor3 + LSektor1 + LSektor2 + LSektor3) / 2
                         Console.WriteLine("QZeit3 =     : " & gSUMMEZeit1 & " " & i)
 
-                        ' Despite its name, this counts the rows used for this driver. It is the
+                        ' This counts the rows used for this driver. It is the
                         ' divisor for all three means below.
-                        gSUMMEZeit = gSUMMEZeit + 1
-                        Console.WriteLine("Anzahl =     : " & gSUMMEZeit)
+                        gAnzahl = gAnzahl + 1
+                        Console.WriteLine("Anzahl =     : " & gAnzahl)
 
                     Else
                         gUngew = gUngew + 1
@@ -276,14 +276,14 @@ Module Module_Auswertung
                 ' The selected option decides which sum becomes the driver's mean: mean lap time
                 ' over the session, best lap, or the sector-based time. If no row of the driver
                 ' passed the filter, the count is zero and the driver gets no summary row.
-                If gSUMMEZeit = 0 Then Continue For
+                If gAnzahl = 0 Then Continue For
                 If gefunden = Form_Auswertung.Rbtn_Mittel1.Checked Then
-                    QZeitMittel = gSUMMEZeit1 / gSUMMEZeit
+                    QZeitMittel = gSUMMEZeit1 / gAnzahl
                     Console.WriteLine("QZeitMittel =     : " & QZeitMittel)
                 ElseIf gefunden = Form_Auswertung.Rbtn_Mittel2.Checked Then
-                    QZeitMittel = gSUMMEZeit2 / gSUMMEZeit
+                    QZeitMittel = gSUMMEZeit2 / gAnzahl
                 ElseIf gefunden = Form_Auswertung.Rbtn_Mittel3.Checked Then
-                    QZeitMittel = gSUMMEZeit3 / gSUMMEZeit
+                    QZeitMittel = gSUMMEZeit3 / gAnzahl
                 End If
 
                 Dim dRow3 As DataRow = dSet3.NewRow
@@ -296,7 +296,7 @@ Module Module_Auswertung
                 dRow3("Mittelzeit") = QZeitMittel
                 dRow3("Mittelzeit2") = timeform(QZeitMittel)
                 dRow3("QRennen") = QRennen
-                dRow3("RAnzahl") = gSUMMEZeit
+                dRow3("RAnzahl") = gAnzahl
                 dRow3("Ungew") = gUngew
                 dSet3.Rows.Add(dRow3)
 
