@@ -14,7 +14,7 @@ Namespace Microsoft.Office.Interop.Access.Dao
             Using conn As New SqliteConnection("Data Source=" & src)
                 conn.Open()
                 Using cmd As New SqliteCommand("VACUUM INTO @dst", conn)
-                    cmd.Parameters.Add(New SqliteParameter("@dst", CObj(dst)))
+                    cmd.Parameters.Add(New SqliteParameter("@dst", dst))
                     cmd.ExecuteNonQuery()
                 End Using
             End Using
