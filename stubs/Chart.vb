@@ -37,7 +37,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Pastel = 8
     End Enum
 
-    Public MustInherit Class ChartElement
+    Public MustInherit Class ChartNamedElement
         Public Property Name As String
         Friend Chart As Chart
     End Class
@@ -45,7 +45,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     ''' <summary>
     ''' Series, chart areas and legends, found by index or by name. A change redraws the chart.
     ''' </summary>
-    Public Class NamedCollection(Of T As ChartElement)
+    Public Class ChartNamedElementCollection(Of T As ChartNamedElement)
         Inherits ObjectModel.Collection(Of T)
         Private ReadOnly Owner As Chart
         Friend Sub New(Owner As Chart)
@@ -68,7 +68,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class Series
-        Inherits ChartElement
+        Inherits ChartNamedElement
         Public Sub New()
         End Sub
         Public Sub New(Name As String)
@@ -94,7 +94,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class ChartArea
-        Inherits ChartElement
+        Inherits ChartNamedElement
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
         Public ReadOnly Property AxisY2 As New Axis
@@ -144,7 +144,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class Legend
-        Inherits ChartElement
+        Inherits ChartNamedElement
         Public Property Title As String
         Public Property Docking As Docking = Docking.Right
     End Class
@@ -170,9 +170,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits Control
         Implements ISupportInitialize
 
-        Public ReadOnly Property Series As NamedCollection(Of Series)
-        Public ReadOnly Property ChartAreas As NamedCollection(Of ChartArea)
-        Public ReadOnly Property Legends As NamedCollection(Of Legend)
+        Public ReadOnly Property Series As ChartNamedElementCollection(Of Series)
+        Public ReadOnly Property ChartAreas As ChartNamedElementCollection(Of ChartArea)
+        Public ReadOnly Property Legends As ChartNamedElementCollection(Of Legend)
         Public ReadOnly Property Printing As PrintingManager
         Public Property Palette As ChartColorPalette
         Private Pane As GraphPane
@@ -182,9 +182,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Color.CornflowerBlue, Color.Plum, Color.CadetBlue, Color.PeachPuff, Color.LightSalmon}
 
         Public Sub New()
-            Series = New NamedCollection(Of Series)(Me)
-            ChartAreas = New NamedCollection(Of ChartArea)(Me)
-            Legends = New NamedCollection(Of Legend)(Me)
+            Series = New ChartNamedElementCollection(Of Series)(Me)
+            ChartAreas = New ChartNamedElementCollection(Of ChartArea)(Me)
+            Legends = New ChartNamedElementCollection(Of Legend)(Me)
             Printing = New PrintingManager(Me)
             DoubleBuffered = True
             ResizeRedraw = True
