@@ -158,8 +158,11 @@ Public Class ServerRunTests
     Public Sub FtpUploadsTheProfileAndDownloadsItsResults()
         NewProfile("Srv1", 1)
         WriteJsonUTF16(GlobSettingPfad & "/Srv1/cfg/configuration.json", "{""tcpPort"": 9231}")
+        WriteJsonUTF16(GlobSettingPfad & "/Srv1/cfg/settings.json", "{}")
+        WriteJsonUTF16(GlobSettingPfad & "/Srv1/cfg/event.json", "{}")
         Dim root As String = Tmp & "/ftp"
-        Directory.CreateDirectory(root & "/cfg")
+        ' A folder in the way of settings.json makes that one upload fail; the later items still go.
+        Directory.CreateDirectory(root & "/cfg/settings.json")
         Directory.CreateDirectory(root & "/results")
         File.WriteAllText(root & "/results/260101_120000_R.json", "{}")
         Dim port As Integer = 20000 + New Random().Next(20000)
@@ -187,12 +190,14 @@ Public Class ServerRunTests
                 Next
                 srv.Chb_Config.Checked = True
                 srv.Chb_Accs.Checked = True
+                srv.Chb_Settings.Checked = True : srv.Chb_Events.Checked = True
                 InstallStandIn()
                 srv.Chb_FtpLeaderBoard.Checked = True
 
                 FluentFtpUploadNew()
                 Assert.Equal(File.ReadAllBytes(GlobSettingPfad & "/Srv1/cfg/configuration.json"), File.ReadAllBytes(root & "/cfg/configuration.json"))
                 Assert.True(File.Exists(root & "/accserver.exe"))
+                Assert.True(File.Exists(root & "/cfg/event.json"))
 
                 FluentFtpDownloadNew()
                 Assert.True(File.Exists(GlobSettingPfad & "/Srv1/results/260101_120000_R.json"))

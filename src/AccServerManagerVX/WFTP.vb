@@ -164,22 +164,27 @@ Module WFTP
         End Try
 
 
-        If Form_Server.Chb_Settings.Checked = True Then
-            If FileAction(LocalJsonSettingsFileName, "exist") = 1 Then
-                If client.DirectoryExists(FtpCfgDirectory) Then
-                    client.RetryAttempts = 3
-                    Dim status As FtpStatus = client.UploadFile(LocalJsonSettingsFileName, RemoteJsonSettingsFileName, FtpRemoteExists.NoCheck, False, FtpVerify.None)
-                    If status = FtpStatus.Failed Then
-                        Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadfrom & " " & LocalJsonSettingsFileName & My.Resources.Resources_Lang.ftpuploadfailed & ".")
+        Try
+            If Form_Server.Chb_Settings.Checked = True Then
+                If FileAction(LocalJsonSettingsFileName, "exist") = 1 Then
+                    If client.DirectoryExists(FtpCfgDirectory) Then
+                        client.RetryAttempts = 3
+                        Dim status As FtpStatus = client.UploadFile(LocalJsonSettingsFileName, RemoteJsonSettingsFileName, FtpRemoteExists.NoCheck, False, FtpVerify.None)
+                        If status = FtpStatus.Failed Then
+                            Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadfrom & " " & LocalJsonSettingsFileName & My.Resources.Resources_Lang.ftpuploadfailed & ".")
+                        Else
+                            Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadfrom & " " & LocalJsonSettingsFileName & " " & My.Resources.Resources_Lang.ftpuploadsuccessfully)
+                        End If
                     Else
-                        Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadfrom & " " & LocalJsonSettingsFileName & " " & My.Resources.Resources_Lang.ftpuploadsuccessfully)
+                        Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpdir & FtpCfgDirectory & " " & My.Resources.Resources_Lang.ftpdirnoexist)
+                        Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadcancel)
                     End If
-                Else
-                    Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpdir & FtpCfgDirectory & " " & My.Resources.Resources_Lang.ftpdirnoexist)
-                    Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadcancel)
                 End If
             End If
-        End If
+        Catch ex As Exception
+            Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpuploadfrom & " " & LocalJsonSettingsFileName & My.Resources.Resources_Lang.ftpuploadfailed & ".")
+            Form_Server.ListBox6.Items.Add(My.Resources.Resources_Lang.ftpcheckfiles)
+        End Try
 
 
         Try
