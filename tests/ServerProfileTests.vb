@@ -63,6 +63,13 @@ Public Class ServerProfileTests
         Assert.Equal("spa", CStr(ev("track")))
         Assert.Equal("PQQRR", String.Concat(ev("sessions").Select(Function(s) CStr(s("sessionType")))))
 
+        ' A pasted port with a letter is refused with a message; the saved configuration.json stays.
+        f.txt_udp.Text = "9OO1"
+        Using CloseMessageBoxes()
+            Jsonconfigsave(root & "\settings\Neu\cfg")
+        End Using
+        Assert.Equal(9001, CInt(Cfg("Neu", "configuration.json")("udpPort")))
+
         f.txt_servername.Text = ""
         SettingLoad("Neu")
         Assert.Equal("Testlobby", f.txt_servername.Text)

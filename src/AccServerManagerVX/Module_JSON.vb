@@ -259,17 +259,15 @@ Module accconfig
             Dim ser As Integer
 
             Dim ConfTmpFile As String = JsonSettingDirCfg & "\" & "configuration.json"
-            ' Delete comes first here too. A failing CInt on the port text leaves no
-            ' configuration.json.
-            FileAction(ConfTmpFile, "delete") 'Lösche Alte Datei
 
             If Form_Server.Chb_ServerLobby.Checked = True Then : ser = 1 : Else : ser = 0 : End If
             If Form_Server.Chb_LANErk.Checked = True Then : lan = 1 : Else : lan = 0 : End If
 
             ' CInt throws for empty or non-numeric text. The exception is caught below and shown
-            ' as a message.
+            ' as a message, and the old configuration.json stays.
             confdatei.udpPort = CInt(Form_Server.txt_udp.Text)
             confdatei.tcpPort = CInt(Form_Server.txt_tcp.Text)
+            FileAction(ConfTmpFile, "delete") 'Lösche Alte Datei
             confdatei.maxConnections = Convert.ToInt32(Form_Server.Num_Maxclients.Value)
             confdatei.registerToLobby = ser
             confdatei.lanDiscovery = lan
